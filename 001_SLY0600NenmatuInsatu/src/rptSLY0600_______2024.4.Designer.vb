@@ -1,0 +1,602 @@
+Partial Public Class rptSLY0600_年末調整印刷2024
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private Sub InitializeComponentPart3()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(rptSLY0600_年末調整印刷2024))
+        Me.Label113.HyperLink = Nothing
+        Me.Label113.Left = CType(2.889371!, Single)
+        Me.Label113.Name = "Label113"
+        Me.Label113.Style = "color: Black; font-family: ＭＳ Ｐ明朝; font-size: 5pt; text-align: center; vertical-" &
+            "align: middle; ddo-char-set: 1"
+        Me.Label113.Text = ""
+        Me.Label113.Top = CType(4.654722!, Single)
+        Me.Label113.Width = CType(1.980709!, Single)
+        Me.txt_16未満MYN1_12.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_16未満MYN1_12.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_16未満MYN1_12.Height = CType(0.1251969!, Single)
+        Me.txt_16未満MYN1_12.Left = CType(4.732285!, Single)
+        Me.txt_16未満MYN1_12.Name = "txt_16未満MYN1_12"
+        Me.txt_16未満MYN1_12.Style = "font-family: ＭＳ Ｐ明朝; font-size: 6.5pt; text-align: center; vertical-align: middle; " &
+            "ddo-char-set: 1"
+        Me.txt_16未満MYN1_12.Text = "9"
+        Me.txt_16未満MYN1_12.Top = CType(4.654134!, Single)
+        Me.txt_16未満MYN1_12.Width = CType(0.1338583!, Single)
+        Me.txt_16未満MYN1_11.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_16未満MYN1_11.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_16未満MYN1_11.Height = CType(0.1251969!, Single)
+        Me.txt_16未満MYN1_11.Left = CType(4.598428!, Single)
+        Me.txt_16未満MYN1_11.Name = "txt_16未満MYN1_11"
+        Me.txt_16未満MYN1_11.Style = "font-family: ＭＳ Ｐ明朝; font-size: 6.5pt; text-align: center; vertical-align: middle; " &
+            "ddo-char-set: 1"
+        Me.txt_16未満MYN1_11.Text = "9"
+        Me.txt_16未満MYN1_11.Top = CType(4.654134!, Single)
+        Me.txt_16未満MYN1_11.Width = CType(0.1338583!, Single)
+        Me.txt_16未満MYN1_10.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_16未満MYN1_10.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_16未満MYN1_10.Height = CType(0.1251969!, Single)
+        Me.txt_16未満MYN1_10.Left = CType(4.474017!, Single)
+        Me.txt_16未満MYN1_10.Name = "txt_16未満MYN1_10"
+        Me.txt_16未満MYN1_10.Style = "font-family: ＭＳ Ｐ明朝; font-size: 6.5pt; text-align: center; vertical-align: middle; " &
+            "ddo-char-set: 1"
+        Me.txt_16未満MYN1_10.Text = "9"
+        Me.txt_16未満MYN1_10.Top = CType(4.654134!, Single)
+        Me.txt_16未満MYN1_10.Width = CType(0.1338583!, Single)
+        Me.txt_16未満MYN1_9.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_16未満MYN1_9.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_16未満MYN1_9.Height = CType(0.1251969!, Single)
+        Me.txt_16未満MYN1_9.Left = CType(4.330709!, Single)
+        Me.txt_16未満MYN1_9.Name = "txt_16未満MYN1_9"
+        Me.txt_16未満MYN1_9.Style = "font-family: ＭＳ Ｐ明朝; font-size: 6.5pt; text-align: center; vertical-align: middle; " &
+            "ddo-char-set: 1"
+        Me.txt_16未満MYN1_9.Text = "9"
+        Me.txt_16未満MYN1_9.Top = CType(4.654134!, Single)
+        Me.txt_16未満MYN1_9.Width = CType(0.1338583!, Single)
+        Me.txt_16未満MYN1_8.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_16未満MYN1_8.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_16未満MYN1_8.Height = CType(0.1251969!, Single)
+        Me.txt_16未満MYN1_8.Left = CType(4.196852!, Single)
+        Me.txt_16未満MYN1_8.Name = "txt_16未満MYN1_8"
+        Me.txt_16未満MYN1_8.Style = "font-family: ＭＳ Ｐ明朝; font-size: 6.5pt; text-align: center; vertical-align: middle; " &
+            "ddo-char-set: 1"
+        Me.txt_16未満MYN1_8.Text = "9"
+        Me.txt_16未満MYN1_8.Top = CType(4.654134!, Single)
+        Me.txt_16未満MYN1_8.Width = CType(0.1338583!, Single)
+        Me.txt_16未満MYN1_7.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_16未満MYN1_7.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_16未満MYN1_7.Height = CType(0.1251969!, Single)
+        Me.txt_16未満MYN1_7.Left = CType(4.062992!, Single)
+        Me.txt_16未満MYN1_7.Name = "txt_16未満MYN1_7"
+        Me.txt_16未満MYN1_7.Style = "font-family: ＭＳ Ｐ明朝; font-size: 6.5pt; text-align: center; vertical-align: middle; " &
+            "ddo-char-set: 1"
+        Me.txt_16未満MYN1_7.Text = "9"
+        Me.txt_16未満MYN1_7.Top = CType(4.654134!, Single)
+        Me.txt_16未満MYN1_7.Width = CType(0.1338583!, Single)
+        Me.txt_16未満MYN1_6.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_16未満MYN1_6.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_16未満MYN1_6.Height = CType(0.1251969!, Single)
+        Me.txt_16未満MYN1_6.Left = CType(3.929134!, Single)
+        Me.txt_16未満MYN1_6.Name = "txt_16未満MYN1_6"
+        Me.txt_16未満MYN1_6.Style = "font-family: ＭＳ Ｐ明朝; font-size: 6.5pt; text-align: center; vertical-align: middle; " &
+            "ddo-char-set: 1"
+        Me.txt_16未満MYN1_6.Text = "9"
+        Me.txt_16未満MYN1_6.Top = CType(4.654134!, Single)
+        Me.txt_16未満MYN1_6.Width = CType(0.1338583!, Single)
+        Me.txt_16未満MYN1_5.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_16未満MYN1_5.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_16未満MYN1_5.Height = CType(0.1251969!, Single)
+        Me.txt_16未満MYN1_5.Left = CType(3.795276!, Single)
+        Me.txt_16未満MYN1_5.Name = "txt_16未満MYN1_5"
+        Me.txt_16未満MYN1_5.Style = "font-family: ＭＳ Ｐ明朝; font-size: 6.5pt; text-align: center; vertical-align: middle; " &
+            "ddo-char-set: 1"
+        Me.txt_16未満MYN1_5.Text = "9"
+        Me.txt_16未満MYN1_5.Top = CType(4.654134!, Single)
+        Me.txt_16未満MYN1_5.Width = CType(0.1338583!, Single)
+        Me.txt_16未満MYN1_4.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_16未満MYN1_4.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_16未満MYN1_4.Height = CType(0.1251969!, Single)
+        Me.txt_16未満MYN1_4.Left = CType(3.661416!, Single)
+        Me.txt_16未満MYN1_4.Name = "txt_16未満MYN1_4"
+        Me.txt_16未満MYN1_4.Style = "font-family: ＭＳ Ｐ明朝; font-size: 6.5pt; text-align: center; vertical-align: middle; " &
+            "ddo-char-set: 1"
+        Me.txt_16未満MYN1_4.Text = "9"
+        Me.txt_16未満MYN1_4.Top = CType(4.654134!, Single)
+        Me.txt_16未満MYN1_4.Width = CType(0.1338583!, Single)
+        Me.txt_16未満MYN1_3.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_16未満MYN1_3.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_16未満MYN1_3.Height = CType(0.1251969!, Single)
+        Me.txt_16未満MYN1_3.Left = CType(3.527559!, Single)
+        Me.txt_16未満MYN1_3.Name = "txt_16未満MYN1_3"
+        Me.txt_16未満MYN1_3.Style = "font-family: ＭＳ Ｐ明朝; font-size: 6.5pt; text-align: center; vertical-align: middle; " &
+            "ddo-char-set: 1"
+        Me.txt_16未満MYN1_3.Text = "9"
+        Me.txt_16未満MYN1_3.Top = CType(4.654134!, Single)
+        Me.txt_16未満MYN1_3.Width = CType(0.1338583!, Single)
+        Me.txt_16未満MYN1_2.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_16未満MYN1_2.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_16未満MYN1_2.Height = CType(0.1251969!, Single)
+        Me.txt_16未満MYN1_2.Left = CType(3.393701!, Single)
+        Me.txt_16未満MYN1_2.Name = "txt_16未満MYN1_2"
+        Me.txt_16未満MYN1_2.Style = "font-family: ＭＳ Ｐ明朝; font-size: 6.5pt; text-align: center; vertical-align: middle; " &
+            "ddo-char-set: 1"
+        Me.txt_16未満MYN1_2.Text = "9"
+        Me.txt_16未満MYN1_2.Top = CType(4.654134!, Single)
+        Me.txt_16未満MYN1_2.Width = CType(0.1338583!, Single)
+        Me.txt_16未満MYN1_1.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_16未満MYN1_1.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_16未満MYN1_1.Height = CType(0.1251969!, Single)
+        Me.txt_16未満MYN1_1.Left = CType(3.259843!, Single)
+        Me.txt_16未満MYN1_1.Name = "txt_16未満MYN1_1"
+        Me.txt_16未満MYN1_1.Style = "font-family: ＭＳ Ｐ明朝; font-size: 6.5pt; text-align: center; vertical-align: middle; " &
+            "ddo-char-set: 1"
+        Me.txt_16未満MYN1_1.Text = "9"
+        Me.txt_16未満MYN1_1.Top = CType(4.654134!, Single)
+        Me.txt_16未満MYN1_1.Width = CType(0.1338583!, Single)
+        Me.lbl_個人番号_16未満1.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.lbl_個人番号_16未満1.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.lbl_個人番号_16未満1.Height = CType(0.1251969!, Single)
+        Me.lbl_個人番号_16未満1.HyperLink = Nothing
+        Me.lbl_個人番号_16未満1.Left = CType(2.885434!, Single)
+        Me.lbl_個人番号_16未満1.Name = "lbl_個人番号_16未満1"
+        Me.lbl_個人番号_16未満1.Style = "color: Black; font-family: ＭＳ Ｐ明朝; font-size: 5pt; text-align: center; vertical-" &
+            "align: middle; ddo-char-set: 1"
+        Me.lbl_個人番号_16未満1.Text = "個人番号"
+        Me.lbl_個人番号_16未満1.Top = CType(4.654134!, Single)
+        Me.lbl_個人番号_16未満1.Width = CType(0.3744095!, Single)
+        Me.lbl_個人番号_16未満4.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.lbl_個人番号_16未満4.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.lbl_個人番号_16未満4.Height = CType(0.1251969!, Single)
+        Me.lbl_個人番号_16未満4.HyperLink = Nothing
+        Me.lbl_個人番号_16未満4.Left = CType(2.885434!, Single)
+        Me.lbl_個人番号_16未満4.Name = "lbl_個人番号_16未満4"
+        Me.lbl_個人番号_16未満4.Style = "color: Black; font-family: ＭＳ Ｐ明朝; font-size: 5pt; text-align: center; vertical-" &
+            "align: middle; ddo-char-set: 1"
+        Me.lbl_個人番号_16未満4.Text = "個人番号"
+        Me.lbl_個人番号_16未満4.Top = CType(5.984252!, Single)
+        Me.lbl_個人番号_16未満4.Width = CType(0.3744095!, Single)
+        Me.txt_16未満MYN3_1.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_16未満MYN3_1.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_16未満MYN3_1.Height = CType(0.125!, Single)
+        Me.txt_16未満MYN3_1.Left = CType(3.259843!, Single)
+        Me.txt_16未満MYN3_1.Name = "txt_16未満MYN3_1"
+        Me.txt_16未満MYN3_1.Style = "font-family: ＭＳ Ｐ明朝; font-size: 6.5pt; text-align: center; vertical-align: middle; " &
+            "ddo-char-set: 1"
+        Me.txt_16未満MYN3_1.Text = "9"
+        Me.txt_16未満MYN3_1.Top = CType(5.534252!, Single)
+        Me.txt_16未満MYN3_1.Width = CType(0.1338583!, Single)
+        Me.lbl_個人番号_16未満3.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.lbl_個人番号_16未満3.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.lbl_個人番号_16未満3.Height = CType(0.1251969!, Single)
+        Me.lbl_個人番号_16未満3.HyperLink = Nothing
+        Me.lbl_個人番号_16未満3.Left = CType(2.885433!, Single)
+        Me.lbl_個人番号_16未満3.Name = "lbl_個人番号_16未満3"
+        Me.lbl_個人番号_16未満3.Style = "color: Black; font-family: ＭＳ Ｐ明朝; font-size: 5pt; text-align: center; vertical-" &
+            "align: middle; ddo-char-set: 1"
+        Me.lbl_個人番号_16未満3.Text = "個人番号"
+        Me.lbl_個人番号_16未満3.Top = CType(5.534055!, Single)
+        Me.lbl_個人番号_16未満3.Width = CType(0.3744095!, Single)
+        Me.txt_16未満MYN2_1.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_16未満MYN2_1.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_16未満MYN2_1.Height = CType(0.125!, Single)
+        Me.txt_16未満MYN2_1.Left = CType(3.259843!, Single)
+        Me.txt_16未満MYN2_1.Name = "txt_16未満MYN2_1"
+        Me.txt_16未満MYN2_1.Style = "font-family: ＭＳ Ｐ明朝; font-size: 6.5pt; text-align: center; vertical-align: middle; " &
+            "ddo-char-set: 1"
+        Me.txt_16未満MYN2_1.Text = "9"
+        Me.txt_16未満MYN2_1.Top = CType(5.095079!, Single)
+        Me.txt_16未満MYN2_1.Width = CType(0.1338583!, Single)
+        Me.lbl_個人番号_16未満2.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.lbl_個人番号_16未満2.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.lbl_個人番号_16未満2.Height = CType(0.1251969!, Single)
+        Me.lbl_個人番号_16未満2.HyperLink = Nothing
+        Me.lbl_個人番号_16未満2.Left = CType(2.885434!, Single)
+        Me.lbl_個人番号_16未満2.Name = "lbl_個人番号_16未満2"
+        Me.lbl_個人番号_16未満2.Style = "color: Black; font-family: ＭＳ Ｐ明朝; font-size: 5pt; text-align: center; vertical-" &
+            "align: middle; ddo-char-set: 1"
+        Me.lbl_個人番号_16未満2.Text = "個人番号"
+        Me.lbl_個人番号_16未満2.Top = CType(5.094882!, Single)
+        Me.lbl_個人番号_16未満2.Width = CType(0.3744095!, Single)
+        Me.shp_給与支払年度.Height = CType(0.1968504!, Single)
+        Me.shp_給与支払年度.Left = CType(0!, Single)
+        Me.shp_給与支払年度.Name = "shp_給与支払年度"
+        Me.shp_給与支払年度.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(CType(10!, Single), Nothing, Nothing, Nothing, Nothing)
+        Me.shp_給与支払年度.Style = GrapeCity.ActiveReports.SectionReportModel.ShapeType.RoundRect
+        Me.shp_給与支払年度.Top = CType(0.2082677!, Single)
+        Me.shp_給与支払年度.Width = CType(0.1968504!, Single)
+        Me.txt_備考.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_備考.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_備考.Height = CType(0.8803148!, Single)
+        Me.txt_備考.Left = CType(4.87008!, Single)
+        Me.txt_備考.Name = "txt_備考"
+        Me.txt_備考.OutputFormat = resources.GetString("txt_備考.OutputFormat")
+        Me.txt_備考.Style = "font-family: ＭＳ Ｐ明朝; font-size: 3.75pt; text-align: left; vertical-align: top; ddo-ch" &
+            "ar-set: 128"
+        Me.txt_備考.Text = "99999"
+        Me.txt_備考.Top = CType(4.339764!, Single)
+        Me.txt_備考.Width = CType(0.4472448!, Single)
+        Me.Label1.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.Label1.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.Label1.Border.TopStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.Label1.Height = CType(0.1437008!, Single)
+        Me.Label1.HyperLink = Nothing
+        Me.Label1.Left = CType(3.191339!, Single)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Style = "color: Black; font-family: ＭＳ Ｐ明朝; font-size: 7pt; text-align: left; vertical-align" &
+            ": top; ddo-char-set: 1"
+        Me.Label1.Text = "(受給者番号)"
+        Me.Label1.Top = CType(0.25!, Single)
+        Me.Label1.Width = CType(2.125984!, Single)
+        Me.txt_l_新個人年金保険料.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_l_新個人年金保険料.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_l_新個人年金保険料.DataField = "年金保険料"
+        Me.txt_l_新個人年金保険料.Height = CType(0.2527559!, Single)
+        Me.txt_l_新個人年金保険料.Left = CType(4.002362!, Single)
+        Me.txt_l_新個人年金保険料.Name = "txt_l_新個人年金保険料"
+        Me.txt_l_新個人年金保険料.OutputFormat = resources.GetString("txt_l_新個人年金保険料.OutputFormat")
+        Me.txt_l_新個人年金保険料.ShrinkToFit = True
+        Me.txt_l_新個人年金保険料.Style = "font-family: ＭＳ Ｐ明朝; font-size: 6.75pt; text-align: right; vertical-align: botto" &
+            "m; white-space: nowrap; ddo-char-set: 128; ddo-shrink-to-fit: true; ddo-wrap-mod" &
+            "e: nowrap"
+        Me.txt_l_新個人年金保険料.Text = Nothing
+        Me.txt_l_新個人年金保険料.Top = CType(3.137795!, Single)
+        Me.txt_l_新個人年金保険料.Width = CType(0.4874016!, Single)
+        Me.lbl_個人年金保険料円.Height = CType(0.125!, Single)
+        Me.lbl_個人年金保険料円.HyperLink = Nothing
+        Me.lbl_個人年金保険料円.Left = CType(4.334646!, Single)
+        Me.lbl_個人年金保険料円.Name = "lbl_個人年金保険料円"
+        Me.lbl_個人年金保険料円.Style = "color: Black; font-family: ＭＳ Ｐ明朝; font-size: 6pt; text-align: center; vertical-" &
+            "align: top; ddo-char-set: 128"
+        Me.lbl_個人年金保険料円.Text = "円"
+        Me.lbl_個人年金保険料円.Top = CType(3.149606!, Single)
+        Me.lbl_個人年金保険料円.Width = CType(0.125!, Single)
+        Me.txt_配偶者所得.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_配偶者所得.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_配偶者所得.Height = CType(0.4417325!, Single)
+        Me.txt_配偶者所得.Left = CType(3.002363!, Single)
+        Me.txt_配偶者所得.Name = "txt_配偶者所得"
+        Me.txt_配偶者所得.OutputFormat = resources.GetString("txt_配偶者所得.OutputFormat")
+        Me.txt_配偶者所得.ShrinkToFit = True
+        Me.txt_配偶者所得.Style = "font-family: ＭＳ Ｐ明朝; font-size: 6.75pt; text-align: right; vertical-align: bottom" &
+            "; white-space: nowrap; ddo-char-set: 128; ddo-shrink-to-fit: true; ddo-wrap-mode" &
+            ": nowrap"
+        Me.txt_配偶者所得.Text = "99999"
+        Me.txt_配偶者所得.Top = CType(3.896063!, Single)
+        Me.txt_配偶者所得.Width = CType(0.5527558!, Single)
+        Me.txt_l_旧個人年金保険料.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_l_旧個人年金保険料.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_l_旧個人年金保険料.DataField = "年金保険料2"
+        Me.txt_l_旧個人年金保険料.Height = CType(0.2527559!, Single)
+        Me.txt_l_旧個人年金保険料.Left = CType(4.931497!, Single)
+        Me.txt_l_旧個人年金保険料.Name = "txt_l_旧個人年金保険料"
+        Me.txt_l_旧個人年金保険料.OutputFormat = resources.GetString("txt_l_旧個人年金保険料.OutputFormat")
+        Me.txt_l_旧個人年金保険料.ShrinkToFit = True
+        Me.txt_l_旧個人年金保険料.Style = "font-family: ＭＳ Ｐ明朝; font-size: 6.75pt; text-align: right; vertical-align: botto" &
+            "m; white-space: nowrap; ddo-char-set: 128; ddo-shrink-to-fit: true; ddo-wrap-mod" &
+            "e: nowrap"
+        Me.txt_l_旧個人年金保険料.Text = Nothing
+        Me.txt_l_旧個人年金保険料.Top = CType(3.137795!, Single)
+        Me.txt_l_旧個人年金保険料.Width = CType(0.3858275!, Single)
+        Me.txt_非居住者親族数.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_非居住者親族数.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_非居住者親族数.Height = CType(0.375!, Single)
+        Me.txt_非居住者親族数.Left = CType(4.884252!, Single)
+        Me.txt_非居住者親族数.Name = "txt_非居住者親族数"
+        Me.txt_非居住者親族数.OutputFormat = resources.GetString("txt_非居住者親族数.OutputFormat")
+        Me.txt_非居住者親族数.Style = "font-family: ＭＳ 明朝; font-size: 9.75pt; text-align: center; vertical-align: botto" &
+            "m; ddo-char-set: 128"
+        Me.txt_非居住者親族数.Text = Nothing
+        Me.txt_非居住者親族数.Top = CType(1.833858!, Single)
+        Me.txt_非居住者親族数.Width = CType(0.4330711!, Single)
+        Me.lbl_支給2.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.lbl_支給2.Border.LeftStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.lbl_支給2.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.lbl_支給2.Height = CType(0.6917315!, Single)
+        Me.lbl_支給2.HyperLink = Nothing
+        Me.lbl_支給2.Left = CType(0.2299216!, Single)
+        Me.lbl_支給2.Name = "lbl_支給2"
+        Me.lbl_支給2.Style = "color: Blue; font-size: 8.25pt; text-align: center; vertical-align: middle; ddo-char-" &
+            "set: 128"
+        Me.lbl_支給2.Text = ""
+        Me.lbl_支給2.Top = CType(6.732284!, Single)
+        Me.lbl_支給2.Width = CType(0.1875!, Single)
+        Me.txt_l_旧長期損害保険料.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_l_旧長期損害保険料.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_l_旧長期損害保険料.DataField = "旧長期損害保険料"
+        Me.txt_l_旧長期損害保険料.Height = CType(0.2440945!, Single)
+        Me.txt_l_旧長期損害保険料.Left = CType(4.931497!, Single)
+        Me.txt_l_旧長期損害保険料.Name = "txt_l_旧長期損害保険料"
+        Me.txt_l_旧長期損害保険料.OutputFormat = resources.GetString("txt_l_旧長期損害保険料.OutputFormat")
+        Me.txt_l_旧長期損害保険料.ShrinkToFit = True
+        Me.txt_l_旧長期損害保険料.Style = "font-family: ＭＳ Ｐ明朝; font-size: 6.75pt; text-align: right; vertical-align: botto" &
+            "m; white-space: nowrap; ddo-char-set: 128; ddo-shrink-to-fit: true; ddo-wrap-mod" &
+            "e: nowrap"
+        Me.txt_l_旧長期損害保険料.Text = "99999"
+        Me.txt_l_旧長期損害保険料.Top = CType(3.896063!, Single)
+        Me.txt_l_旧長期損害保険料.Width = CType(0.3858275!, Single)
+        Me.txt_l_旧生命保険料金額.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_l_旧生命保険料金額.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_l_旧生命保険料金額.DataField = "生命保険料2"
+        Me.txt_l_旧生命保険料金額.Height = CType(0.2527559!, Single)
+        Me.txt_l_旧生命保険料金額.Left = CType(2.098425!, Single)
+        Me.txt_l_旧生命保険料金額.Name = "txt_l_旧生命保険料金額"
+        Me.txt_l_旧生命保険料金額.OutputFormat = resources.GetString("txt_l_旧生命保険料金額.OutputFormat")
+        Me.txt_l_旧生命保険料金額.ShrinkToFit = True
+        Me.txt_l_旧生命保険料金額.Style = "font-family: ＭＳ Ｐ明朝; font-size: 6.75pt; text-align: right; vertical-align: botto" &
+            "m; white-space: nowrap; ddo-char-set: 128; ddo-shrink-to-fit: true; ddo-wrap-mod" &
+            "e: nowrap"
+        Me.txt_l_旧生命保険料金額.Text = Nothing
+        Me.txt_l_旧生命保険料金額.Top = CType(3.137795!, Single)
+        Me.txt_l_旧生命保険料金額.Width = CType(0.492126!, Single)
+        Me.Label49.Height = CType(0.125!, Single)
+        Me.Label49.HyperLink = Nothing
+        Me.Label49.Left = CType(5.167717!, Single)
+        Me.Label49.Name = "Label49"
+        Me.Label49.Style = "color: Black; font-family: ＭＳ Ｐ明朝; font-size: 6pt; text-align: center; vertical-a" &
+            "lign: top; ddo-char-set: 128"
+        Me.Label49.Text = "円"
+        Me.Label49.Top = CType(3.140945!, Single)
+        Me.Label49.Width = CType(0.125!, Single)
+        Me.Label29.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.Label29.Border.LeftStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.Label29.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.Label29.Height = CType(0.375!, Single)
+        Me.Label29.HyperLink = Nothing
+        Me.Label29.Left = CType(0.2301183!, Single)
+        Me.Label29.Name = "Label29"
+        Me.Label29.Style = "color: Black; font-family: ＭＳ Ｐ明朝; font-size: 5pt; text-align: left; vertical-alig" &
+            "n: middle; ddo-char-set: 1"
+        Me.Label29.Text = "(源泉)控除対象配偶者" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & " の 有 無 等"
+        Me.Label29.Top = CType(1.458957!, Single)
+        Me.Label29.Width = CType(0.7250002!, Single)
+        Me.TextBox5.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.TextBox5.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.TextBox5.DataField = "氏名"
+        Me.TextBox5.Height = CType(0.1875!, Single)
+        Me.TextBox5.Left = CType(3.388189!, Single)
+        Me.TextBox5.Name = "TextBox5"
+        Me.TextBox5.Style = "font-family: ＭＳ Ｐ明朝; vertical-align: bottom; ddo-char-set: 1"
+        Me.TextBox5.Text = "TextBox1"
+        Me.TextBox5.Top = CType(0.8338584!, Single)
+        Me.TextBox5.Width = CType(1.929134!, Single)
+        Me.TextBox2.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.TextBox2.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.TextBox2.Border.TopStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.TextBox2.CanGrow = False
+        Me.TextBox2.DataField = "住所"
+        Me.TextBox2.Height = CType(0.7712599!, Single)
+        Me.TextBox2.Left = CType(0.7302169!, Single)
+        Me.TextBox2.Name = "TextBox2"
+        Me.TextBox2.OutputFormat = resources.GetString("TextBox2.OutputFormat")
+        Me.TextBox2.Style = "font-family: ＭＳ 明朝; font-size: 9pt; text-align: center; vertical-align: middle; d" &
+            "do-char-set: 128"
+        Me.TextBox2.Text = Nothing
+        Me.TextBox2.Top = CType(0.25!, Single)
+        Me.TextBox2.Width = CType(2.463485!, Single)
+        Me.lbl_r217.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.lbl_r217.Border.LeftStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.lbl_r217.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.lbl_r217.Height = CType(0.3125!, Single)
+        Me.lbl_r217.HyperLink = Nothing
+        Me.lbl_r217.Left = CType(5.917717!, Single)
+        Me.lbl_r217.Name = "lbl_r217"
+        Me.lbl_r217.Style = "color: Black; font-size: 5pt; text-align: center; vertical-align: middle; ddo-char-se" &
+            "t: 1"
+        Me.lbl_r217.Text = ""
+        Me.lbl_r217.Top = CType(2.5625!, Single)
+        Me.lbl_r217.Width = CType(0.25!, Single)
+        Me.txt_l_電話.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_l_電話.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_l_電話.Height = CType(0.25!, Single)
+        Me.txt_l_電話.Left = CType(3.854922!, Single)
+        Me.txt_l_電話.Name = "txt_l_電話"
+        Me.txt_l_電話.OutputFormat = resources.GetString("txt_l_電話.OutputFormat")
+        Me.txt_l_電話.Style = "font-family: ＭＳ 明朝; font-size: 9pt; text-align: right; vertical-align: bottom; ddo" &
+            "-char-set: 1"
+        Me.txt_l_電話.Text = Nothing
+        Me.txt_l_電話.Top = CType(7.174016!, Single)
+        Me.txt_l_電話.Width = CType(1.462402!, Single)
+        Me.txt_l_摘要.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_l_摘要.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_l_摘要.Height = CType(0.5!, Single)
+        Me.txt_l_摘要.Left = CType(0.5614177!, Single)
+        Me.txt_l_摘要.Name = "txt_l_摘要"
+        Me.txt_l_摘要.OutputFormat = resources.GetString("txt_l_摘要.OutputFormat")
+        Me.txt_l_摘要.Style = "font-family: ＭＳ Ｐ明朝; font-size: 6pt; text-align: left; vertical-align: top; ddo-ch" &
+            "ar-set: 1"
+        Me.txt_l_摘要.Text = Nothing
+        Me.txt_l_摘要.Top = CType(2.637795!, Single)
+        Me.txt_l_摘要.Width = CType(4.755906!, Single)
+        Me.txt_r_摘要.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_r_摘要.Border.LeftStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_r_摘要.Height = CType(0.5!, Single)
+        Me.txt_r_摘要.Left = CType(5.917717!, Single)
+        Me.txt_r_摘要.Name = "txt_r_摘要"
+        Me.txt_r_摘要.OutputFormat = resources.GetString("txt_r_摘要.OutputFormat")
+        Me.txt_r_摘要.Style = "font-family: ＭＳ Ｐ明朝; font-size: 6pt; text-align: left; vertical-align: bottom; dd" &
+            "o-char-set: 1"
+        Me.txt_r_摘要.Text = Nothing
+        Me.txt_r_摘要.Top = CType(2.0625!, Single)
+        Me.txt_r_摘要.Width = CType(1.9375!, Single)
+        Me.txt_l_住宅借入.Height = CType(0.125!, Single)
+        Me.txt_l_住宅借入.Left = CType(1.46693!, Single)
+        Me.txt_l_住宅借入.Name = "txt_l_住宅借入"
+        Me.txt_l_住宅借入.Style = "font-family: ＭＳ Ｐ明朝; font-size: 6pt; ddo-char-set: 1"
+        Me.txt_l_住宅借入.Text = Nothing
+        Me.txt_l_住宅借入.Top = CType(2.834646!, Single)
+        Me.txt_l_住宅借入.Width = CType(1.8125!, Single)
+        Me.txt_l_国民年金.Height = CType(0.125!, Single)
+        Me.txt_l_国民年金.Left = CType(5.667717!, Single)
+        Me.txt_l_国民年金.Name = "txt_l_国民年金"
+        Me.txt_l_国民年金.Style = "font-family: ＭＳ Ｐ明朝; font-size: 6pt; ddo-char-set: 1"
+        Me.txt_l_国民年金.Text = Nothing
+        Me.txt_l_国民年金.Top = CType(4.638977!, Single)
+        Me.txt_l_国民年金.Width = CType(1.6875!, Single)
+        Me.txt_r_居住開始年月日.Height = CType(0.125!, Single)
+        Me.txt_r_居住開始年月日.Left = CType(5.980217!, Single)
+        Me.txt_r_居住開始年月日.Name = "txt_r_居住開始年月日"
+        Me.txt_r_居住開始年月日.Style = "font-family: ＭＳ Ｐ明朝; font-size: 6pt; ddo-char-set: 128"
+        Me.txt_r_居住開始年月日.Text = Nothing
+        Me.txt_r_居住開始年月日.Top = CType(2.1875!, Single)
+        Me.txt_r_居住開始年月日.Width = CType(1.8125!, Single)
+        Me.txt_r_国民年金.Height = CType(0.125!, Single)
+        Me.txt_r_国民年金.Left = CType(7.667715!, Single)
+        Me.txt_r_国民年金.Name = "txt_r_国民年金"
+        Me.txt_r_国民年金.Style = "font-family: ＭＳ Ｐ明朝; font-size: 6pt; ddo-char-set: 128"
+        Me.txt_r_国民年金.Text = Nothing
+        Me.txt_r_国民年金.Top = CType(2.0625!, Single)
+        Me.txt_r_国民年金.Width = CType(1.6875!, Single)
+        Me.txt_r_住宅借入.Height = CType(0.125!, Single)
+        Me.txt_r_住宅借入.Left = CType(5.980217!, Single)
+        Me.txt_r_住宅借入.Name = "txt_r_住宅借入"
+        Me.txt_r_住宅借入.Style = "font-family: ＭＳ Ｐ明朝; font-size: 6pt; ddo-char-set: 128"
+        Me.txt_r_住宅借入.Text = Nothing
+        Me.txt_r_住宅借入.Top = CType(2.0625!, Single)
+        Me.txt_r_住宅借入.Width = CType(1.8125!, Single)
+        Me.txt_r_受給者番号.DataField = "社員No"
+        Me.txt_r_受給者番号.Height = CType(0.125!, Single)
+        Me.txt_r_受給者番号.Left = CType(9.855215!, Single)
+        Me.txt_r_受給者番号.Name = "txt_r_受給者番号"
+        Me.txt_r_受給者番号.Style = "font-family: ＭＳ 明朝; font-size: 6.75pt; vertical-align: middle; ddo-char-set: 128"
+        Me.txt_r_受給者番号.Text = "123"
+        Me.txt_r_受給者番号.Top = CType(0.375!, Single)
+        Me.txt_r_受給者番号.Width = CType(0.5!, Single)
+        Me.lbl_171.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.lbl_171.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.lbl_171.Height = CType(0.4417325!, Single)
+        Me.lbl_171.HyperLink = Nothing
+        Me.lbl_171.Left = CType(2.547245!, Single)
+        Me.lbl_171.Name = "lbl_171"
+        Me.lbl_171.Style = "font-family: ＭＳ Ｐ明朝; font-size: 5pt; text-align: center; vertical-align: middle; ddo" &
+            "-char-set: 1"
+        Me.lbl_171.Text = "配偶者の" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "合計所得"
+        Me.lbl_171.Top = CType(3.895669!, Single)
+        Me.lbl_171.Width = CType(0.449606!, Single)
+        Me.Label8.Height = CType(0.125!, Single)
+        Me.Label8.HyperLink = Nothing
+        Me.Label8.Left = CType(9.542715!, Single)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Style = "color: Black; font-family: ＭＳ Ｐ明朝; font-size: 6pt; text-align: center; vertical-a" &
+            "lign: middle; ddo-char-set: 128"
+        Me.Label8.Text = "(電話)"
+        Me.Label8.Top = CType(3.4375!, Single)
+        Me.Label8.Width = CType(0.3125!, Single)
+        Me.txt_r_電話.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_r_電話.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_r_電話.Height = CType(0.25!, Single)
+        Me.txt_r_電話.Left = CType(9.480215!, Single)
+        Me.txt_r_電話.Name = "txt_r_電話"
+        Me.txt_r_電話.Style = "font-family: ＭＳ 明朝; font-size: 9pt; text-align: right; vertical-align: bottom; ddo" &
+            "-char-set: 1"
+        Me.txt_r_電話.Text = Nothing
+        Me.txt_r_電話.Top = CType(3.3125!, Single)
+        Me.txt_r_電話.Width = CType(1.375!, Single)
+        Me.txt_r_氏名又は名称.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_r_氏名又は名称.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_r_氏名又は名称.CanGrow = False
+        Me.txt_r_氏名又は名称.Height = CType(0.25!, Single)
+        Me.txt_r_氏名又は名称.Left = CType(7.042717!, Single)
+        Me.txt_r_氏名又は名称.Name = "txt_r_氏名又は名称"
+        Me.txt_r_氏名又は名称.OutputFormat = resources.GetString("txt_r_氏名又は名称.OutputFormat")
+        Me.txt_r_氏名又は名称.Style = "font-family: ＭＳ Ｐ明朝; font-size: 9pt; text-align: left; vertical-align: middle; d" &
+            "do-char-set: 1"
+        Me.txt_r_氏名又は名称.Text = "TextBox97"
+        Me.txt_r_氏名又は名称.Top = CType(3.3125!, Single)
+        Me.txt_r_氏名又は名称.Width = CType(2.4375!, Single)
+        Me.txt_r_住所又は所在地.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_r_住所又は所在地.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_r_住所又は所在地.CanGrow = False
+        Me.txt_r_住所又は所在地.Height = CType(0.25!, Single)
+        Me.txt_r_住所又は所在地.Left = CType(7.042717!, Single)
+        Me.txt_r_住所又は所在地.Name = "txt_r_住所又は所在地"
+        Me.txt_r_住所又は所在地.OutputFormat = resources.GetString("txt_r_住所又は所在地.OutputFormat")
+        Me.txt_r_住所又は所在地.Style = "font-family: ＭＳ Ｐ明朝; font-size: 9pt; text-align: left; vertical-align: middle; d" &
+            "do-char-set: 1"
+        Me.txt_r_住所又は所在地.Text = "TextBox96"
+        Me.txt_r_住所又は所在地.Top = CType(3.0625!, Single)
+        Me.txt_r_住所又は所在地.Width = CType(3.8125!, Single)
+        Me.txt_r_102.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_r_102.Height = CType(0.25!, Single)
+        Me.txt_r_102.Left = CType(6.730217!, Single)
+        Me.txt_r_102.Name = "txt_r_102"
+        Me.txt_r_102.Style = "font-size: 5pt; text-align: right; vertical-align: top; ddo-char-set: 1"
+        Me.txt_r_102.Text = Nothing
+        Me.txt_r_102.Top = CType(3.3125!, Single)
+        Me.txt_r_102.Width = CType(0.3125!, Single)
+        Me.txt_r_101.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.txt_r_101.Height = CType(0.25!, Single)
+        Me.txt_r_101.Left = CType(6.730217!, Single)
+        Me.txt_r_101.Name = "txt_r_101"
+        Me.txt_r_101.Style = "font-size: 5pt; text-align: right; vertical-align: top; ddo-char-set: 1"
+        Me.txt_r_101.Text = Nothing
+        Me.txt_r_101.Top = CType(3.0625!, Single)
+        Me.txt_r_101.Width = CType(0.3125!, Single)
+        Me.lbl_134.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.lbl_134.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.lbl_134.Height = CType(0.2527559!, Single)
+        Me.lbl_134.HyperLink = Nothing
+        Me.lbl_134.Left = CType(1.648425!, Single)
+        Me.lbl_134.Name = "lbl_134"
+        Me.lbl_134.Style = "color: Black; font-family: ＭＳ Ｐ明朝; font-size: 4pt; text-align: center; vertical-al" &
+            "ign: middle; ddo-char-set: 1"
+        Me.lbl_134.Text = "居住開始年月日" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "（2回目）"
+        Me.lbl_134.Top = CType(3.643307!, Single)
+        Me.lbl_134.Width = CType(0.4500004!, Single)
+        Me.lbl_備考給与1.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.lbl_備考給与1.Height = CType(0.1062992!, Single)
+        Me.lbl_備考給与1.HyperLink = Nothing
+        Me.lbl_備考給与1.Left = CType(4.87008!, Single)
+        Me.lbl_備考給与1.Name = "lbl_備考給与1"
+        Me.lbl_備考給与1.Style = "color: Black; font-family: ＭＳ Ｐ明朝; font-size: 3pt; text-align: left; vertical-al" &
+            "ign: middle; ddo-char-set: 1"
+        Me.lbl_備考給与1.Text = "5人目以降の控除対象扶養家族の個人番号"
+        Me.lbl_備考給与1.Top = CType(4.337796!, Single)
+        Me.lbl_備考給与1.Width = CType(0.4472448!, Single)
+        Me.lbl_控除1.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.lbl_控除1.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.lbl_控除1.Height = CType(0.25!, Single)
+        Me.lbl_控除1.HyperLink = Nothing
+        Me.lbl_控除1.Left = CType(0.4174217!, Single)
+        Me.lbl_控除1.Name = "lbl_控除1"
+        Me.lbl_控除1.Style = "color: Black; font-family: ＭＳ Ｐ明朝; font-size: 5pt; text-align: center; vertical-al" &
+            "ign: middle; ddo-char-set: 1"
+        Me.lbl_控除1.Text = "住 所 ( 居 所 )          又 は 所 在 地"
+        Me.lbl_控除1.Top = CType(6.924016!, Single)
+        Me.lbl_控除1.Width = CType(0.7026575!, Single)
+        Me.Label90.Border.BottomStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.Label90.Border.RightStyle = CType(1, GrapeCity.ActiveReports.BorderLineStyle)
+        Me.Label90.Height = CType(0.25!, Single)
+        Me.Label90.HyperLink = Nothing
+        Me.Label90.Left = CType(0.4174217!, Single)
+        Me.Label90.Name = "Label90"
+        Me.Label90.Style = "color: Black; font-family: ＭＳ 明朝; font-size: 5pt; text-align: center; text-justify:" &
+            " auto; vertical-align: middle; ddo-char-set: 1"
+        Me.Label90.Text = "氏  名 又 は名 .称"
+        Me.Label90.Top = CType(7.174016!, Single)
+        Me.Label90.Width = CType(0.7026575!, Single)
+        Me.Label88.Height = CType(0.125!, Single)
+        Me.Label88.HyperLink = Nothing
+        Me.Label88.Left = CType(0.2299216!, Single)
+        Me.Label88.Name = "Label88"
+        Me.Label88.Style = "color: Black; font-family: ＭＳ Ｐ明朝; font-size: 8pt; text-align: center; vertical-a" &
+            "lign: middle; ddo-char-set: 1"
+        Me.Label88.Text = "支"
+        Me.Label88.Top = CType(6.771654!, Single)
+        Me.Label88.Width = CType(0.1875!, Single)
+        Me.Label89.Height = CType(0.125!, Single)
+        Me.Label89.HyperLink = Nothing
+        Me.Label89.Left = CType(0.2299216!, Single)
+        Me.Label89.Name = "Label89"
+        Me.Label89.Style = "color: Black; font-family: ＭＳ Ｐ明朝; font-size: 8pt; text-align: center; vertical-a" &
+            "lign: middle; ddo-char-set: 1"
+        Me.Label89.Text = "払"
+        Me.Label89.Top = CType(7.01971!, Single)
+        Me.Label89.Width = CType(0.1875!, Single)
+        Me.Label87.Height = CType(0.125!, Single)
+        Me.Label87.HyperLink = Nothing
+        Me.Label87.Left = CType(0.2299216!, Single)
+        Me.Label87.Name = "Label87"
+        Me.Label87.Style = "color: Black; font-family: ＭＳ Ｐ明朝; font-size: 8pt; text-align: center; ddo-char-se" &
+            "t: 1"
+        Me.Label87.Text = "者"
+        Me.Label87.Top = CType(7.267766!, Single)
+    End Sub
+End Class
