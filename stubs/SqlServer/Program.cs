@@ -1,0 +1,32 @@
+// Stands in for Microsoft SQL Server: a TDS listener on 127.0.0.1 that keeps the data in a SQLite file
+// (Mono.Data.Sqlite) and turns the T-SQL the suite sends into SQLite's dialect (see Dialect.cs).
+// Usage: mono SqlServerStandIn.exe [port (default 1433, 0 = any free port)] [data file (default Salary.sqlite beside the exe)]
+using System;
+using System.IO;
+using System.Net;
+using System.Net.Sockets;
+using System.Threading;
+
+namespace SqlServerStandIn
+{
+    public static class Program
+    {
+        public static int Main(string[] args)
+        {
+            int port = args.Length > 0 ? int.Parse(args[0]) : 1433;
+            string file = args.Length > 1 ? args[1]
+                : Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Salary.sqlite");
+            Dialect.RegisterFunctions();
+            var listener = new TcpListener(IPAddress.Loopback, port);
+            listener.Start();
+            Console.WriteLine("listening on 127.0.0.1:" + ((IPEndPoint)listener.LocalEndpoint).Port + " data " + Path.GetFullPath(file));
+            Console.Out.Flush();
+            while (true)
+            {
+                TcpClient client = listener.AcceptTcpClient();
+                var session = new Session(client, file);
+                new Thread(session.Run) { IsBackground = true }.Start();
+            }
+        }
+    }
+}
