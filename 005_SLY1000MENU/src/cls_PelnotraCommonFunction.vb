@@ -36,6 +36,10 @@ Friend Class cls_PelnotraCommonFunction
         年齢_月のみ = 1
     End Enum
 
+    Public Enum EN_扶養区分
+        区分_納税者の配偶者 = 0
+    End Enum
+
     Public Enum 税込区分
         外消費税 = 1
         内消費税 = 2

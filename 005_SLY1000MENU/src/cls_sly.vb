@@ -59,6 +59,9 @@ Public Class cls_SLY
         e同居_老親等 = 2
         e同居_老親以外 = 3
     End Enum
+    Public Enum EN_扶養区分
+        e配偶者 = 0
+    End Enum
 #End Region
 
     Private Structure STRUCT_LOCAL
