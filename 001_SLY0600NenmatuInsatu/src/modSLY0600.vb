@@ -11,7 +11,7 @@ Module modSLY0600
         Dim str年 As String = If(args.Length > 0, args(0), InputBox("調整年度（西暦）を入力してください", "年末調整印刷", CStr(Now.Year - 1)))
         If Not IsNumeric(str年) Then Exit Sub
 
-        Dim frm As New Form With {.Text = "年末調整印刷 " & str年 & "年分", .WindowState = FormWindowState.Maximized}
+        Dim frm As New Form With {.Text = "年末調整印刷 " & str年 & "年分", .Size = New Size(1100, 850), .WindowState = FormWindowState.Maximized}
         Dim pgb As New ProgressBar With {.Dock = DockStyle.Bottom, .Visible = False}
         Dim arv As New GrapeCity.ActiveReports.Viewer.Win.Viewer With {.Dock = DockStyle.Fill}
         frm.Controls.Add(arv)
@@ -192,7 +192,7 @@ Module modSLY0600
                 Set_値(sec, icf.WarekiFormat(d.Value, "gggyy年MM月dd日"), "txt_l_居住開始年月" & i)
                 If i = 1 Then Set_値(sec, "居住開始年月日 " & icf.WarekiFormat(d.Value, "gggyy年MM月dd日"), "txt_r_居住開始年月日")
             End If
-            Set_値(sec, F("住宅借入_特別控除区分" & i), "txt_l_住宅借入金等_特別控除区分" & i)
+            If Val(F("住宅借入_特別控除区分" & i)) <> 0 OrElse Not IsNumeric(F("住宅借入_特別控除区分" & i)) Then Set_値(sec, F("住宅借入_特別控除区分" & i), "txt_l_住宅借入金等_特別控除区分" & i)
             Set_値(sec, N(Val(F("住宅借入_年末残高" & i))), "txt_l_住宅借入金等_年末残高" & i)
         Next
 
