@@ -16,7 +16,7 @@ Public Class MarginSettingWindow
     Private m_MarginRight As Integer = 10
     Private m_MarginTop As Integer = 10
     Private m_MarginBottom As Integer = 10
-    Private m_PaperKind As PaperKind = PaperKind.A4
+    Private m_PaperKind As PaperKind = Printing.PaperKind.A4
     Private m_Landscape As Boolean = True
     Private m_AllowPaper As Boolean = False
     Private m_AllowOrientation As Boolean = False
@@ -162,7 +162,7 @@ Public Class MarginSettingWindow
 
             m_dlgPageSet.PrinterSettings.DefaultPageSettings.PaperSize.RawKind = m_PaperKind
             ' Height and width are copied to the printer defaults only for custom paper.
-            If m_dlgPageSet.PrinterSettings.DefaultPageSettings.PaperSize.RawKind = PaperKind.Custom Then
+            If m_dlgPageSet.PrinterSettings.DefaultPageSettings.PaperSize.RawKind = Printing.PaperKind.Custom Then
                 m_dlgPageSet.PrinterSettings.DefaultPageSettings.PaperSize.Height = m_PaperHeight
                 m_dlgPageSet.PrinterSettings.DefaultPageSettings.PaperSize.Width = m_PaperWidth
             End If
