@@ -44,13 +44,13 @@ Public Class Dia_PrintMargin
     '-----------------------------------------------------------------------------------
     Private Sub Dia_PrintMargin_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim ps1 As Printing.PaperSize
-        Dim bit As ListItem
+        Dim bit As cls_PelnotraCommonFunction.ListItem
         Dim index As Integer
         Dim selectIndex As Integer = 0
 
         '用紙一覧をセット
         For Each ps1 In m_Pageset.PrinterSettings.PaperSizes
-            bit = New ListItem
+            bit = New cls_PelnotraCommonFunction.ListItem
             bit.Text = ps1.PaperName
             bit.Value = CType(ps1.Kind, Integer)
             ' A size the printer lists but that matches no RawKind leaves selectIndex at 0, so the
@@ -102,7 +102,7 @@ Public Class Dia_PrintMargin
     '　備考：
     '-----------------------------------------------------------------------------------
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        Dim bit As ListItem
+        Dim bit As cls_PelnotraCommonFunction.ListItem
 
         ' DialogResult is set only after validation passes, because setting it closes a modal
         ' form.
@@ -117,8 +117,8 @@ Public Class Dia_PrintMargin
 
         '用紙の設定
         'サイズ
-        bit = New ListItem
-        bit = CType(cmbPaperSize.Items(cmbPaperSize.SelectedIndex), ListItem)
+        bit = New cls_PelnotraCommonFunction.ListItem
+        bit = CType(cmbPaperSize.Items(cmbPaperSize.SelectedIndex), cls_PelnotraCommonFunction.ListItem)
         m_Pageset.PaperSize.RawKind = CType(bit.Value, Integer)
         m_Pageset.PaperSize.Height = m_Pageset.PaperSize.Height
         m_Pageset.PaperSize.Width = m_Pageset.PaperSize.Width
