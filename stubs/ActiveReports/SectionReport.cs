@@ -106,7 +106,7 @@ namespace GrapeCity.ActiveReports
         private readonly SectionReport m_rpt;
         private readonly List<DataRow> m_rows = new List<DataRow>();
         private readonly List<DataColumn> m_columns = new List<DataColumn>();
-        private readonly bool m_bound;
+        private bool m_bound;
         private ReportHeader m_rh; private ReportFooter m_rf;
         private PageHeader m_ph; private PageFooter m_pf; private Detail m_detail;
         private readonly List<GroupHeader> m_gh = new List<GroupHeader>();
@@ -143,19 +143,6 @@ namespace GrapeCity.ActiveReports
                 foreach (ARControl c in s.Controls)
                     if (c is TextBox tb && tb.SummaryType != SummaryType.None) m_summaries.Add(tb);
             }
-            DataTable table = null;
-            switch (rpt.DataSource)
-            {
-                case DataTable dt: table = dt; m_rows.AddRange(dt.Rows.Cast()); break;
-                case DataView dv: table = dv.Table; foreach (DataRowView r in dv) m_rows.Add(r.Row); break;
-                case DataSet ds:
-                    table = string.IsNullOrEmpty(rpt.DataMember) ? (ds.Tables.Count > 0 ? ds.Tables[0] : null) : ds.Tables[rpt.DataMember];
-                    if (table != null) m_rows.AddRange(table.Rows.Cast());
-                    break;
-            }
-            m_bound = table != null;
-            if (table != null) foreach (DataColumn c in table.Columns) m_columns.Add(c);
-
             var ps = rpt.PageSettings;
             bool land = ps.Orientation == Document.Section.PageOrientation.Landscape;
             m_pageW = land ? ps.PaperHeight : ps.PaperWidth;
@@ -163,12 +150,31 @@ namespace GrapeCity.ActiveReports
             m_mL = ps.Margins.Left; m_mR = ps.Margins.Right; m_mT = ps.Margins.Top; m_mB = ps.Margins.Bottom;
         }
 
+        /// <summary>Rows of DataSource as it stands after ReportStart (reports set it there).</summary>
+        private void LoadRows()
+        {
+            DataTable table = null;
+            switch (m_rpt.DataSource)
+            {
+                case DataTable dt: table = dt; m_rows.AddRange(dt.Rows.Cast()); break;
+                case DataView dv: table = dv.Table; foreach (DataRowView r in dv) m_rows.Add(r.Row); break;
+                case DataSet ds:
+                    table = string.IsNullOrEmpty(m_rpt.DataMember) ? (ds.Tables.Count > 0 ? ds.Tables[0] : null) : ds.Tables[m_rpt.DataMember];
+                    if (table != null) m_rows.AddRange(table.Rows.Cast());
+                    break;
+            }
+            m_bound = table != null;
+            if (table != null) foreach (DataColumn c in table.Columns) m_columns.Add(c);
+
+        }
+
         public void Run()
         {
             var rpt = m_rpt;
             rpt.PageNumber = 0;
-            foreach (var c in m_columns) rpt.Fields.Add(c.ColumnName);
             rpt.OnReportStart();
+            LoadRows();
+            foreach (var c in m_columns) rpt.Fields.Add(c.ColumnName);
 
             int rowIndex = 0;
             bool anyDetail = false;
@@ -290,7 +296,7 @@ namespace GrapeCity.ActiveReports
                     acc.TryGetValue(tb, out double v);
                     tb.Value = v;
                 }
-                else if (!string.IsNullOrEmpty(tb.DataField))
+                else if (!string.IsNullOrEmpty(tb.DataField) && (tb.DataField.StartsWith("=") || m_rpt.Fields.Contains(tb.DataField)))
                     tb.Value = Evaluate(tb.DataField);
             }
         }
