@@ -57,6 +57,8 @@ namespace GrapeCity.ActiveReports.Document
             public int Angle { get; set; }
             public Image Image { get; set; }
             public string Name { get; set; }
+            public bool ShrinkToFit { get; set; }
+            public bool MultiLine { get; set; } = true;
             internal Border Border { get; set; }
             internal string Format { get; set; }
 
@@ -79,7 +81,7 @@ namespace GrapeCity.ActiveReports.Document
                             Font = t.FontSet ? t.Font : css.CreateFont(),
                             ForeColor = t.ForeColorSet ? t.ForeColor : css.Color,
                             BackColor = t.BackColor.A != 0 ? t.BackColor : css.BackColor,
-                            Angle = t is Label l ? l.Angle : 0, Border = b
+                            Angle = t is Label l ? l.Angle : 0, Border = b, ShrinkToFit = t.ShrinkToFit, MultiLine = t.MultiLine
                         };
                     case Line ln:
                         return new Item { Kind = ItemKind.Line, Bounds = r, Name = c.Name, P1 = new PointF(x + ln.X1, y + ln.Y1), P2 = new PointF(x + ln.X2, y + ln.Y2), LineWeight = ln.LineWeight, ForeColor = ln.LineColor };
@@ -144,9 +146,20 @@ namespace GrapeCity.ActiveReports.Document
                     if (!string.IsNullOrEmpty(it.Text))
                     {
                         var css = CssStyle.Parse(it.Style);
-                        using (var font = new Font(it.Font.FontFamily, it.Font.SizeInPoints * dpi / 72f, it.Font.Style, GraphicsUnit.Pixel))
+                        float size = it.Font.SizeInPoints * dpi / 72f;
+                        // wrapped only where the box has room for a second line
+                        var flags = it.MultiLine && !it.ShrinkToFit && r.Height >= 2 * size ? 0 : StringFormatFlags.NoWrap;
+                        if (it.ShrinkToFit && it.Angle == 0)
+                            // smaller type until the text fits the box's width
+                            for (int i = 0; i < 20 && size > 4; i++)
+                                using (var f = new Font(it.Font.FontFamily, size, it.Font.Style, GraphicsUnit.Pixel))
+                                {
+                                    if (g.MeasureString(it.Text, f, PointF.Empty, StringFormat.GenericTypographic).Width <= r.Width) break;
+                                    size *= 0.9f;
+                                }
+                        using (var font = new Font(it.Font.FontFamily, size, it.Font.Style, GraphicsUnit.Pixel))
                         using (var br = new SolidBrush(it.ForeColor))
-                        using (var sf = new StringFormat { Alignment = css.Align, LineAlignment = css.VAlign })
+                        using (var sf = new StringFormat(flags) { Alignment = css.Align, LineAlignment = css.VAlign })
                         {
                             var st = g.Save();
                             g.SetClip(r);
