@@ -232,7 +232,8 @@ namespace GrapeCity.ActiveReports.SectionReportModel
     {
         protected Section() { Controls = new ControlCollection(this); }
         public string Name { get; set; }
-        public float Height { get; set; }
+        // The designers leave out Height where a section keeps its default height (a quarter inch).
+        public float Height { get; set; } = 0.25f;
         public bool Visible { get; set; } = true;
         public bool KeepTogether { get; set; }
         public bool CanGrow { get; set; } = true;
