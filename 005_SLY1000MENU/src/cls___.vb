@@ -1442,7 +1442,7 @@ Public Class cls_控除
         If dec控除額 = 0 Then
 
             Dim objLog As New cls_Log
-            objLog.FilePath = "C:\pellalin\給与\"
+            objLog.FilePath = Environ("SystemDrive") & "\pellalin\給与\"
 
             Dim strMessage As String = String.Empty
             strMessage = "◆所得税の計算処理（Get_源泉徴収税額)で所得した税額が０円でした" & vbCrLf
@@ -1846,7 +1846,7 @@ Public Class cls_控除
         If dec控除額 = 0 Then
 
             Dim objLog As New cls_Log
-            objLog.FilePath = "C:\pellalin\給与\"
+            objLog.FilePath = Environ("SystemDrive") & "\pellalin\給与\"
 
             Dim strMessage As String = String.Empty
             strMessage = "◆所得税の計算処理（Get_源泉徴収税額)で所得した税額が０円でした" & vbCrLf
@@ -2078,7 +2078,7 @@ Public Class cls_控除
         If dec控除額 = 0 Then
 
             Dim objLog As New cls_Log
-            objLog.FilePath = "C:\pellalin\給与\"
+            objLog.FilePath = Environ("SystemDrive") & "\pellalin\給与\"
 
             Dim strMessage As String = String.Empty
             strMessage = "◆所得税の計算処理（Get_源泉徴収税額)で所得した税額が０円でした" & vbCrLf
@@ -2294,7 +2294,7 @@ Public Class cls_控除
         If dec控除額 = 0 Then
 
             Dim objLog As New cls_Log
-            objLog.FilePath = "C:\pellalin\給与\"
+            objLog.FilePath = Environ("SystemDrive") & "\pellalin\給与\"
 
             Dim strMessage As String = String.Empty
             strMessage = "◆所得税の計算処理（Get_源泉徴収税額)で所得した税額が０円でした" & vbCrLf
@@ -2517,7 +2517,7 @@ Public Class cls_控除
         If dec控除額 = 0 Then
 
             Dim objLog As New cls_Log
-            objLog.FilePath = "C:\pellalin\給与\"
+            objLog.FilePath = Environ("SystemDrive") & "\pellalin\給与\"
 
             Dim strMessage As String = String.Empty
             strMessage = "◆所得税の計算処理（Get_源泉徴収税額)で所得した税額が０円でした" & vbCrLf
@@ -2731,7 +2731,7 @@ Public Class cls_控除
         If dec控除額 = 0 Then
 
             Dim objLog As New cls_Log
-            objLog.FilePath = "C:\pellalin\給与\"
+            objLog.FilePath = Environ("SystemDrive") & "\pellalin\給与\"
 
             Dim strMessage As String = String.Empty
             strMessage = "◆所得税の計算処理（Get_源泉徴収税額)で所得した税額が０円でした" & vbCrLf
@@ -2937,7 +2937,7 @@ Public Class cls_控除
         If dec控除額 = 0 Then
 
             Dim objLog As New cls_Log
-            objLog.FilePath = "C:\pellalin\給与\"
+            objLog.FilePath = Environ("SystemDrive") & "\pellalin\給与\"
 
             Dim strMessage As String = String.Empty
             strMessage = "◆所得税の計算処理（Get_源泉徴収税額)で所得した税額が０円でした" & vbCrLf

@@ -23,7 +23,7 @@ Public Class cls_SLY
         e定額減税解除 = 2
     End Enum
 
-    Private Const CN_印刷設定_PATH = "C:\pellalin\給与\"
+    Private Shared ReadOnly CN_印刷設定_PATH As String = Environ("SystemDrive") & "\pellalin\給与\"
     Public Const CN_ITEM区分_部署 = "SLY_BUSYO"
     Public Const CN_ITEM区分_給与支給区分 = "SLY_K_SIKYU"
     Public Const CN_ITEM区分_給与控除区分 = "SLY_K_KOUJYO"
