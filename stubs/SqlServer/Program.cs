@@ -17,6 +17,12 @@ namespace SqlServerStandIn
             string file = args.Length > 1 ? args[1]
                 : Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Salary.sqlite");
             Dialect.RegisterFunctions();
+            // write-ahead log: readers of one session do not block the writer of another
+            using (var db = new Mono.Data.Sqlite.SqliteConnection("Data Source=" + file + ";Version=3;Pooling=False"))
+            {
+                db.Open();
+                using (var c = db.CreateCommand()) { c.CommandText = "PRAGMA journal_mode=WAL"; c.ExecuteNonQuery(); }
+            }
             var listener = new TcpListener(IPAddress.Loopback, port);
             listener.Start();
             Console.WriteLine("listening on 127.0.0.1:" + ((IPEndPoint)listener.LocalEndpoint).Port + " data " + Path.GetFullPath(file));

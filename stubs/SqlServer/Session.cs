@@ -37,7 +37,6 @@ namespace SqlServerStandIn
                 _db = new SqliteConnection("Data Source=" + _file + ";Version=3;Pooling=False");
                 _db.Open();
                 Exec("PRAGMA busy_timeout=30000");
-                Exec("PRAGMA journal_mode=WAL");
                 byte type, status;
                 byte[] msg;
                 while ((msg = ReadMessage(out type, out status)) != null)
