@@ -173,23 +173,7 @@ static int get_string(const char *app, const char *key, const char *def, char *b
     lines_t l = {0};
     load(file, &l);
     int ret;
-    if (!app || !key)
-    {
-        /* list of section names, or of the keys of a section: each ends with 0, the list with 0 0 */
-        int pos = 0, sec = app ? find_section(&l, app) : -1, end = 0;
-        if (app && sec >= 0) find_key(&l, sec, NULL, &end);
-        for (int i = app ? sec + 1 : 0; size > 2 && i < (app ? (sec >= 0 ? end : 0) : l.n); i++)
-        {
-            char *name = app ? key_of(l.v[i]) : section_of(l.v[i]);
-            if (!name) continue;
-            size_t len = strlen(name);
-            if (pos + (int)len + 2 > size) len = size - 2 - pos;
-            memcpy(buf + pos, name, len); pos += len; buf[pos++] = 0;
-            free(name);
-        }
-        if (size > 0) { if (pos == 0 && size > 1) buf[pos++] = 0; buf[pos < size ? pos : size - 1] = 0; }
-        ret = pos > 0 ? pos - 1 : 0;
-    }
+    if (!app || !key) ret = copy_out(buf, size, "", 0); /* listing sections or keys: cls_Log never asks */
     else
     {
         int sec = find_section(&l, app), at = sec >= 0 ? find_key(&l, sec, key, NULL) : -1;
