@@ -90,7 +90,8 @@ namespace GrapeCity.Win.Editors
         public IntegerPartField IntegerPart { get; } = new IntegerPartField();
     }
 
-    /// <summary>Number input: Value is Nothing when the box is empty, kept within MinValue..MaxValue.</summary>
+    /// <summary>Number input: Value is Nothing when the box is empty; a typed value is brought within
+    /// MinValue..MaxValue on leaving, a value set by code outside it is refused.</summary>
     public class GcNumber : TextBox, ISupportInitialize
     {
         decimal? value;
@@ -112,9 +113,10 @@ namespace GrapeCity.Win.Editors
             get => value;
             set
             {
-                decimal? v = value.HasValue ? Math.Min(MaxValue, Math.Max(MinValue, value.Value)) : (decimal?)null;
-                bool changed = v != this.value;
-                this.value = v;
+                if (value.HasValue && (value.Value < MinValue || value.Value > MaxValue))
+                    throw new ArgumentOutOfRangeException(nameof(Value), value, "The value must be between MinValue (" + MinValue + ") and MaxValue (" + MaxValue + ").");
+                bool changed = value != this.value;
+                this.value = value;
                 ShowValue();
                 if (changed) ValueChanged?.Invoke(this, EventArgs.Empty);
             }
@@ -145,7 +147,12 @@ namespace GrapeCity.Win.Editors
         }
 
         protected override void OnEnter(EventArgs e) { base.OnEnter(e); if (HighlightText) SelectAll(); }
-        protected override void OnLeave(EventArgs e) { Value = value; base.OnLeave(e); }
+        protected override void OnLeave(EventArgs e)
+        {
+            if (value.HasValue) Value = Math.Min(MaxValue, Math.Max(MinValue, value.Value)); // a typed value is brought within range
+            else ShowValue();
+            base.OnLeave(e);
+        }
 
         /// <summary>The actions a GcShortcut can run on this box.</summary>
         internal bool RunAction(string action)

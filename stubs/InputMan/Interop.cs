@@ -131,11 +131,13 @@ namespace GrapeCity.Win.Input.Interop
             : base(digit, positivePrefix, positiveSuffix, negativePrefix, negativeSuffix, zero, nullText) { }
     }
 
-    /// <summary>Number input. Value is Nothing when the box is empty; the user types digits, a sign and a point;
-    /// on leaving, the value is kept within MinValue..MaxValue and shown with DisplayFormat (Format while editing).</summary>
+    /// <summary>Number input. Value is Nothing when the box is empty; the user types digits, a sign and a point.
+    /// It is shown with DisplayFormat, and with Format while the box has the focus; on leaving, a typed value is
+    /// brought within MinValue..MaxValue. A value set by code outside that range is refused (ArgumentOutOfRangeException).</summary>
     public class Number : InputTextBase
     {
         decimal? value;
+        bool editing;
         NumberFormat format = new NumberFormat("##,###,##0", "", "", "-", "", "", "");
         NumberDisplayFormat displayFormat;
 
@@ -156,19 +158,25 @@ namespace GrapeCity.Win.Input.Interop
             get => value;
             set
             {
-                decimal? v = value.HasValue ? Math.Min(MaxValue, Math.Max(MinValue, value.Value)) : (decimal?)null;
-                bool changed = v != this.value;
-                this.value = v;
+                if (value.HasValue && (value.Value < MinValue || value.Value > MaxValue))
+                    throw new ArgumentOutOfRangeException(nameof(Value), value, "The value must be between MinValue (" + MinValue + ") and MaxValue (" + MaxValue + ").");
+                SetValue(value);
                 Show();
-                if (changed) OnValueChanged(EventArgs.Empty);
             }
+        }
+
+        void SetValue(decimal? v)
+        {
+            if (v == value) return;
+            value = v;
+            OnValueChanged(EventArgs.Empty);
         }
 
         protected virtual void OnValueChanged(EventArgs e) => ValueChanged?.Invoke(this, e);
 
         void Show()
         {
-            NumberFormat f = Focused || displayFormat == null ? format : displayFormat;
+            NumberFormat f = editing || displayFormat == null ? format : displayFormat;
             ShowText(value.HasValue ? f.Apply(value.Value) : "");
         }
 
@@ -182,7 +190,7 @@ namespace GrapeCity.Win.Input.Interop
                 if (c >= '0' && c <= '9') sb.Append(c);
                 else if (c >= '０' && c <= '９') sb.Append((char)('0' + (c - '０')));
                 else if (c == '.' && sb.ToString().IndexOf('.') < 0) sb.Append('.');
-                else if (c == '-' || c == '－' || c == '▲' || c == '△') negative = true;
+                else if (c == '-' || c == '－') negative = true;
             }
             decimal d;
             if (sb.Length == 0 || !decimal.TryParse(sb.ToString(), NumberStyles.AllowDecimalPoint, CultureInfo.InvariantCulture, out d)) return null;
@@ -192,27 +200,31 @@ namespace GrapeCity.Win.Input.Interop
         protected override void OnKeyPress(KeyPressEventArgs e)
         {
             char c = e.KeyChar;
-            if (!char.IsControl(c) && !(c >= '0' && c <= '9') && c != '-' && !(c == '.' && format.Decimals > 0)) e.Handled = true;
+            bool ok = char.IsControl(c) || (c >= '0' && c <= '9') || (c == '-' && MinValue < 0) || (c == '.' && format.Decimals > 0);
+            if (!ok) e.Handled = true;
             base.OnKeyPress(e);
         }
 
         protected override void OnTextChanged(EventArgs e)
         {
-            if (!Updating)
-            {
-                decimal? v = Parse(Text);
-                if (v != value) { value = v; OnValueChanged(EventArgs.Empty); }
-            }
+            if (!Updating) SetValue(Parse(Text));
             base.OnTextChanged(e);
         }
 
-        protected override void OnEnter(EventArgs e) { Show(); base.OnEnter(e); }
-        protected override void OnLeave(EventArgs e) { base.OnLeave(e); }
-        protected override void OnLostFocus(EventArgs e)
+        protected override void OnEnter(EventArgs e)
         {
-            base.OnLostFocus(e);
-            if (value.HasValue) value = Math.Round(value.Value, Math.Max(format.Decimals, displayFormat?.Decimals ?? 0));
-            Value = value; // range and display format applied when the user leaves
+            editing = true;
+            Show();
+            base.OnEnter(e);
+        }
+
+        protected override void OnLeave(EventArgs e)
+        {
+            editing = false;
+            if (value.HasValue)
+                SetValue(Math.Min(MaxValue, Math.Max(MinValue, Math.Round(value.Value, Math.Max(format.Decimals, displayFormat?.Decimals ?? 0)))));
+            Show();
+            base.OnLeave(e);
         }
 
         public override void EndInit() { Show(); }
@@ -236,6 +248,7 @@ namespace GrapeCity.Win.Input.Interop
     public class Date : InputTextBase
     {
         object value;
+        bool editing;
         DateFormat format = new DateFormat("yyyy/MM/dd", "", "");
         DateDisplayFormat displayFormat;
 
@@ -278,7 +291,7 @@ namespace GrapeCity.Win.Input.Interop
 
         void Show()
         {
-            string p = Focused || displayFormat == null ? format.Pattern : displayFormat.Pattern;
+            string p = editing || displayFormat == null ? format.Pattern : displayFormat.Pattern;
             ShowText(value == null ? "" : DatePattern.Format((DateTime)value, p));
         }
 
@@ -295,8 +308,8 @@ namespace GrapeCity.Win.Input.Interop
             base.OnTextChanged(e);
         }
 
-        protected override void OnEnter(EventArgs e) { Show(); base.OnEnter(e); }
-        protected override void OnLostFocus(EventArgs e) { base.OnLostFocus(e); Show(); }
+        protected override void OnEnter(EventArgs e) { editing = true; Show(); base.OnEnter(e); }
+        protected override void OnLeave(EventArgs e) { editing = false; Show(); base.OnLeave(e); }
 
         public override void EndInit() { Show(); }
     }
@@ -435,7 +448,7 @@ namespace GrapeCity.Win.Input.Interop
                 {
                     string lit = c == '\'' ? t.Substring(1) : t;
                     if (string.Compare(text, pos, lit, 0, lit.Length, StringComparison.Ordinal) == 0) pos += lit.Length;
-                    else if (pos < text.Length && !char.IsDigit(text[pos])) pos++; // another separator typed
+                    else if (lit.Trim().Length > 0 && pos < text.Length && !char.IsLetterOrDigit(text[pos])) pos++; // another separator typed
                 }
             }
             while (pos < text.Length && text[pos] == ' ') pos++;
