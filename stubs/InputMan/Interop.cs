@@ -70,10 +70,16 @@ namespace GrapeCity.Win.Input.Interop
         public DropDown DropDown { get; set; }
 
         protected bool Updating;
+        bool silent;
         protected abstract bool SelectAllOnEnter { get; }
 
-        /// <summary>Sets the text from code without treating it as typed.</summary>
-        protected void ShowText(string text) { Updating = true; try { base.Text = text; } finally { Updating = false; } }
+        /// <summary>Sets the text from code without treating it as typed. TextChanged is raised only when the value
+        /// behind the text changed (raise), not when the same value is shown in the other format on Enter/Leave.</summary>
+        protected void ShowText(string text, bool raise)
+        {
+            Updating = true; silent = !raise;
+            try { base.Text = text; } finally { Updating = false; silent = false; }
+        }
 
         protected override void OnEnter(EventArgs e)
         {
@@ -93,6 +99,7 @@ namespace GrapeCity.Win.Input.Interop
 
         protected override void OnTextChanged(EventArgs e)
         {
+            if (silent) return;
             base.OnTextChanged(e);
             if (!Updating && ExitOnLastChar && Focused && MaxLength > 0 && TextLength >= MaxLength && SelectionStart == TextLength) Exit(true);
         }
@@ -150,8 +157,8 @@ namespace GrapeCity.Win.Input.Interop
         public Spin Spin { get; set; }
         protected override bool SelectAllOnEnter => HighlightText;
 
-        public NumberFormat Format { get => format; set { format = value; Show(); } }
-        public NumberDisplayFormat DisplayFormat { get => displayFormat; set { displayFormat = value; Show(); } }
+        public NumberFormat Format { get => format; set { format = value; Show(false); } }
+        public NumberDisplayFormat DisplayFormat { get => displayFormat; set { displayFormat = value; Show(false); } }
 
         public decimal? Value
         {
@@ -161,7 +168,7 @@ namespace GrapeCity.Win.Input.Interop
                 if (value.HasValue && (value.Value < MinValue || value.Value > MaxValue))
                     throw new ArgumentOutOfRangeException(nameof(Value), value, "The value must be between MinValue (" + MinValue + ") and MaxValue (" + MaxValue + ").");
                 SetValue(value);
-                Show();
+                Show(true);
             }
         }
 
@@ -174,10 +181,10 @@ namespace GrapeCity.Win.Input.Interop
 
         protected virtual void OnValueChanged(EventArgs e) => ValueChanged?.Invoke(this, e);
 
-        void Show()
+        void Show(bool raise)
         {
             NumberFormat f = editing || displayFormat == null ? format : displayFormat;
-            ShowText(value.HasValue ? f.Apply(value.Value) : "");
+            ShowText(value.HasValue ? f.Apply(value.Value) : "", raise);
         }
 
         /// <summary>Reads the typed text: digits with separators, sign and point; prefix/suffix text is ignored.</summary>
@@ -214,20 +221,21 @@ namespace GrapeCity.Win.Input.Interop
         protected override void OnEnter(EventArgs e)
         {
             editing = true;
-            Show();
+            Show(false);
             base.OnEnter(e);
         }
 
         protected override void OnLeave(EventArgs e)
         {
             editing = false;
+            decimal? typed = value;
             if (value.HasValue)
                 SetValue(Math.Min(MaxValue, Math.Max(MinValue, Math.Round(value.Value, Math.Max(format.Decimals, displayFormat?.Decimals ?? 0)))));
-            Show();
+            Show(typed != value);
             base.OnLeave(e);
         }
 
-        public override void EndInit() { Show(); }
+        public override void EndInit() { Show(false); }
     }
 
     public class DateFormat
@@ -258,8 +266,8 @@ namespace GrapeCity.Win.Input.Interop
         public DropDownCalendar DropDownCalendar { get; } = new DropDownCalendar();
         protected override bool SelectAllOnEnter => HighlightText != HighlightText.None;
 
-        public DateFormat Format { get => format; set { format = value; Show(); } }
-        public DateDisplayFormat DisplayFormat { get => displayFormat; set { displayFormat = value; Show(); } }
+        public DateFormat Format { get => format; set { format = value; Show(false); } }
+        public DateDisplayFormat DisplayFormat { get => displayFormat; set { displayFormat = value; Show(false); } }
 
         /// <summary>Nothing when empty, else a boxed Date. A String given is read with the edit pattern (or as a date).</summary>
         public object Value
@@ -270,7 +278,7 @@ namespace GrapeCity.Win.Input.Interop
                 object v = ToDate(value);
                 bool changed = !Equals(v, this.value);
                 this.value = v;
-                Show();
+                Show(true);
                 if (changed) ValueChanged?.Invoke(this, EventArgs.Empty);
             }
         }
@@ -289,10 +297,10 @@ namespace GrapeCity.Win.Input.Interop
             throw new FormatException("Not a date: " + s);
         }
 
-        void Show()
+        void Show(bool raise)
         {
             string p = editing || displayFormat == null ? format.Pattern : displayFormat.Pattern;
-            ShowText(value == null ? "" : DatePattern.Format((DateTime)value, p));
+            ShowText(value == null ? "" : DatePattern.Format((DateTime)value, p), raise);
         }
 
         protected override void OnTextChanged(EventArgs e)
@@ -308,10 +316,10 @@ namespace GrapeCity.Win.Input.Interop
             base.OnTextChanged(e);
         }
 
-        protected override void OnEnter(EventArgs e) { editing = true; Show(); base.OnEnter(e); }
-        protected override void OnLeave(EventArgs e) { editing = false; Show(); base.OnLeave(e); }
+        protected override void OnEnter(EventArgs e) { editing = true; Show(false); base.OnEnter(e); }
+        protected override void OnLeave(EventArgs e) { editing = false; Show(false); base.OnLeave(e); }
 
-        public override void EndInit() { Show(); }
+        public override void EndInit() { Show(false); }
     }
 
     /// <summary>Formats and reads dates by the InputMan-style patterns the forms use.</summary>
