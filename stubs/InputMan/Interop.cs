@@ -37,10 +37,25 @@ namespace GrapeCity.Win.Input.Interop
         public decimal Value { get; set; }
     }
 
-    public class DateTimeEx
+    /// <summary>A date that can be Nothing where it is held (Date.Value, the calendar's dates). It converts to and
+    /// from Date, and has the Date members the code reads.</summary>
+    public sealed class DateTimeEx
     {
-        public DateTime Value;
+        public readonly DateTime Value;
         public DateTimeEx(DateTime value) { Value = value; }
+
+        public int Year => Value.Year;
+        public int Month => Value.Month;
+        public int Day => Value.Day;
+        public int Minute => Value.Minute;
+        public DateTime AddMonths(int months) => Value.AddMonths(months);
+        public string ToString(string format) => Value.ToString(format);
+        public override string ToString() => Value.ToString();
+        public override bool Equals(object obj) => obj is DateTimeEx && ((DateTimeEx)obj).Value == Value;
+        public override int GetHashCode() => Value.GetHashCode();
+
+        public static implicit operator DateTime(DateTimeEx d) => d == null ? default(DateTime) : d.Value;
+        public static implicit operator DateTimeEx(DateTime d) => new DateTimeEx(d);
     }
 
     public class DropDownCalendar
@@ -240,22 +255,23 @@ namespace GrapeCity.Win.Input.Interop
 
     public class DateFormat
     {
-        public string Pattern { get; set; }
-        public DateFormat(string pattern, string a, string b) { Pattern = pattern; }
+        string pattern;
+        internal Action Changed;
+        public string Pattern { get => pattern; set { pattern = value; Changed?.Invoke(); } }
+        public DateFormat(string pattern, string a, string b) { this.pattern = pattern; }
     }
 
-    public class DateDisplayFormat
+    public class DateDisplayFormat : DateFormat
     {
-        public string Pattern { get; set; }
-        public DateDisplayFormat(string pattern, string a, string b) { Pattern = pattern; }
+        public DateDisplayFormat(string pattern, string a, string b) : base(pattern, a, b) { }
     }
 
-    /// <summary>Date / time input. Value is Nothing when empty, else a Date; it is shown with DisplayFormat and
+    /// <summary>Date / time input. Value is Nothing when empty, else the date; it is shown with DisplayFormat and
     /// edited with Format (patterns: yyyy yy MM M dd d HH H mm m ss s, Japanese era ggg gg g with era year ee e E,
     /// quoted literals).</summary>
     public class Date : InputTextBase
     {
-        object value;
+        DateTime? value;
         bool editing;
         DateFormat format = new DateFormat("yyyy/MM/dd", "", "");
         DateDisplayFormat displayFormat;
@@ -266,52 +282,43 @@ namespace GrapeCity.Win.Input.Interop
         public DropDownCalendar DropDownCalendar { get; } = new DropDownCalendar();
         protected override bool SelectAllOnEnter => HighlightText != HighlightText.None;
 
-        public DateFormat Format { get => format; set { format = value; Show(false); } }
-        public DateDisplayFormat DisplayFormat { get => displayFormat; set { displayFormat = value; Show(false); } }
+        public DateFormat Format { get => format; set { format = value; format.Changed = () => Show(false); Show(false); } }
+        public DateDisplayFormat DisplayFormat { get => displayFormat; set { displayFormat = value; displayFormat.Changed = () => Show(false); Show(false); } }
 
-        /// <summary>Nothing when empty, else a boxed Date. A String given is read with the edit pattern (or as a date).</summary>
-        public object Value
+        /// <summary>Nothing when empty. A Date (or a String read as a date) can be assigned.</summary>
+        public DateTimeEx Value
         {
-            get => value;
+            get => value.HasValue ? new DateTimeEx(value.Value) : null;
             set
             {
-                object v = ToDate(value);
-                bool changed = !Equals(v, this.value);
-                this.value = v;
+                SetValue(value?.Value);
                 Show(true);
-                if (changed) ValueChanged?.Invoke(this, EventArgs.Empty);
             }
         }
 
-        object ToDate(object v)
+        void SetValue(DateTime? v)
         {
-            if (v == null || v is DBNull) return null;
-            if (v is DateTime) return v;
-            if (v is DateTimeEx) return ((DateTimeEx)v).Value;
-            string s = Convert.ToString(v, CultureInfo.CurrentCulture).Trim();
-            if (s.Length == 0) return null;
-            DateTime d;
-            if (DatePattern.TryParse(s, format.Pattern, out d)) return d;
-            if (displayFormat != null && DatePattern.TryParse(s, displayFormat.Pattern, out d)) return d;
-            if (DateTime.TryParse(s, CultureInfo.CurrentCulture, DateTimeStyles.None, out d)) return d;
-            throw new FormatException("Not a date: " + s);
+            if (v == value) return;
+            value = v;
+            ValueChanged?.Invoke(this, EventArgs.Empty);
         }
 
         void Show(bool raise)
         {
             string p = editing || displayFormat == null ? format.Pattern : displayFormat.Pattern;
-            ShowText(value == null ? "" : DatePattern.Format((DateTime)value, p), raise);
+            ShowText(value.HasValue ? DatePattern.Format(value.Value, p) : "", raise);
         }
 
+        /// <summary>Reads the typed text by the edit pattern, the display pattern, or as a date of the culture.</summary>
         protected override void OnTextChanged(EventArgs e)
         {
             if (!Updating)
             {
                 DateTime d;
-                object v = Text.Trim().Length == 0 ? null
-                    : DatePattern.TryParse(Text, format.Pattern, out d) || (displayFormat != null && DatePattern.TryParse(Text, displayFormat.Pattern, out d))
-                      || DateTime.TryParse(Text, CultureInfo.CurrentCulture, DateTimeStyles.None, out d) ? (object)d : value;
-                if (!Equals(v, value)) { value = v; ValueChanged?.Invoke(this, EventArgs.Empty); }
+                if (Text.Trim().Length == 0) SetValue(null);
+                else if (DatePattern.TryParse(Text, format.Pattern, out d)
+                    || (displayFormat != null && DatePattern.TryParse(Text, displayFormat.Pattern, out d))
+                    || DateTime.TryParse(Text, CultureInfo.CurrentCulture, DateTimeStyles.None, out d)) SetValue(d);
             }
             base.OnTextChanged(e);
         }
