@@ -8,8 +8,8 @@ using System.Windows.Forms;
 
 namespace GrapeCity.Win.Common
 {
-    public enum TextHAlign { Left, Center, Right, Far }
-    public enum TextVAlign { Top, Middle, Bottom, Center, MiddleCenter, Far }
+    public enum TextHAlign { Left = 0, Right = 1, Far = 2, Center = 3 }
+    public enum TextVAlign { Top = 0, Bottom = 1, Middle = 2, Center = 3, MiddleCenter = 4, Far = 5 }
     public enum TextEffect { None, Normal, Flat, Off, Default }
     public enum TextWrapMode { Default, None, NoWrap, WordBreak, Character, WrapWord, Single, WordWrap, Ellipsis, WrapByClip, AutoWrapWidthFitting }
 
@@ -31,16 +31,18 @@ namespace GrapeCity.Win.Containers
 {
     using GrapeCity.Win.Common;
 
-    public enum CaptionOrientation { Default, Horizontal, Vertical, TopToBottom, Normal, Top, Auto }
-    public enum CaptionPosition { Left, Top, Right, Bottom }
+    /// <summary>The direction of the caption's text: Vertical / TopToBottom stack the characters.</summary>
+    public enum CaptionOrientation { Default = 0, Vertical = 1, Horizontal = 2, TopToBottom = 3, Normal = 4, Top = 5, Auto = 6 }
+    public enum CaptionPosition { Left = 0 }
 
-    /// <summary>How a child's caption is drawn: (width, spacing, back color, fore color, border color, font,
-    /// horizontal / vertical alignment, effect, orientation, wrap mode).</summary>
+    /// <summary>How a child's caption is drawn: (width, position, back color, fore color, border color, font,
+    /// horizontal / vertical alignment, effect, text orientation, wrap mode). The caption takes Width pixels to
+    /// the left of the child (the designers leave that room).</summary>
     public class CaptionFormat
     {
         public int Width; public Color BackColor, ForeColor; public Font Font;
         public TextHAlign HAlign; public TextVAlign VAlign; public CaptionOrientation Orientation;
-        public CaptionFormat(int width, int spacing, Color backColor, Color foreColor, Color borderColor, Font font,
+        public CaptionFormat(int width, CaptionPosition position, Color backColor, Color foreColor, Color borderColor, Font font,
             TextHAlign hAlign, TextVAlign vAlign, TextEffect effect, CaptionOrientation orientation, TextWrapMode wrap)
         {
             Width = width; BackColor = backColor; ForeColor = foreColor; Font = font;
@@ -92,13 +94,18 @@ namespace GrapeCity.Win.Containers
                 CaptionFormat f;
                 formats.TryGetValue(c, out f);
                 int w = f != null && f.Width > 0 ? f.Width : 25;
-                Rectangle r = f != null && f.Orientation == CaptionOrientation.Top
-                    ? new Rectangle(c.Left, c.Top - w, c.Width, w)
-                    : new Rectangle(c.Left - w, c.Top, w, c.Height);
+                Rectangle r = new Rectangle(c.Left - w, c.Top, w, c.Height);
                 Color back = f != null && !f.BackColor.IsEmpty ? f.BackColor : BackColor;
                 using (var b = new SolidBrush(back)) e.Graphics.FillRectangle(b, r);
-                var flags = TextFormatFlags.WordBreak | TextFormatFlags.HorizontalCenter | TextFormatFlags.VerticalCenter;
-                TextRenderer.DrawText(e.Graphics, pair.Value, f?.Font ?? Font, r,
+                string text = pair.Value;
+                var flags = TextFormatFlags.WordBreak;
+                TextHAlign h = f?.HAlign ?? TextHAlign.Center;
+                TextVAlign v = f?.VAlign ?? TextVAlign.Middle;
+                flags |= h == TextHAlign.Left ? TextFormatFlags.Left : h == TextHAlign.Center ? TextFormatFlags.HorizontalCenter : TextFormatFlags.Right;
+                flags |= v == TextVAlign.Top ? TextFormatFlags.Top : v == TextVAlign.Bottom || v == TextVAlign.Far ? TextFormatFlags.Bottom : TextFormatFlags.VerticalCenter;
+                if (f != null && (f.Orientation == CaptionOrientation.Vertical || f.Orientation == CaptionOrientation.TopToBottom))
+                    text = string.Join("\n", text.ToCharArray());
+                TextRenderer.DrawText(e.Graphics, text, f?.Font ?? Font, r,
                     f != null && !f.ForeColor.IsEmpty ? f.ForeColor : ForeColor, flags);
             }
         }
