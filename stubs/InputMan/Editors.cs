@@ -108,15 +108,17 @@ namespace GrapeCity.Win.Editors
         public bool HighlightText { get; set; }
         public ContentAlignment ContentAlignment { get => Align.From(TextAlign); set => TextAlign = Align.To(value); }
 
-        public decimal? Value
+        /// <summary>Nothing when empty, else a Decimal (Object, as Input.Interop.Number.Value).</summary>
+        public object Value
         {
             get => value;
             set
             {
-                if (value.HasValue && (value.Value < MinValue || value.Value > MaxValue))
+                decimal? v = GrapeCity.Win.Input.Interop.Number.ToDecimal(value);
+                if (v.HasValue && (v.Value < MinValue || v.Value > MaxValue))
                     throw new ArgumentOutOfRangeException(nameof(Value), value, "The value must be between MinValue (" + MinValue + ") and MaxValue (" + MaxValue + ").");
-                bool changed = value != this.value;
-                this.value = value;
+                bool changed = v != this.value;
+                this.value = v;
                 ShowValue();
                 if (changed) ValueChanged?.Invoke(this, EventArgs.Empty);
             }
@@ -160,7 +162,7 @@ namespace GrapeCity.Win.Editors
             switch (action)
             {
                 case "SetZero": Value = 0; return true;
-                case "SwitchSign": if (value.HasValue) Value = -value.Value; return true;
+                case "SwitchSign": if (value.HasValue && -value.Value >= MinValue && -value.Value <= MaxValue) Value = -value.Value; return true;
                 case "ApplyRecommendedValue": return true; // no recommended value is set anywhere: nothing to apply
             }
             return false;

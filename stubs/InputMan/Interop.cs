@@ -153,9 +153,11 @@ namespace GrapeCity.Win.Input.Interop
             : base(digit, positivePrefix, positiveSuffix, negativePrefix, negativeSuffix, zero, nullText) { }
     }
 
-    /// <summary>Number input. Value is Nothing when the box is empty; the user types digits, a sign and a point.
-    /// It is shown with DisplayFormat, and with Format while the box has the focus; on leaving, a typed value is
-    /// brought within MinValue..MaxValue. A value set by code outside that range is refused (ArgumentOutOfRangeException).</summary>
+    /// <summary>Number input. Value is Nothing when the box is empty, else a Decimal; it is typed as Object so that
+    /// the callers' sums over boxes (Option Strict Off) count an empty box as 0. The user types digits, a sign and a
+    /// point. It is shown with DisplayFormat, and with Format while the box has the focus; on leaving, a typed value
+    /// is brought within MinValue..MaxValue. A value set by code outside that range, or that is no number, is refused
+    /// (ArgumentOutOfRangeException / FormatException).</summary>
     public class Number : InputTextBase
     {
         decimal? value;
@@ -175,16 +177,24 @@ namespace GrapeCity.Win.Input.Interop
         public NumberFormat Format { get => format; set { format = value; Show(false); } }
         public NumberDisplayFormat DisplayFormat { get => displayFormat; set { displayFormat = value; Show(false); } }
 
-        public decimal? Value
+        public object Value
         {
             get => value;
             set
             {
-                if (value.HasValue && (value.Value < MinValue || value.Value > MaxValue))
+                decimal? v = ToDecimal(value);
+                if (v.HasValue && (v.Value < MinValue || v.Value > MaxValue))
                     throw new ArgumentOutOfRangeException(nameof(Value), value, "The value must be between MinValue (" + MinValue + ") and MaxValue (" + MaxValue + ").");
-                SetValue(value);
+                SetValue(v);
                 Show(true);
             }
+        }
+
+        /// <summary>Nothing, DBNull and "" are empty; anything else must convert to a Decimal.</summary>
+        internal static decimal? ToDecimal(object v)
+        {
+            if (v == null || v is DBNull || (v is string && ((string)v).Trim().Length == 0)) return null;
+            return Convert.ToDecimal(v, CultureInfo.CurrentCulture);
         }
 
         void SetValue(decimal? v)
