@@ -90,7 +90,8 @@ namespace GrapeCity.Win.Editors
         public IntegerPartField IntegerPart { get; } = new IntegerPartField();
     }
 
-    /// <summary>Number input: Value is Nothing when the box is empty, kept within MinValue..MaxValue.</summary>
+    /// <summary>Number input: Value is Nothing when the box is empty; a typed value is brought within
+    /// MinValue..MaxValue on leaving, a value set by code outside it is refused.</summary>
     public class GcNumber : TextBox, ISupportInitialize
     {
         decimal? value;
@@ -107,12 +108,15 @@ namespace GrapeCity.Win.Editors
         public bool HighlightText { get; set; }
         public ContentAlignment ContentAlignment { get => Align.From(TextAlign); set => TextAlign = Align.To(value); }
 
-        public decimal? Value
+        /// <summary>Nothing when empty, else a Decimal (Object, as Input.Interop.Number.Value).</summary>
+        public object Value
         {
             get => value;
             set
             {
-                decimal? v = value.HasValue ? Math.Min(MaxValue, Math.Max(MinValue, value.Value)) : (decimal?)null;
+                decimal? v = GrapeCity.Win.Input.Interop.Number.ToDecimal(value);
+                if (v.HasValue && (v.Value < MinValue || v.Value > MaxValue))
+                    throw new ArgumentOutOfRangeException(nameof(Value), value, "The value must be between MinValue (" + MinValue + ") and MaxValue (" + MaxValue + ").");
                 bool changed = v != this.value;
                 this.value = v;
                 ShowValue();
@@ -145,7 +149,12 @@ namespace GrapeCity.Win.Editors
         }
 
         protected override void OnEnter(EventArgs e) { base.OnEnter(e); if (HighlightText) SelectAll(); }
-        protected override void OnLeave(EventArgs e) { Value = value; base.OnLeave(e); }
+        protected override void OnLeave(EventArgs e)
+        {
+            if (value.HasValue) Value = Math.Min(MaxValue, Math.Max(MinValue, value.Value)); // a typed value is brought within range
+            else ShowValue();
+            base.OnLeave(e);
+        }
 
         /// <summary>The actions a GcShortcut can run on this box.</summary>
         internal bool RunAction(string action)
@@ -153,7 +162,7 @@ namespace GrapeCity.Win.Editors
             switch (action)
             {
                 case "SetZero": Value = 0; return true;
-                case "SwitchSign": if (value.HasValue) Value = -value.Value; return true;
+                case "SwitchSign": if (value.HasValue && -value.Value >= MinValue && -value.Value <= MaxValue) Value = -value.Value; return true;
                 case "ApplyRecommendedValue": return true; // no recommended value is set anywhere: nothing to apply
             }
             return false;

@@ -37,10 +37,25 @@ namespace GrapeCity.Win.Input.Interop
         public decimal Value { get; set; }
     }
 
-    public class DateTimeEx
+    /// <summary>A date that can be Nothing where it is held (Date.Value, the calendar's dates). It converts to and
+    /// from Date, and has the Date members the code reads.</summary>
+    public sealed class DateTimeEx
     {
-        public DateTime Value;
+        public readonly DateTime Value;
         public DateTimeEx(DateTime value) { Value = value; }
+
+        public int Year => Value.Year;
+        public int Month => Value.Month;
+        public int Day => Value.Day;
+        public int Minute => Value.Minute;
+        public DateTime AddMonths(int months) => Value.AddMonths(months);
+        public string ToString(string format) => Value.ToString(format);
+        public override string ToString() => Value.ToString();
+        public override bool Equals(object obj) => obj is DateTimeEx && ((DateTimeEx)obj).Value == Value;
+        public override int GetHashCode() => Value.GetHashCode();
+
+        public static implicit operator DateTime(DateTimeEx d) => d == null ? default(DateTime) : d.Value;
+        public static implicit operator DateTimeEx(DateTime d) => new DateTimeEx(d);
     }
 
     public class DropDownCalendar
@@ -70,10 +85,16 @@ namespace GrapeCity.Win.Input.Interop
         public DropDown DropDown { get; set; }
 
         protected bool Updating;
+        bool silent;
         protected abstract bool SelectAllOnEnter { get; }
 
-        /// <summary>Sets the text from code without treating it as typed.</summary>
-        protected void ShowText(string text) { Updating = true; try { base.Text = text; } finally { Updating = false; } }
+        /// <summary>Sets the text from code without treating it as typed. TextChanged is raised only when the value
+        /// behind the text changed (raise), not when the same value is shown in the other format on Enter/Leave.</summary>
+        protected void ShowText(string text, bool raise)
+        {
+            Updating = true; silent = !raise;
+            try { base.Text = text; } finally { Updating = false; silent = false; }
+        }
 
         protected override void OnEnter(EventArgs e)
         {
@@ -93,6 +114,7 @@ namespace GrapeCity.Win.Input.Interop
 
         protected override void OnTextChanged(EventArgs e)
         {
+            if (silent) return;
             base.OnTextChanged(e);
             if (!Updating && ExitOnLastChar && Focused && MaxLength > 0 && TextLength >= MaxLength && SelectionStart == TextLength) Exit(true);
         }
@@ -131,11 +153,15 @@ namespace GrapeCity.Win.Input.Interop
             : base(digit, positivePrefix, positiveSuffix, negativePrefix, negativeSuffix, zero, nullText) { }
     }
 
-    /// <summary>Number input. Value is Nothing when the box is empty; the user types digits, a sign and a point;
-    /// on leaving, the value is kept within MinValue..MaxValue and shown with DisplayFormat (Format while editing).</summary>
+    /// <summary>Number input. Value is Nothing when the box is empty, else a Decimal; it is typed as Object so that
+    /// the callers' sums over boxes (Option Strict Off) count an empty box as 0. The user types digits, a sign and a
+    /// point. It is shown with DisplayFormat, and with Format while the box has the focus; on leaving, a typed value
+    /// is brought within MinValue..MaxValue. A value set by code outside that range, or that is no number, is refused
+    /// (ArgumentOutOfRangeException / FormatException).</summary>
     public class Number : InputTextBase
     {
         decimal? value;
+        bool editing;
         NumberFormat format = new NumberFormat("##,###,##0", "", "", "-", "", "", "");
         NumberDisplayFormat displayFormat;
 
@@ -148,28 +174,42 @@ namespace GrapeCity.Win.Input.Interop
         public Spin Spin { get; set; }
         protected override bool SelectAllOnEnter => HighlightText;
 
-        public NumberFormat Format { get => format; set { format = value; Show(); } }
-        public NumberDisplayFormat DisplayFormat { get => displayFormat; set { displayFormat = value; Show(); } }
+        public NumberFormat Format { get => format; set { format = value; Show(false); } }
+        public NumberDisplayFormat DisplayFormat { get => displayFormat; set { displayFormat = value; Show(false); } }
 
-        public decimal? Value
+        public object Value
         {
             get => value;
             set
             {
-                decimal? v = value.HasValue ? Math.Min(MaxValue, Math.Max(MinValue, value.Value)) : (decimal?)null;
-                bool changed = v != this.value;
-                this.value = v;
-                Show();
-                if (changed) OnValueChanged(EventArgs.Empty);
+                decimal? v = ToDecimal(value);
+                if (v.HasValue && (v.Value < MinValue || v.Value > MaxValue))
+                    throw new ArgumentOutOfRangeException(nameof(Value), value, "The value must be between MinValue (" + MinValue + ") and MaxValue (" + MaxValue + ").");
+                SetValue(v);
+                Show(true);
             }
+        }
+
+        /// <summary>Nothing, DBNull and "" are empty; anything else must convert to a Decimal.</summary>
+        internal static decimal? ToDecimal(object v)
+        {
+            if (v == null || v is DBNull || (v is string && ((string)v).Trim().Length == 0)) return null;
+            return Convert.ToDecimal(v, CultureInfo.CurrentCulture);
+        }
+
+        void SetValue(decimal? v)
+        {
+            if (v == value) return;
+            value = v;
+            OnValueChanged(EventArgs.Empty);
         }
 
         protected virtual void OnValueChanged(EventArgs e) => ValueChanged?.Invoke(this, e);
 
-        void Show()
+        void Show(bool raise)
         {
-            NumberFormat f = Focused || displayFormat == null ? format : displayFormat;
-            ShowText(value.HasValue ? f.Apply(value.Value) : "");
+            NumberFormat f = editing || displayFormat == null ? format : displayFormat;
+            ShowText(value.HasValue ? f.Apply(value.Value) : "", raise);
         }
 
         /// <summary>Reads the typed text: digits with separators, sign and point; prefix/suffix text is ignored.</summary>
@@ -182,7 +222,7 @@ namespace GrapeCity.Win.Input.Interop
                 if (c >= '0' && c <= '9') sb.Append(c);
                 else if (c >= '０' && c <= '９') sb.Append((char)('0' + (c - '０')));
                 else if (c == '.' && sb.ToString().IndexOf('.') < 0) sb.Append('.');
-                else if (c == '-' || c == '－' || c == '▲' || c == '△') negative = true;
+                else if (c == '-' || c == '－') negative = true;
             }
             decimal d;
             if (sb.Length == 0 || !decimal.TryParse(sb.ToString(), NumberStyles.AllowDecimalPoint, CultureInfo.InvariantCulture, out d)) return null;
@@ -192,50 +232,57 @@ namespace GrapeCity.Win.Input.Interop
         protected override void OnKeyPress(KeyPressEventArgs e)
         {
             char c = e.KeyChar;
-            if (!char.IsControl(c) && !(c >= '0' && c <= '9') && c != '-' && !(c == '.' && format.Decimals > 0)) e.Handled = true;
+            bool ok = char.IsControl(c) || (c >= '0' && c <= '9') || (c == '-' && MinValue < 0) || (c == '.' && format.Decimals > 0);
+            if (!ok) e.Handled = true;
             base.OnKeyPress(e);
         }
 
         protected override void OnTextChanged(EventArgs e)
         {
-            if (!Updating)
-            {
-                decimal? v = Parse(Text);
-                if (v != value) { value = v; OnValueChanged(EventArgs.Empty); }
-            }
+            if (!Updating) SetValue(Parse(Text));
             base.OnTextChanged(e);
         }
 
-        protected override void OnEnter(EventArgs e) { Show(); base.OnEnter(e); }
-        protected override void OnLeave(EventArgs e) { base.OnLeave(e); }
-        protected override void OnLostFocus(EventArgs e)
+        protected override void OnEnter(EventArgs e)
         {
-            base.OnLostFocus(e);
-            if (value.HasValue) value = Math.Round(value.Value, Math.Max(format.Decimals, displayFormat?.Decimals ?? 0));
-            Value = value; // range and display format applied when the user leaves
+            editing = true;
+            Show(false);
+            base.OnEnter(e);
         }
 
-        public override void EndInit() { Show(); }
+        protected override void OnLeave(EventArgs e)
+        {
+            editing = false;
+            decimal? typed = value;
+            if (value.HasValue)
+                SetValue(Math.Min(MaxValue, Math.Max(MinValue, Math.Round(value.Value, Math.Max(format.Decimals, displayFormat?.Decimals ?? 0)))));
+            Show(typed != value);
+            base.OnLeave(e);
+        }
+
+        public override void EndInit() { Show(false); }
     }
 
     public class DateFormat
     {
-        public string Pattern { get; set; }
-        public DateFormat(string pattern, string a, string b) { Pattern = pattern; }
+        string pattern;
+        internal Action Changed;
+        public string Pattern { get => pattern; set { pattern = value; Changed?.Invoke(); } }
+        public DateFormat(string pattern, string a, string b) { this.pattern = pattern; }
     }
 
-    public class DateDisplayFormat
+    public class DateDisplayFormat : DateFormat
     {
-        public string Pattern { get; set; }
-        public DateDisplayFormat(string pattern, string a, string b) { Pattern = pattern; }
+        public DateDisplayFormat(string pattern, string a, string b) : base(pattern, a, b) { }
     }
 
-    /// <summary>Date / time input. Value is Nothing when empty, else a Date; it is shown with DisplayFormat and
+    /// <summary>Date / time input. Value is Nothing when empty, else the date; it is shown with DisplayFormat and
     /// edited with Format (patterns: yyyy yy MM M dd d HH H mm m ss s, Japanese era ggg gg g with era year ee e E,
     /// quoted literals).</summary>
     public class Date : InputTextBase
     {
-        object value;
+        DateTime? value;
+        bool editing;
         DateFormat format = new DateFormat("yyyy/MM/dd", "", "");
         DateDisplayFormat displayFormat;
 
@@ -245,60 +292,51 @@ namespace GrapeCity.Win.Input.Interop
         public DropDownCalendar DropDownCalendar { get; } = new DropDownCalendar();
         protected override bool SelectAllOnEnter => HighlightText != HighlightText.None;
 
-        public DateFormat Format { get => format; set { format = value; Show(); } }
-        public DateDisplayFormat DisplayFormat { get => displayFormat; set { displayFormat = value; Show(); } }
+        public DateFormat Format { get => format; set { format = value; format.Changed = () => Show(false); Show(false); } }
+        public DateDisplayFormat DisplayFormat { get => displayFormat; set { displayFormat = value; displayFormat.Changed = () => Show(false); Show(false); } }
 
-        /// <summary>Nothing when empty, else a boxed Date. A String given is read with the edit pattern (or as a date).</summary>
-        public object Value
+        /// <summary>Nothing when empty. A Date (or a String read as a date) can be assigned.</summary>
+        public DateTimeEx Value
         {
-            get => value;
+            get => value.HasValue ? new DateTimeEx(value.Value) : null;
             set
             {
-                object v = ToDate(value);
-                bool changed = !Equals(v, this.value);
-                this.value = v;
-                Show();
-                if (changed) ValueChanged?.Invoke(this, EventArgs.Empty);
+                SetValue(value?.Value);
+                Show(true);
             }
         }
 
-        object ToDate(object v)
+        void SetValue(DateTime? v)
         {
-            if (v == null || v is DBNull) return null;
-            if (v is DateTime) return v;
-            if (v is DateTimeEx) return ((DateTimeEx)v).Value;
-            string s = Convert.ToString(v, CultureInfo.CurrentCulture).Trim();
-            if (s.Length == 0) return null;
-            DateTime d;
-            if (DatePattern.TryParse(s, format.Pattern, out d)) return d;
-            if (displayFormat != null && DatePattern.TryParse(s, displayFormat.Pattern, out d)) return d;
-            if (DateTime.TryParse(s, CultureInfo.CurrentCulture, DateTimeStyles.None, out d)) return d;
-            throw new FormatException("Not a date: " + s);
+            if (v == value) return;
+            value = v;
+            ValueChanged?.Invoke(this, EventArgs.Empty);
         }
 
-        void Show()
+        void Show(bool raise)
         {
-            string p = Focused || displayFormat == null ? format.Pattern : displayFormat.Pattern;
-            ShowText(value == null ? "" : DatePattern.Format((DateTime)value, p));
+            string p = editing || displayFormat == null ? format.Pattern : displayFormat.Pattern;
+            ShowText(value.HasValue ? DatePattern.Format(value.Value, p) : "", raise);
         }
 
+        /// <summary>Reads the typed text by the edit pattern, the display pattern, or as a date of the culture.</summary>
         protected override void OnTextChanged(EventArgs e)
         {
             if (!Updating)
             {
                 DateTime d;
-                object v = Text.Trim().Length == 0 ? null
-                    : DatePattern.TryParse(Text, format.Pattern, out d) || (displayFormat != null && DatePattern.TryParse(Text, displayFormat.Pattern, out d))
-                      || DateTime.TryParse(Text, CultureInfo.CurrentCulture, DateTimeStyles.None, out d) ? (object)d : value;
-                if (!Equals(v, value)) { value = v; ValueChanged?.Invoke(this, EventArgs.Empty); }
+                if (Text.Trim().Length == 0) SetValue(null);
+                else if (DatePattern.TryParse(Text, format.Pattern, out d)
+                    || (displayFormat != null && DatePattern.TryParse(Text, displayFormat.Pattern, out d))
+                    || DateTime.TryParse(Text, CultureInfo.CurrentCulture, DateTimeStyles.None, out d)) SetValue(d);
             }
             base.OnTextChanged(e);
         }
 
-        protected override void OnEnter(EventArgs e) { Show(); base.OnEnter(e); }
-        protected override void OnLostFocus(EventArgs e) { base.OnLostFocus(e); Show(); }
+        protected override void OnEnter(EventArgs e) { editing = true; Show(false); base.OnEnter(e); }
+        protected override void OnLeave(EventArgs e) { editing = false; Show(false); base.OnLeave(e); }
 
-        public override void EndInit() { Show(); }
+        public override void EndInit() { Show(false); }
     }
 
     /// <summary>Formats and reads dates by the InputMan-style patterns the forms use.</summary>
@@ -435,7 +473,7 @@ namespace GrapeCity.Win.Input.Interop
                 {
                     string lit = c == '\'' ? t.Substring(1) : t;
                     if (string.Compare(text, pos, lit, 0, lit.Length, StringComparison.Ordinal) == 0) pos += lit.Length;
-                    else if (pos < text.Length && !char.IsDigit(text[pos])) pos++; // another separator typed
+                    else if (lit.Trim().Length > 0 && pos < text.Length && !char.IsLetterOrDigit(text[pos])) pos++; // another separator typed
                 }
             }
             while (pos < text.Length && text[pos] == ' ') pos++;
