@@ -70,5 +70,5 @@ Partial Public Class frmSLY0911_給与賞与項目設定
 
     Dim m_Local As STRUCT_LOCAL  'ローカル構造体
 
-    Private m_clsICF As cls_PelnotraCommonFunction
+    Private m_clsICF As New cls_PelnotraCommonFunction
 End Class

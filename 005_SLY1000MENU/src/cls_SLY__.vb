@@ -151,6 +151,12 @@ Public Class cls_SLY会社
         End Get
     End Property
 
+    Friend ReadOnly Property Value(ByVal strITEM As String) As String
+        Get
+            Return ITEM(strITEM)
+        End Get
+    End Property
+
     Friend ReadOnly Property Pass管理() As Boolean
         Get
             Return m_Local.blnPass

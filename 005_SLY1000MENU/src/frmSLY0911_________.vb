@@ -42,7 +42,7 @@ Partial Public Class frmSLY0911_給与賞与項目設定
     '
     '************************************************************************************************
     Private Sub frmSLY0911_給与賞与項目設定_KeyDown(ByVal sender As Object, _
-                                        ByVal e As System.Windows.Forms.KeyEventArgs)
+                                        ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         'ﾌｫｰﾑのKeyPreviewﾌﾟﾛﾊﾟﾃｨをTrueにすること
         Select Case e.KeyCode
             ' Enter and Down move to the next tab stop and Up to the previous one; Shift alone
@@ -71,7 +71,7 @@ Partial Public Class frmSLY0911_給与賞与項目設定
     '
     '************************************************************************************************
     Private Sub frmSLY0911_給与賞与項目設定_Load(ByVal sender As System.Object, _
-                                    ByVal e As System.EventArgs)
+                                    ByVal e As System.EventArgs) Handles MyBase.Load
         '画面名設定
         Me.Text = Me.Text & " - " & m_Local.strAppName
 

@@ -1,0 +1,120 @@
+''' <summary>
+''' メニュー：各業務の画面・プログラムを起動する
+''' </summary>
+Public Class frmSLY0000_MENU
+
+    Private Const CN_APPNAME As String = "給与君"
+
+    Private Structure STRUCT_LOCAL
+        Dim strConnectionString As String
+        Dim int会社CD As Integer
+        Dim int起動MODE As cls_SLY会社.EN_起動MODE
+    End Structure
+
+    Private m_Local As STRUCT_LOCAL
+    Private m_clsICF As New cls_PelnotraCommonFunction
+    Private m_cls会社 As New cls_SLY会社
+
+    Private Sub frmSLY0000_MENU_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        m_Local.strConnectionString = Configuration.ConfigurationManager.ConnectionStrings("Salary").ConnectionString
+        m_Local.int会社CD = 0
+        m_Local.int起動MODE = cls_SLY会社.EN_起動MODE.通常版
+        m_clsICF.ConectionString = m_Local.strConnectionString
+        m_cls会社.ConnectionString = m_Local.strConnectionString
+
+        num_年.Value = Now.AddMonths(-1).Year
+        num_月.Value = Now.AddMonths(-1).Month
+    End Sub
+
+    '起動パラメータ（起動MODE → 起動PARAM の数字）
+    Private ReadOnly Property 起動PARAM() As String
+        Get
+            Return CInt(m_cls会社.Get_起動PARAM(m_Local.int起動MODE)).ToString
+        End Get
+    End Property
+
+    Private Sub btn_給与入力_Click(sender As Object, e As EventArgs) Handles btn_給与入力.Click
+        Dim frm As New frmSLY0100_給与入力
+        frm.ShowDialog()
+    End Sub
+
+    Private Sub btn_給与基本設定_Click(sender As Object, e As EventArgs) Handles btn_給与基本設定.Click
+        Dim frm As New frmSLY0910_給与基本設定
+        With frm
+            .ConectionString = m_Local.strConnectionString
+            .会社CD = m_Local.int会社CD
+            .給与年 = New DateTime(num_年.Value, 1, 1)
+            .ShowDialog()
+        End With
+    End Sub
+
+    Private Sub btn_給与賞与項目設定_Click(sender As Object, e As EventArgs) Handles btn_給与賞与項目設定.Click
+        Dim frm As New frmSLY0911_給与賞与項目設定
+        With frm
+            .ConectionString = m_Local.strConnectionString
+            .会社CD = m_Local.int会社CD
+            .AppName = CN_APPNAME
+            .起動MODE = m_Local.int起動MODE
+            .ShowDialog()
+        End With
+    End Sub
+
+    Private Sub btn_給与入力確認_Click(sender As Object, e As EventArgs) Handles btn_給与入力確認.Click
+        Dim frm As New frmSLY0011_給与入力確認
+        With frm
+            .ConnectionString = m_Local.strConnectionString
+            .会社CD = m_Local.int会社CD
+            .年月 = num_年.Value * 100 + num_月.Value
+            .給与名 = num_年.Value & "年" & num_月.Value & "月 給与"
+            .ShowDialog()
+        End With
+    End Sub
+
+    Private Sub btn_DATA出力_Click(sender As Object, e As EventArgs) Handles btn_DATA出力.Click
+        Dim frm As New frmSLY0700_DATA出力
+        With frm
+            .ConectionString = m_Local.strConnectionString
+            .会社CD = m_Local.int会社CD
+            .調整年度 = num_年.Value
+            .ShowDialog()
+        End With
+    End Sub
+
+    Private Sub btn_MN扶養_Click(sender As Object, e As EventArgs) Handles btn_MN扶養.Click
+        Dim frm As New frmSLY0010_MN扶養
+        With frm
+            .ConnectionString = m_Local.strConnectionString
+            .会社CD = m_Local.int会社CD
+            .社員No = num_社員No.Value
+            .ShowDialog()
+        End With
+    End Sub
+
+    Private Sub btn_従業員_Click(sender As Object, e As EventArgs) Handles btn_従業員.Click
+        m_clsICF.Exec_pg(IO.Path.Combine(m_clsICF.AppPath, "SLY9100_StaffMaster.exe"), 起動PARAM)
+    End Sub
+
+    Private Sub btn_会社情報_Click(sender As Object, e As EventArgs) Handles btn_会社情報.Click
+        m_clsICF.Exec_pg(IO.Path.Combine(m_clsICF.AppPath, "SLY9000_CompanyMaster.exe"))
+    End Sub
+
+    Private Sub btn_保険率_Click(sender As Object, e As EventArgs) Handles btn_保険率.Click
+        m_clsICF.Exec_pg(IO.Path.Combine(m_clsICF.AppPath, "SLY9200_HokenMaster.exe"), 起動PARAM)
+    End Sub
+
+    Private Sub btn_年末調整入力_Click(sender As Object, e As EventArgs) Handles btn_年末調整入力.Click
+        m_clsICF.Exec_pg(IO.Path.Combine(m_clsICF.AppPath, "SLY0200_NenmatuNyuryoku.exe"), 起動PARAM & (num_年.Value * 100 + num_月.Value))
+    End Sub
+
+    Private Sub btn_年末調整印刷_Click(sender As Object, e As EventArgs) Handles btn_年末調整印刷.Click
+        m_clsICF.Exec_pg(IO.Path.Combine(m_clsICF.AppPath, "SLY0600_NenmatuInsatu.exe"), num_年.Value.ToString)
+    End Sub
+
+#Region "帳票（賃金台帳 0550/0551、金種一覧 0560、銀行振込一覧 0561）"
+#End Region
+
+    Private Sub btn_閉じる_Click(sender As Object, e As EventArgs) Handles btn_閉じる.Click
+        Me.Close()
+    End Sub
+
+End Class
