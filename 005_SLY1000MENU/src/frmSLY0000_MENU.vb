@@ -34,8 +34,13 @@ Public Class frmSLY0000_MENU
     End Property
 
     Private Sub btn_給与入力_Click(sender As Object, e As EventArgs) Handles btn_給与入力.Click
+        '給与種別選択（frmSLY0101）は給与入力のLoadで開く
         Dim frm As New frmSLY0100_給与入力
-        frm.ShowDialog()
+        With frm
+            .ConectionString = m_Local.strConnectionString
+            .会社CD = m_Local.int会社CD
+            .ShowDialog()
+        End With
     End Sub
 
     Private Sub btn_給与基本設定_Click(sender As Object, e As EventArgs) Handles btn_給与基本設定.Click
