@@ -22,9 +22,54 @@ Public Class frmSLY0000_MENU
         m_clsICF.ConectionString = m_Local.strConnectionString
         m_cls会社.ConnectionString = m_Local.strConnectionString
 
+        '会社情報が無い（初回起動）時はデータベースを構築する
+        If Is会社() = False AndAlso Make_DB() = False Then
+            Me.Close()
+            Exit Sub
+        End If
+
         num_年.Value = Now.AddMonths(-1).Year
         num_月.Value = Now.AddMonths(-1).Month
     End Sub
+
+    Private Function Is会社() As Boolean
+        Try
+            Return m_cls会社.Read(m_Local.int会社CD)
+        Catch ex As Exception
+            Return False
+        End Try
+    End Function
+
+    'データベース確認 → 新規作成（bin\Salary.sql）→ ようこそ
+    Private Function Make_DB() As Boolean
+        Dim frmDB As New frmSLY0007_DB確認
+        If frmDB.ShowDialog() <> DialogResult.OK OrElse frmDB.MODE <> frmSLY0007_DB確認.EN_DBMODE.e新規作成 Then Return False
+
+        Dim frmStart As New frmStartUP
+        frmStart.ProgressBar1.Visible = True
+        frmStart.Timer1.Enabled = True
+        frmStart.Show()
+        Dim strDDL As String = IO.File.ReadAllText(IO.Path.Combine(m_clsICF.AppPath, "Salary.sql"))
+        Dim tsk As Task = Task.Run(Sub()
+                                       For Each strSQL As String In Text.RegularExpressions.Regex.Split(strDDL, "^\s*GO\s*$", Text.RegularExpressions.RegexOptions.Multiline Or Text.RegularExpressions.RegexOptions.IgnoreCase)
+                                           If strSQL.Trim <> "" Then m_clsICF.ExecQuery(strSQL)
+                                       Next
+                                   End Sub)
+        Do Until tsk.IsCompleted
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        Loop
+        frmStart.Close()
+        If tsk.IsFaulted Then
+            MsgBox(tsk.Exception.InnerException.Message, MsgBoxStyle.Critical, "起動エラー")
+            Return False
+        End If
+
+        Dim frmWelcome As New frmSC_COPY9003_ようこそ
+        frmWelcome.MODE = frmSC_COPY9003_ようこそ.EN_MODE.e新規または更新
+        frmWelcome.ShowDialog()
+        Return True
+    End Function
 
     '起動パラメータ（起動MODE → 起動PARAM の数字）
     Private ReadOnly Property 起動PARAM() As String
