@@ -51,7 +51,7 @@ Public Class frmSLY0000_MENU
         frmStart.Show()
         Dim strDDL As String = IO.File.ReadAllText(IO.Path.Combine(m_clsICF.AppPath, "Salary.sql"))
         Dim tsk As Task = Task.Run(Sub()
-                                       For Each strSQL As String In Text.RegularExpressions.Regex.Split(strDDL, "^\s*GO\s*$", Text.RegularExpressions.RegexOptions.Multiline Or Text.RegularExpressions.RegexOptions.IgnoreCase)
+                                       For Each strSQL As String In System.Text.RegularExpressions.Regex.Split(strDDL, "^\s*GO\s*$", System.Text.RegularExpressions.RegexOptions.Multiline Or System.Text.RegularExpressions.RegexOptions.IgnoreCase)
                                            If strSQL.Trim <> "" Then m_clsICF.ExecQuery(strSQL)
                                        Next
                                    End Sub)
