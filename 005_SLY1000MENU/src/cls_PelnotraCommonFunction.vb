@@ -87,8 +87,6 @@ Friend Class cls_PelnotraCommonFunction
         Dim gregion As New System.Drawing.Region(gpath)
 
         lbl.Region = gregion
-
-        gregion.Dispose()
     End Sub
 
     '=================================================================================================================================================
