@@ -91,8 +91,6 @@ Friend Class cls_PelnotraCommonFunction
         Dim gregion As New System.Drawing.Region(gpath)
 
         lbl.Region = gregion
-
-        gregion.Dispose()
     End Sub
 
     '=================================================================================================================================================
