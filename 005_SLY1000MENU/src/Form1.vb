@@ -78,6 +78,7 @@ Partial Public Class frmSLY0100_給与入力
                     txt_所得税減税額.Visible = True
                     txt_定額減税残額.Visible = True
 
+                    Set_定額減税(int社員No)
                     m_Local.bln定額減税対象者 = True        '対象者
                 End If
             End If
