@@ -71,6 +71,9 @@ Public Module rptPrint
         Dim ds As New DataSet
         ds.Tables.Add(Get_給与DataTable(strCN, int会社CD, int印刷年 * 100 + 1, int印刷年 * 100 + 99, -1, int社員No))
         rpt.DS = ds
+        ' 明細は DS から 1 ページに組むので、データソースは社員の 1 行（社員No・氏名）だけ（無ければ NoData）
+        Dim dt社員 As DataTable = ds.Tables(0).DefaultView.ToTable(True, "社員No", "氏名")
+        rpt.DataSource = dt社員
         Return Show_Report(rpt, "rptSLY0550")
     End Function
 
