@@ -70,6 +70,7 @@ Module mdlPrinter
     System.Management.ManagementObjectSearcher( _
     "Select * from Win32_Printer")
 
+        Try
         For Each objPrtInf As System.Management.ManagementObject In objSearcher.Get()
             typP.str種類 = objPrtInf("Name").ToString
             typP.str場所 = objPrtInf("PortName").ToString
@@ -83,6 +84,10 @@ Module mdlPrinter
                 Exit For
             End If
         Next
+        Catch ex As NotImplementedException
+            ' Mono has no WMI: only the printer's name is known here.
+            typP.str種類 = strPrinter
+        End Try
         Return typP
     End Function
     '

@@ -6,6 +6,7 @@ Public Class rptPreview
 
     Private m_rpt As GrapeCity.ActiveReports.SectionReport
     Private m_clsMargin As New MarginSettingWindow
+    Private m_strReportID As String
     Friend WithEvents arv_プレビュー As New GrapeCity.ActiveReports.Viewer.Win.Viewer
     Friend WithEvents tls_印刷 As New ToolStrip
     Friend WithEvents btn_印刷 As New ToolStripButton("印刷")
@@ -16,6 +17,7 @@ Public Class rptPreview
     ''' </summary>
     Public Sub New(ByVal rpt As GrapeCity.ActiveReports.SectionReport, ByVal strReportID As String)
         m_rpt = rpt
+        m_strReportID = strReportID
         Dim strPath As String = Environ("SystemDrive") & "\pellalin\給与\"
         Call New cls_PelnotraCommonFunction().IsFileFolder(strPath)
         m_clsMargin.FilePath = strPath
@@ -86,6 +88,14 @@ Public Class rptPreview
             End With
             dlg.Dispose()
         End If
+        With doc.Printer.PrinterSettings
+            If .PrintToFile AndAlso String.IsNullOrEmpty(.PrintFileName) Then
+                Dim sfd As New SaveFileDialog
+                sfd.FileName = m_strReportID
+                If sfd.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+                .PrintFileName = sfd.FileName
+            End If
+        End With
         doc.Print()
     End Sub
 
