@@ -4,7 +4,19 @@ Partial Public Class SLY9200_保険率所得税率マスタ
 #Region "Structureの定義"
 
 #Region "パラメータSTRUCT"
+    Private Structure STRUCT_LOCAL
+        Dim strConnectionString As String
+        Dim blnDataLoad As Boolean
+        Dim blnChangeFlg As Boolean
+        Dim blnVisibleMode As Boolean
+    End Structure
 
+    Private Enum EN_表No
+        保険料率表 = 0
+        所得税別表第2 = 2
+        所得税別表第4 = 4
+        所得税別表第5 = 5
+    End Enum
 #End Region
 
 #End Region
