@@ -53,13 +53,13 @@ Partial Public Class SLY9200_保険率所得税率マスタ
         ' shows a window.
         Me.Visible = False
 
-        ' The first three characters of the system directory give its drive root:
+        ' The system drive gives the drive root:
         ' "C:\Windows\system32" gives "C:\", so the database is "C:\pellalin\給与\Salary.mdb".
-        Dim DRV As String = System.Environment.SystemDirectory.Substring(0, 3) ' DRV Driveを取得 
+        Dim DRV As String = Environ("SystemDrive") & "\" ' DRV Driveを取得 
         Dim PH As String = DRV & "pellalin" + "\" + "給与"
         Dim vLIB As String = PH + "\" + CN_MDB
-        ' Fills the %PATH% placeholder. The log object uses the same database connection.
-        m_Local.strConnectionString = CN_CONNECTION.Replace("%PATH%", vLIB)
+        ' The Salary connection string of the .config when present, else %PATH% filled in. The log object uses the same database connection.
+        m_Local.strConnectionString = If(Configuration.ConfigurationManager.ConnectionStrings("Salary")?.ConnectionString, CN_CONNECTION.Replace("%PATH%", vLIB))
         m_clsLog.ConnectionString = m_Local.strConnectionString
 
         Text = Text & " - " & CN_APPNAME

@@ -240,11 +240,12 @@ namespace FarPoint.Win.Spread
         {
             public int RowCount, ColumnCount;
             public readonly List<string> ColumnLabels = new List<string>();
+            public readonly List<float> ColumnWidths = new List<float>();
             public readonly List<Tuple<int, int, string>> Values = new List<Tuple<int, int, string>>();
         }
 
         /// <summary>
-        /// "rows,columns" then optional parts separated by '|': "H:label,label,…" (column header labels),
+        /// "rows,columns" then optional parts separated by '|': "H:label,label,…" (column header labels), "W:width,…" (column widths),
         /// "R&lt;n&gt;:v,v,…" (row n from column 0), "C&lt;n&gt;:v,v,…" (column n from row 0); an empty item leaves the cell empty.
         /// </summary>
         public class DocumentModelsConverter : TypeConverter
@@ -264,6 +265,7 @@ namespace FarPoint.Win.Spread
                     string key = parts[i].Substring(0, colon).Trim();
                     var items = parts[i].Substring(colon + 1).Split(',');
                     if (key == "H") m.ColumnLabels.AddRange(items);
+                    else if (key == "W") foreach (var w in items) m.ColumnWidths.Add(float.Parse(w, CultureInfo.InvariantCulture));
                     else
                     {
                         int n = int.Parse(key.Substring(1), CultureInfo.InvariantCulture);
@@ -351,6 +353,7 @@ namespace FarPoint.Win.Spread
                 RowCount = value.RowCount;
                 ColumnCount = value.ColumnCount;
                 for (int c = 0; c < value.ColumnLabels.Count; c++) if (value.ColumnLabels[c].Length > 0) ColumnAt(c).Label = value.ColumnLabels[c];
+                for (int c = 0; c < value.ColumnWidths.Count; c++) ColumnAt(c).Width = value.ColumnWidths[c];
                 foreach (var v in value.Values) CellAt(v.Item1, v.Item2, true).Value = v.Item3;
                 initDepth--;
                 Changed();
@@ -400,7 +403,10 @@ namespace FarPoint.Win.Spread
         public void AddSpanCell(int row, int column, int rowCount, int columnCount) { spans[((long)row << 32) | (uint)column] = new System.Drawing.Size(columnCount, rowCount); Repaint(); }
         public void RemoveSpanCell(int row, int column) { spans.Remove(((long)row << 32) | (uint)column); Repaint(); }
 
-        internal System.Drawing.Size? SpanAt(int r, int c) => spans.TryGetValue(((long)r << 32) | (uint)c, out var s) ? s : (System.Drawing.Size?)null;
+        internal IEnumerable<KeyValuePair<System.Drawing.Point, System.Drawing.Size>> Spans()
+        {
+            foreach (var kv in spans) yield return new KeyValuePair<System.Drawing.Point, System.Drawing.Size>(new System.Drawing.Point((int)(kv.Key & 0xffffffff), (int)(kv.Key >> 32)), kv.Value);
+        }
         internal System.Drawing.Point? CoveredBy(int r, int c)
         {
             foreach (var kv in spans)

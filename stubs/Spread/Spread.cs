@@ -209,26 +209,37 @@ namespace FarPoint.Win.Spread
             return (DataGridViewContentAlignment)(1 << (row * 4 + col));
         }
 
-        // Spanned cells: the anchor paints the whole span, the covered cells paint nothing.
+        // Spanned cells: the covered cells paint nothing, the anchor's span is drawn over them in OnPaint.
         protected override void OnCellPainting(DataGridViewCellPaintingEventArgs e)
         {
             if (active == null) { base.OnCellPainting(e); return; }
             if (e.RowIndex == -1 && e.ColumnIndex >= 0) { e.Handled = true; return; } // drawn in OnPaint
-            if (e.RowIndex < 0 || e.ColumnIndex < 0) { base.OnCellPainting(e); return; }
-            if (active.CoveredBy(e.RowIndex, e.ColumnIndex) != null) { e.Handled = true; return; }
-            var span = active.SpanAt(e.RowIndex, e.ColumnIndex);
-            if (span == null || span.Value.Width <= 1) { base.OnCellPainting(e); return; }
-            var rect = e.CellBounds;
-            for (int c = e.ColumnIndex + 1; c < e.ColumnIndex + span.Value.Width && c < ColumnCount; c++) if (Columns[c].Visible) rect.Width += Columns[c].Width;
-            var clip = e.Graphics.Clip;
-            e.Graphics.SetClip(rect);
-            var style = e.CellStyle;
-            bool sel = Rows[e.RowIndex].Cells[e.ColumnIndex].Selected;
-            using (var b = new SolidBrush(sel ? style.SelectionBackColor : style.BackColor)) e.Graphics.FillRectangle(b, rect);
-            using (var p = new Pen(GridColor)) e.Graphics.DrawRectangle(p, rect.X - 1, rect.Y - 1, rect.Width, rect.Height);
-            TextRenderer.DrawText(e.Graphics, Convert.ToString(e.FormattedValue), style.Font ?? Font, Rectangle.Inflate(rect, -2, 0), style.ForeColor, Flags(style.Alignment));
-            e.Graphics.Clip = clip;
-            e.Handled = true;
+            if (e.RowIndex >= 0 && e.ColumnIndex >= 0 && active.CoveredBy(e.RowIndex, e.ColumnIndex) != null) { e.Handled = true; return; }
+            base.OnCellPainting(e);
+        }
+
+        void PaintSpans(Graphics g)
+        {
+            foreach (var sp in active.Spans())
+            {
+                int r = sp.Key.Y, c0 = sp.Key.X;
+                if (r >= RowCount || c0 >= ColumnCount || !Rows[r].Visible) continue;
+                Rectangle rect = Rectangle.Empty;
+                for (int c = c0; c < c0 + sp.Value.Width && c < ColumnCount; c++)
+                {
+                    var cr = GetCellDisplayRectangle(c, r, false);
+                    if (cr.Width > 0) rect = rect.IsEmpty ? cr : Rectangle.Union(rect, cr);
+                }
+                if (rect.IsEmpty) continue;
+                var cell = this[c0, r];
+                var style = cell.InheritedStyle;
+                var fe = new DataGridViewCellFormattingEventArgs(c0, r, active.GetText(r, c0), typeof(string), style.Clone());
+                OnCellFormatting(fe);
+                bool sel = cell.Selected;
+                using (var b = new SolidBrush(sel ? fe.CellStyle.SelectionBackColor : fe.CellStyle.BackColor)) g.FillRectangle(b, rect.X, rect.Y, rect.Width - 1, rect.Height - 1);
+                using (var p = new Pen(GridColor)) { g.DrawLine(p, rect.Right - 1, rect.Y, rect.Right - 1, rect.Bottom - 1); g.DrawLine(p, rect.X, rect.Bottom - 1, rect.Right - 1, rect.Bottom - 1); }
+                TextRenderer.DrawText(g, Convert.ToString(fe.Value), fe.CellStyle.Font ?? Font, Rectangle.Inflate(rect, -2, 0), sel ? fe.CellStyle.SelectionForeColor : fe.CellStyle.ForeColor, Flags(fe.CellStyle.Alignment));
+            }
         }
 
         static TextFormatFlags Flags(DataGridViewContentAlignment a)
@@ -244,7 +255,9 @@ namespace FarPoint.Win.Spread
         protected override void OnPaint(PaintEventArgs e)
         {
             base.OnPaint(e);
-            if (active == null || !ColumnHeadersVisible) return;
+            if (active == null) return;
+            PaintSpans(e.Graphics);
+            if (!ColumnHeadersVisible) return;
             var h = active.ColumnHeader;
             int x0 = RowHeadersVisible ? RowHeadersWidth : 0;
             var xs = new int[ColumnCount + 1];
