@@ -1,6 +1,7 @@
 // Stands in for Microsoft SQL Server: a TDS listener on 127.0.0.1 that keeps the data in a SQLite file
 // (Mono.Data.Sqlite) and turns the T-SQL the suite sends into SQLite's dialect (see Dialect.cs).
 // Usage: mono SqlServerStandIn.exe [port (default 1433, 0 = any free port)] [data file (default Salary.sqlite beside the exe)]
+//        [stdin: stop when standard input closes, i.e. when the process that started it ends]
 using System;
 using System.IO;
 using System.Net;
@@ -27,6 +28,8 @@ namespace SqlServerStandIn
             listener.Start();
             Console.WriteLine("listening on 127.0.0.1:" + ((IPEndPoint)listener.LocalEndpoint).Port + " data " + Path.GetFullPath(file));
             Console.Out.Flush();
+            if (args.Length > 2 && args[2] == "stdin")
+                new Thread(() => { Console.In.ReadToEnd(); Environment.Exit(0); }) { IsBackground = true }.Start();
             while (true)
             {
                 TcpClient client = listener.AcceptTcpClient();

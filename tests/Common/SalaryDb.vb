@@ -22,9 +22,11 @@ Public Class SalaryDb
             Environment.SetEnvironmentVariable("SystemDrive", m_Folder)
         End If
 
-        Dim psi As New ProcessStartInfo("mono", """" & IO.Path.Combine(strBin, "SqlServerStandIn.exe") & """ 0 """ & IO.Path.Combine(m_Folder, "Salary.sqlite") & """")
+        Dim psi As New ProcessStartInfo("mono", """" & IO.Path.Combine(strBin, "SqlServerStandIn.exe") & """ 0 """ & IO.Path.Combine(m_Folder, "Salary.sqlite") & """ stdin")
         psi.UseShellExecute = False
         psi.RedirectStandardOutput = True
+        ' the stand-in stops when this pipe closes, so a test run that ends abruptly leaves no server behind
+        psi.RedirectStandardInput = True
         m_Process = Process.Start(psi)
         Dim strLine As String = m_Process.StandardOutput.ReadLine()
         If strLine Is Nothing OrElse Not strLine.StartsWith("listening on 127.0.0.1:") Then
