@@ -1,7 +1,7 @@
 // Stands in for Microsoft SQL Server: turns the T-SQL (and the Access-style expressions) the suite sends into
 // SQLite. Only what the suite's SQL uses: statements split at ';' and GO lines, N'..' literals, [names],
 // TOP n -> LIMIT n, ISNULL(a,b) -> IFNULL(a,b), Access IsNull(x) -> (x IS NULL), switch(c1,v1,...) -> CASE,
-// string '+' -> '||' where an operand is text (literal or text column), LEN(x), nvarchar(max), CLUSTERED,
+// string '+' -> '||' where one operand is text (literal, text column, CAST(.. AS varchar)) and the other no number, LEN(x), nvarchar(max), CLUSTERED,
 // ON [PRIMARY], BEGIN/COMMIT/ROLLBACK TRAN[SACTION]. IIF and TRUE/FALSE are SQLite's own.
 using System;
 using System.Collections.Generic;
@@ -318,18 +318,40 @@ namespace SqlServerStandIn
                 else if (tok.Is("+"))
                 {
                     if (types == null) types = ColumnTypes(db);
-                    if (IsText(t, Prev(t, i), true, types) || IsText(t, Next(t, i), false, types)) tok.Text = "||";
+                    int l = OperandType(t, Prev(t, i), true, types), r = OperandType(t, Next(t, i), false, types);
+                    if ((l == 1 && r != 2) || (r == 1 && l != 2)) tok.Text = "||";
                 }
             }
         }
 
-        // Whether the operand next to a '+' is text: a literal, or a column declared as text.
-        static bool IsText(List<Tok> t, int i, bool left, Dictionary<string, string> types)
+        // The type of the operand next to a '+': 1 text (a literal, a text column, CAST(.. AS varchar)), 2 number, 0 unknown.
+        // As in T-SQL, '+' joins strings only when neither side is a number.
+        static int OperandType(List<Tok> t, int i, bool left, Dictionary<string, string> types)
         {
-            if (i < 0) return false;
-            if (t[i].Kind == K.Str) return true;
-            if (t[i].Is("||")) return true;
-            if (t[i].Kind != K.Ident) return false;
+            if (i < 0) return 0;
+            if (t[i].Kind == K.Str || t[i].Is("||")) return 1;
+            if (t[i].Kind == K.Num) return 2;
+            int open = -1;
+            if (left && t[i].Is(")"))
+            {
+                for (int j = i, depth = 0; j >= 0; j--)
+                {
+                    if (t[j].Is(")")) depth++;
+                    else if (t[j].Is("(") && --depth == 0) { open = j; break; }
+                }
+                open = open > 0 ? Prev(t, open) : -1;
+            }
+            else if (!left) open = i;
+            if (open >= 0 && t[open].Is("CAST"))
+            {
+                int o = Next(t, open);
+                if (o < 0 || !t[o].Is("(")) return 0;
+                int c = Close(t, o);
+                for (int j = o + 1; j < c; j++)
+                    if (t[j].Kind == K.Ident && t[Prev(t, j)].Is("AS")) return IsTextType(t[j].Text) ? 1 : 2;
+                return 0;
+            }
+            if (t[i].Kind != K.Ident) return 0;
             string name = t[i].Text.Trim('"');
             if (!left)
             {
@@ -341,7 +363,8 @@ namespace SqlServerStandIn
                     if (c > 0 && t[c].Kind == K.Ident) name = t[c].Text.Trim('"');
                 }
             }
-            return types.TryGetValue(name, out string decl) && IsTextType(decl);
+            if (!types.TryGetValue(name, out string decl)) return 0;
+            return IsTextType(decl) ? 1 : 2;
         }
 
         static bool IsTextType(string decl)
