@@ -11,7 +11,9 @@ Partial Public Class frmSLY0100_給与入力
         Dim cls As String = Environ("SystemDrive") & "\"
         Dim str_path = cls + "pellalin\給与"
         Dim str_name = "\Salary.mdb"
-        ' The menu hands the connection string on through ConectionString; standing alone, the setting or the Jet file.
+        ' The menu hands the connection string (and 会社CD, start mode) on through the properties; standing alone,
+        ' the setting or the Jet file, and the arguments of the command line.
+        Dim bln呼出 As Boolean = Not String.IsNullOrEmpty(m_Local.strConnectionString)
         If String.IsNullOrEmpty(m_Local.strConnectionString) Then m_Local.strConnectionString = If(Configuration.ConfigurationManager.ConnectionStrings("Salary")?.ConnectionString, CN_CONNECTION.Replace("%PATH%", str_path + str_name))
 
         ' すでに起動されている給与入力の数を取得
@@ -53,7 +55,7 @@ Partial Public Class frmSLY0100_給与入力
 
         Dim frmSelectDialog As frmSLY0101_給与種別選択
 
-        If My.Application.CommandLineArgs.Count >= 1 Then
+        If My.Application.CommandLineArgs.Count >= 1 AndAlso Not bln呼出 Then
             'パラメータあり
             If My.Application.CommandLineArgs(0).Length >= 7 Then
                 m_Local.int給与年 = CInt(My.Application.CommandLineArgs(0).Substring(0, 4))
@@ -72,7 +74,7 @@ Partial Public Class frmSLY0100_給与入力
             m_Local.int給与月 = System.DateTime.Now.AddMonths(-1).ToString("MM")
             m_Local.int給与種別 = EN_給与種別.en給与
             '起動パラメータ追加
-            m_Local.enm起動 = cls_SLY会社.EN_起動PARAM.通常版
+            If Not bln呼出 Then m_Local.enm起動 = cls_SLY会社.EN_起動PARAM.通常版
         End If
 
         ' The dialog always overrides the year, month and type, and also supplies the payment date

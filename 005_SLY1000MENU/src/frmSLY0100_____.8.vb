@@ -15,6 +15,13 @@ Partial Public Class frmSLY0100_給与入力
             m_Local.int会社CD = value
         End Set
     End Property
+
+    ''' <summary>起動区分（呼び出し元から）</summary>
+    Public WriteOnly Property 起動PARAM As cls_SLY会社.EN_起動PARAM
+        Set(value As cls_SLY会社.EN_起動PARAM)
+            m_Local.enm起動 = value
+        End Set
+    End Property
 #End Region
 
     ''' <summary>閉じる前に変更の登録を確認する</summary>
