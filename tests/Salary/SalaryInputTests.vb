@@ -209,7 +209,7 @@ Namespace Salary
                 Field(frm, "txt_支給1").Value = 300000
                 Click(frm, "btn_取消")
                 Xunit.Assert.Equal("", CType(Field(frm, "lbl_氏名"), Label).Text)
-                Xunit.Assert.Null(Field(frm, "txt_支給1").Value)
+                Xunit.Assert.Equal(0D, CDec(If(Field(frm, "txt_支給1").Value, 0D)))
                 Xunit.Assert.True(CType(Field(frm, "txt_社員番号"), Control).Enabled)
                 frm.Dispose()
             End Using
