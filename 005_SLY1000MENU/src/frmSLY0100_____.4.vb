@@ -69,10 +69,12 @@ Partial Public Class frmSLY0100_給与入力
                 m_Local.enm起動 = CInt(My.Application.CommandLineArgs(0).Substring(7, 1))
             End If
         Else
-            'パラメータなし
-            m_Local.int給与年 = System.DateTime.Now.AddMonths(-1).ToString("yyyy")
-            m_Local.int給与月 = System.DateTime.Now.AddMonths(-1).ToString("MM")
-            m_Local.int給与種別 = EN_給与種別.en給与
+            'パラメータなし（呼び出し元が給与年月・種別を渡した時はそれを使う）
+            If m_Local.int給与年 = 0 Then
+                m_Local.int給与年 = System.DateTime.Now.AddMonths(-1).ToString("yyyy")
+                m_Local.int給与月 = System.DateTime.Now.AddMonths(-1).ToString("MM")
+            End If
+            If Not bln呼出 Then m_Local.int給与種別 = EN_給与種別.en給与
             '起動パラメータ追加
             If Not bln呼出 Then m_Local.enm起動 = cls_SLY会社.EN_起動PARAM.通常版
         End If

@@ -15,7 +15,7 @@ Partial Public Class frmSLY0100_給与入力
 #End Region
 
 #Region "列挙(定数)"
-    Private Enum EN_給与種別
+    Friend Enum EN_給与種別
         en給与 = 0
         en賞与 = 1
     End Enum

@@ -22,6 +22,25 @@ Partial Public Class frmSLY0100_給与入力
             m_Local.enm起動 = value
         End Set
     End Property
+
+    ''' <summary>給与年・給与月・給与種別（呼び出し元から。渡さない時は前月の給与）</summary>
+    Public WriteOnly Property 給与年 As Integer
+        Set(value As Integer)
+            m_Local.int給与年 = value
+        End Set
+    End Property
+
+    Public WriteOnly Property 給与月 As Integer
+        Set(value As Integer)
+            m_Local.int給与月 = value
+        End Set
+    End Property
+
+    Friend WriteOnly Property 給与種別 As EN_給与種別
+        Set(value As EN_給与種別)
+            m_Local.int給与種別 = value
+        End Set
+    End Property
 #End Region
 
     ''' <summary>閉じる前に変更の登録を確認する</summary>

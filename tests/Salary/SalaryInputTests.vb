@@ -25,6 +25,7 @@ Namespace Salary
                 sql.AppendLine("INSERT INTO M_05_給与 (会社CD,給与年,給与月,給与区分,支払日,給与集計期間開始,給与集計期間終了,支払タイトル) VALUES (0," &
                                d.Year & "," & d.Month & ",1," & d.ToString("yyyyMM") & "25," & d.ToString("yyyyMM") & "01," & d.AddMonths(1).AddDays(-1).ToString("yyyyMMdd") & ",'');")
             Next
+            sql.AppendLine("INSERT INTO M_05_給与 (会社CD,給与年,給与月,給与区分,支払日,支払タイトル) VALUES (0," & m_月.Year & ",21,2," & m_月.ToString("yyyyMM") & "10,'');")
             sql.AppendLine("INSERT INTO M_09_社員 (会社CD,社員No,氏名,生年月日,入社日付,源泉所得税CD,配偶者区分CD,配偶者障害区分CD,所得税控除FLG,住民税控除FLG,介護保険控除FLG," &
                            "健康保険有無CD,厚生年金有無CD,雇用保険有無CD,健康保険等級,厚生年金等級,寡婦区分CD,障害者区分CD,勤労学生区分CD,扶養等人数,住民税金額,住民税初回金額,登録日) " &
                            "VALUES (0,1,'山田太郎',19800101,20200401,1,3,99,1,1,1,1,1,1,22,19,99,99,99,1,10000,10000,20200401);")
@@ -53,10 +54,12 @@ Namespace Salary
         End Function
 
         ''' <summary>Opens 給与入力 as the menu does; frmSLY0101 is answered with the month (and what pick does to it).</summary>
-        Private Function Open(db As SalaryDb, Optional pick As Action(Of SLY1000_MENU.frmSLY0101_給与種別選択) = Nothing) As SLY1000_MENU.frmSLY0100_給与入力
+        Private Function Open(db As SalaryDb, Optional pick As Action(Of SLY1000_MENU.frmSLY0101_給与種別選択) = Nothing,
+                              Optional 種別 As SLY1000_MENU.frmSLY0100_給与入力.EN_給与種別 = SLY1000_MENU.frmSLY0100_給与入力.EN_給与種別.en給与) As SLY1000_MENU.frmSLY0100_給与入力
             Dim frm As New SLY1000_MENU.frmSLY0100_給与入力
             frm.ConectionString = db.ConnectionString
             frm.会社CD = 0
+            frm.給与種別 = 種別
             Using New Dialogs(Function(f)
                                   Dim sel = TryCast(f, SLY1000_MENU.frmSLY0101_給与種別選択)
                                   If sel Is Nothing Then Return False
@@ -90,13 +93,14 @@ Namespace Salary
         End Sub
 
         <Xunit.Fact>
-        Public Sub 給与月を選ぶと支払タイトルがM_05に残り入力種別に出る()
+        Public Sub 賞与を選ぶと支払タイトルがM_05に残り入力種別に出る()
             Using db As New SalaryDb
                 Seed(db)
-                Dim slot = If(m_前月.Year = m_月.Year, 2, 1)
-                Dim frm = Open(db, Sub(sel) sel.Controls.Find("txt_タイトル" & slot, True)(0).Text = "前月分")
-                Xunit.Assert.Equal("前月分", Scalar(db, "SELECT 支払タイトル FROM M_05_給与 WHERE 給与年=" & m_月.Year & " AND 給与月=" & m_月.Month))
-                Xunit.Assert.EndsWith("：給与", CType(Field(frm, "btn_入力種別"), Button).Text)
+                Dim frm = Open(db, Sub(sel) sel.Controls.Find("txt_タイトル13", True)(0).Text = "冬季賞与",
+                               SLY1000_MENU.frmSLY0100_給与入力.EN_給与種別.en賞与)
+                Xunit.Assert.Equal("冬季賞与", Scalar(db, "SELECT 支払タイトル FROM M_05_給与 WHERE 給与年=" & m_月.Year & " AND 給与月=21"))
+                Xunit.Assert.EndsWith("：賞与(1)", CType(Field(frm, "btn_入力種別"), Button).Text)
+                Xunit.Assert.StartsWith("賞与入力", frm.Text)
                 frm.Dispose()
             End Using
         End Sub
