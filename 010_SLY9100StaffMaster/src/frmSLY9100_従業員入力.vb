@@ -421,4 +421,68 @@ Partial Public Class frmSLY9100_従業員入力
             Set_2025定減税()
         End If
     End Sub
+
+    '標準報酬の等級表（M_92_計算率：健康保険 種別0・厚生年金 種別2、列No 0 等級・1 月額・2 以上・3 未満）
+    Private Sub btn_等級_Click(sender As Object, e As EventArgs) Handles btn_健康保険_等級.Click, btn_厚生年金_等級.Click
+        Dim dgv As DataGridView = If(sender Is btn_健康保険_等級, dgv_健康保険, dgv_厚生年金)
+        Dim int種別 As Integer = If(sender Is btn_健康保険_等級, cls_ConstData.EN_計算率種別.健康保険率, cls_ConstData.EN_計算率種別.厚生年金)
+        Dim dt As New DataTable
+        Using cn As New SqlClient.SqlConnection
+            If m_clsICF.Get_SqlConnecttion(cn) = False Then Exit Sub
+            Using da As New SqlClient.SqlDataAdapter("SELECT 行No, 列No, 数値 FROM M_92_計算率 WHERE 種別=@種別 AND 列No<=3 AND 適用年月日=" &
+                                                     "(SELECT MAX(適用年月日) FROM M_92_計算率 WHERE 種別=@種別 AND 適用年月日<=@日) ORDER BY 行No, 列No", cn)
+                da.SelectCommand.Parameters.AddWithValue("@種別", int種別)
+                da.SelectCommand.Parameters.AddWithValue("@日", CInt(Now.ToString("yyyyMMdd")))
+                da.Fill(dt)
+            End Using
+        End Using
+        dgv.Rows.Clear()
+        For Each grp In dt.Rows.Cast(Of DataRow).GroupBy(Function(r) CInt(r("行No")))
+            Dim val(3) As Object
+            For Each r As DataRow In grp
+                val(CInt(r("列No"))) = r("数値")
+            Next
+            If Val(val(EN_VSGCOL.等級) & "") > 0 Then dgv.Rows.Add(val)
+        Next
+    End Sub
+
+    Private Sub dgv_等級_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgv_健康保険.CellDoubleClick, dgv_厚生年金.CellDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
+        Dim int等級 As Integer = Val(CType(sender, DataGridView).Rows(e.RowIndex).Cells(EN_VSGCOL.等級).Value & "")
+        If sender Is dgv_健康保険 Then txt_健康保険_等級.Value = int等級 Else txt_厚生年金_等級.Value = int等級
+        m_Local.blnChangeFlg = True
+    End Sub
+
+    '社員番号の変更（従業員・扶養・給与・年末調整・定額減税の社員No）
+    Private Sub btn_社員番号変更_Click(sender As Object, e As EventArgs) Handles btn_社員番号変更.Click
+        If m_Local.intMode <> 1 Then Exit Sub
+        Dim int旧 As Integer = CInt(txt_社員番号.Value)
+        Dim int新 As Integer = Val(InputBox("新しい社員番号（1～999）を入力してください", "社員番号変更 - " & CN_APPNAME, ""))
+        If int新 < 1 OrElse int新 > 999 OrElse int新 = int旧 Then Exit Sub
+        If m_clsICF.GetQueryDataSet("SELECT 社員No FROM M_09_社員 WHERE 会社CD=" & m_Local.int会社CD & " AND 社員No=" & int新, "t_Tmp").Tables(0).Rows.Count > 0 Then
+            MsgBox("社員番号 " & int新 & " は使用されています", MsgBoxStyle.Information, "確認 - " & CN_APPNAME)
+            Exit Sub
+        End If
+        Try
+            Using cn As New SqlClient.SqlConnection
+                If m_clsICF.Get_SqlConnecttion(cn) = False Then Exit Sub
+                Using trn As SqlClient.SqlTransaction = cn.BeginTransaction
+                    For Each strTable As String In {"M_09_社員", "M_10_扶養", "D_10_給与", "D_10_給与_控除", "D_11_年末調整", "D_20_定額減税"}
+                        Using cmd As New SqlClient.SqlCommand("UPDATE " & strTable & " SET 社員No=@新 WHERE 会社CD=@会社CD AND 社員No=@旧", cn, trn)
+                            cmd.Parameters.AddWithValue("@新", int新)
+                            cmd.Parameters.AddWithValue("@旧", int旧)
+                            cmd.Parameters.AddWithValue("@会社CD", m_Local.int会社CD)
+                            cmd.ExecuteNonQuery()
+                        End Using
+                    Next
+                    trn.Commit()
+                End Using
+            End Using
+        Catch ex As Exception
+            MsgBox("社員番号を変更できませんでした" & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, "エラー - " & CN_APPNAME)
+            Exit Sub
+        End Try
+        Set_従業員一覧()
+        Set_従業員(int新)
+    End Sub
 End Class

@@ -2,6 +2,7 @@
 ''' 009 SLY9000_CompanyMaster: the company typed into frmSLY9000_会社情報入力 and saved is what the form shows when it
 ''' opens again, and what the other parts read through cls_SLY会社.
 ''' </summary>
+<Xunit.Collection("MasterPrograms")>
 Public Class CompanyMasterTests
     Implements Xunit.IClassFixture(Of SalaryDb)
 

@@ -4,7 +4,8 @@
 ''' </summary>
 Public Module MasterPrograms
 
-    ''' <summary>Sets connectionStrings "Salary" of this process to the given string.</summary>
+    ''' <summary>Sets connectionStrings "Salary" of this process to the given string (one process-wide setting, so the
+    ''' classes that use it run one after another in the collection "MasterPrograms").</summary>
     Public Sub Set_接続設定(ByVal strConnectionString As String)
         Dim col As Configuration.ConnectionStringSettingsCollection = Configuration.ConfigurationManager.ConnectionStrings
         For Each strField As String In {"_bReadOnly", "readOnly"}

@@ -2,6 +2,7 @@
 ''' 010 SLY9100_StaffMaster: an employee typed into frmSLY9100_従業員入力 with a spouse and dependants saves to M_09_社員 /
 ''' M_10_扶養 and reads back; the 2024 flat-rate tax cut is started (frmSLY9102, D_20_定額減税) and stopped.
 ''' </summary>
+<Xunit.Collection("MasterPrograms")>
 Public Class StaffMasterTests
     Implements Xunit.IClassFixture(Of SalaryDb)
 
@@ -119,5 +120,54 @@ Public Class StaffMasterTests
 
         Xunit.Assert.Contains(msgs, Function(s) s.Contains("解除します"))
         Xunit.Assert.Equal(2, CInt(Query("SELECT 定額減税区分CD FROM M_09_社員 WHERE 会社CD=0 AND 社員No=4").Rows(0)(0)))
+    End Sub
+
+    <Xunit.Fact>
+    Public Sub NumberChangeMovesTheEmployeeAndHisRows()
+        m_Db.Execute("INSERT INTO M_09_社員 (会社CD,社員No,氏名,削除済FLG) VALUES (0,1005,'伊藤',0);" &
+                     "INSERT INTO M_10_扶養 (会社CD,社員No,扶養区分,氏名) VALUES (0,1005,0,'伊藤妻');" &
+                     "INSERT INTO D_20_定額減税 (会社CD,対象年,社員No,定額減税残額) VALUES (0,2024,1005,60000)")
+        Dim frm As SLY9100_StaffMaster.frmSLY9100_従業員入力 = Open(1005)
+        Dim tmr As New Timer With {.Interval = 200}
+        AddHandler tmr.Tick, Sub()
+                                 For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x IsNot frm AndAlso x.Controls.OfType(Of TextBox).Any()).ToList()
+                                     f.Controls.OfType(Of TextBox).First().Text = "5"
+                                     f.Controls.OfType(Of Button).First(Function(b) b.DialogResult = DialogResult.OK).PerformClick()
+                                 Next
+                             End Sub
+        tmr.Start()
+        frm.btn_社員番号変更.PerformClick()
+        tmr.Stop()
+
+        Xunit.Assert.Equal(5D, frm.txt_社員番号.Value)
+        Xunit.Assert.Equal("伊藤妻", frm.txt_配偶者氏名.Text)
+        Xunit.Assert.Equal(0, Query("SELECT * FROM M_09_社員 WHERE 社員No=1005").Rows.Count)
+        Xunit.Assert.Equal(60000D, CDec(Query("SELECT 定額減税残額 FROM D_20_定額減税 WHERE 社員No=5").Rows(0)(0)))
+        frm.Close()
+    End Sub
+
+    <Xunit.Fact>
+    Public Sub GradeChosenFromTheLatestTableSetsTheGrade()
+        ' 厚生年金 (種別 2): grade rows from 行No 2; the older table's grade 9 must not show.
+        m_Db.Execute("INSERT INTO M_92_計算率 (適用年月日,種別,表No,行No,列No,数値) VALUES (20200901,2,0,2,0,9);" &
+                     "INSERT INTO M_92_計算率 (適用年月日,種別,表No,行No,列No,数値) VALUES (20240401,2,0,0,4,18.3);" &
+                     "INSERT INTO M_92_計算率 (適用年月日,種別,表No,行No,列No,数値) VALUES (20240401,2,0,2,0,1);" &
+                     "INSERT INTO M_92_計算率 (適用年月日,種別,表No,行No,列No,数値) VALUES (20240401,2,0,2,1,88000);" &
+                     "INSERT INTO M_92_計算率 (適用年月日,種別,表No,行No,列No,数値) VALUES (20240401,2,0,3,0,2);" &
+                     "INSERT INTO M_92_計算率 (適用年月日,種別,表No,行No,列No,数値) VALUES (20240401,2,0,2,2,0);" &
+                     "INSERT INTO M_92_計算率 (適用年月日,種別,表No,行No,列No,数値) VALUES (20240401,2,0,2,3,93000);" &
+                     "INSERT INTO M_92_計算率 (適用年月日,種別,表No,行No,列No,数値) VALUES (20240401,2,0,3,1,98000);" &
+                     "INSERT INTO M_92_計算率 (適用年月日,種別,表No,行No,列No,数値) VALUES (20240401,2,0,3,2,93000);" &
+                     "INSERT INTO M_92_計算率 (適用年月日,種別,表No,行No,列No,数値) VALUES (20240401,2,0,3,3,101000);" &
+                     "INSERT INTO M_09_社員 (会社CD,社員No,氏名,削除済FLG) VALUES (0,6,'渡辺',0)")
+        Dim frm As SLY9100_StaffMaster.frmSLY9100_従業員入力 = Open(6)
+
+        frm.btn_厚生年金_等級.PerformClick()
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm.dgv_厚生年金, {New DataGridViewCellEventArgs(0, 1)})
+
+        Xunit.Assert.Equal(2, frm.dgv_厚生年金.Rows.Count)
+        Xunit.Assert.Equal(98000D, CDec(frm.dgv_厚生年金.Rows(1).Cells(1).Value))
+        Xunit.Assert.Equal(2D, frm.txt_厚生年金_等級.Value)
+        frm.Close()
     End Sub
 End Class
