@@ -99,7 +99,7 @@ Partial Class frmSLY0011_給与入力確認
         Me.dgv_Info.Name = "dgv_Info"
         Me.dgv_Info.ReadOnly = True
         Me.dgv_Info.RowHeadersVisible = False
-        Me.dgv_Info.RowTemplate.Height = 21
+        Me.dgv_Info.RowTemplate.Height = 28
         Me.dgv_Info.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.dgv_Info.Size = New System.Drawing.Size(559, 510)
         Me.dgv_Info.TabIndex = 92
