@@ -1,0 +1,152 @@
+''' <summary>
+''' 005's salary reports run from their callers (the payslip program SLY0500_kyuyoInsatu, the menu's report
+''' runners in rptPrint) on salary rows of April 2024 and a bonus, and the pages their preview shows.
+''' </summary>
+Public Class ReportsTests
+    Implements Xunit.IClassFixture(Of SalaryDb)
+
+    Private ReadOnly m_db As SalaryDb
+
+    Public Sub New(ByVal db As SalaryDb)
+        m_db = db
+        Dim sql As New Text.StringBuilder
+        sql.AppendLine("DELETE FROM M_01_会社; DELETE FROM M_02_ITEM; DELETE FROM M_05_給与; DELETE FROM M_09_社員; DELETE FROM D_10_給与; DELETE FROM D_10_給与_控除;")
+        sql.AppendLine("INSERT INTO M_01_会社 (会社CD, 会社名称, 住所, 削除済FLG) VALUES (0, N'ペルノトラ商事', N'東京都千代田区1-1', 0);")
+        ' The master holds 20 pay and 20 deduction items, as the item settings save them.
+        For i As Integer = 1 To 20
+            sql.AppendFormat("INSERT INTO M_02_ITEM (ITEM区分, 見出区分, SUB区分, ITEMCD, 名称, 有効FLG, 削除済FLG) VALUES ('SLY_K_SIKYU', 0, 0, {0}, N'{1}', 0, 0), ('SLY_K_KOUJYO', 0, 0, {0}, N'{2}', 0, 0);", i, If(i = 1, "基本給", If(i = 2, "役職手当", "")), If(i = 3, "厚生年金", "")).AppendLine()
+        Next
+        sql.AppendLine("INSERT INTO M_02_ITEM (ITEM区分, 見出区分, SUB区分, ITEMCD, 名称, 有効FLG, 削除済FLG) VALUES ('SLY_K_KEI', 0, 0, 1, N'総支給額', 0, 0), ('SLY_BUSYO', 0, 0, 1, N'総務部', 0, 0);")
+        sql.AppendLine("INSERT INTO M_05_給与 (会社CD, 給与年, 給与月, 給与区分, 支払日, 給与集計期間開始, 給与集計期間終了, 支払タイトル) VALUES (0, 2024, 4, 1, 20240425, 20240321, 20240420, N'令和06年4月勤務分給与'), (0, 2024, 21, 2, 20240710, 0, 0, N'令和06年分賞与');")
+        sql.AppendLine("INSERT INTO M_09_社員 (会社CD, 社員No, 氏名, 性別CD, 部署CD, 銀行名, 支店名, 口座種別CD, 口座番号, 削除済FLG) VALUES (0, 1, N'佐藤一郎', 1, 1, N'みずほ銀行', N'本店', 1, '1234567', 0), (0, 2, N'鈴木花子', 2, 1, NULL, NULL, 0, NULL, 0);")
+        sql.AppendLine("INSERT INTO D_10_給与 (会社CD, 年月, 種別, 社員No, 部署CD, 氏名, 出勤日数, 基本給, 支給2, 総支給金額, 控除合計額, 差引支給額, 銀行1振込額, 現金支給額, 削除済FLG) VALUES")
+        sql.AppendLine(" (0, 202404, 0, 1, 1, N'佐藤一郎', 21, 300000, 20000, 320000, 65500, 254500, 254500, 0, 0),")
+        sql.AppendLine(" (0, 202421, 1, 1, 1, N'佐藤一郎', 0, 500000, 0, 500000, 90000, 410000, 410000, 0, 0),")
+        sql.AppendLine(" (0, 202404, 0, 2, 1, N'鈴木花子', 20, 218000, 0, 218000, 0, 218000, 0, 218000, 0);")
+        sql.AppendLine("INSERT INTO D_10_給与_控除 (会社CD, 年月, 種別, 社員No, 健康保険, 介護保険料, 厚生年金, 所得税, 住民税, 定額減税控除, 定額減税残額) VALUES")
+        sql.AppendLine(" (0, 202404, 0, 1, 17000, 3000, 31000, 7500, 10000, 3000, 27000), (0, 202421, 1, 1, 25000, 4000, 46000, 15000, 0, 0, 0), (0, 202404, 0, 2, 0, 0, 0, 0, 0, 0, 0);")
+        m_db.Execute(sql.ToString)
+    End Sub
+
+    ''' <summary>"name=text" of every text the preview's pages show.</summary>
+    Private Shared Function Shown(ByVal frm As SLY1000_MENU.rptPreview) As List(Of String)
+        Dim lst As List(Of String) = frm.arv_プレビュー.Document.Pages.SelectMany(Function(p) p.Items).Where(Function(it) it.Text IsNot Nothing).Select(Function(it) it.Name & "=" & it.Text).ToList()
+        frm.Close()
+        Return lst
+    End Function
+
+    ''' <summary>
+    ''' Runs the payslip program's Main in a domain of its own whose .config points at the test database, and
+    ''' gives what its preview shows.
+    ''' </summary>
+    Public Class PayslipRun
+        Inherits MarshalByRefObject
+
+        Public Function Run(ByVal strExe As String, ByVal strArg As String) As String()
+            Dim lst As New List(Of String)
+            AddHandler Application.Idle, Sub()
+                                             For Each frm In Application.OpenForms.OfType(Of SLY1000_MENU.rptPreview).ToList()
+                                                 lst.AddRange(Shown(frm))
+                                             Next
+                                         End Sub
+            AppDomain.CurrentDomain.ExecuteAssembly(strExe, {strArg})
+            Return lst.ToArray()
+        End Function
+    End Class
+
+    <Xunit.Fact>
+    Public Sub PayslipProgramShowsTheMonthOfItsArgument()
+        Dim strBin As String = AppDomain.CurrentDomain.BaseDirectory
+        Dim strConfig As String = IO.Path.Combine(IO.Path.GetTempPath(), "payslip_" & Guid.NewGuid().ToString("N") & ".config")
+        IO.File.WriteAllText(strConfig, "<?xml version=""1.0""?><configuration><connectionStrings><add name=""Salary"" connectionString=""" & m_db.ConnectionString & """ /></connectionStrings></configuration>")
+        Dim setup As New AppDomainSetup With {.ApplicationBase = strBin, .ConfigurationFile = strConfig}
+        Dim dom As AppDomain = AppDomain.CreateDomain("SLY0500_kyuyoInsatu", Nothing, setup)
+        Dim runner As PayslipRun = CType(dom.CreateInstanceAndUnwrap(GetType(PayslipRun).Assembly.FullName, GetType(PayslipRun).FullName), PayslipRun)
+
+        ' frmSLY0100's print button: 種別 & 給与年 & Format(給与月, "00") & 社員No.
+        Dim shownTexts As String() = runner.Run(IO.Path.Combine(strBin, "SLY0500_kyuyoInsatu.exe"), 0 & 2024 & Format(4, "00") & 1)
+        AppDomain.Unload(dom)
+        IO.File.Delete(strConfig)
+
+        Xunit.Assert.Contains("TextBox16=300,000", shownTexts)          ' 基本給
+        Xunit.Assert.Contains("lbl_支給2=役職手当", shownTexts)          ' caption from M_02_ITEM
+        Xunit.Assert.Contains("TextBox36=20,000", shownTexts)           ' =健康保険+介護保険料
+        Xunit.Assert.Contains("TextBox43=4,500", shownTexts)            ' =所得税-定額減税控除
+        Xunit.Assert.Contains("txt_定額減税=3,000", shownTexts)          ' shown in a month with a flat tax cut
+        Xunit.Assert.Contains("txt_年月=令和06年4月勤務分給与", shownTexts)
+        Xunit.Assert.Contains("lbl_会社名=ペルノトラ商事", shownTexts)
+        Xunit.Assert.DoesNotContain("TextBox16=500,000", shownTexts)    ' the bonus is another run
+    End Sub
+
+    <Xunit.Fact>
+    Public Sub WageLedgerShowsTheYearOfOneEmployeeWithTotals()
+        Dim shownTexts = Shown(SLY1000_MENU.Print_賃金台帳(m_db.ConnectionString, 0, 2024, 1))
+
+        Xunit.Assert.Contains("txt_氏名=佐藤一郎", shownTexts)
+        Xunit.Assert.Contains("txt_性別=男性", shownTexts)
+        Xunit.Assert.Contains("txt_4月支給1=300,000", shownTexts)
+        Xunit.Assert.Contains("txt_賞与1支給1=500,000", shownTexts)
+        Xunit.Assert.Contains("txt_合計支給1=800,000", shownTexts)
+        ' 320,000 + 500,000 paid; 65,500 + 90,000 deducted (income tax net of the flat tax cut).
+        Xunit.Assert.Contains("txt_支給総合計=820,000", shownTexts)
+        Xunit.Assert.Contains("txt_差引総合計=664,500", shownTexts)
+    End Sub
+
+    <Xunit.Fact>
+    Public Sub MonthlyLedgerListsTheMonthsEmployees()
+        Dim shownTexts = Shown(SLY1000_MENU.Print_社員一覧賃金台帳(m_db.ConnectionString, 0, 2024, 4, 0, 0))
+
+        Xunit.Assert.Contains("lbl_hd11=佐藤一郎(男)", shownTexts)
+        Xunit.Assert.Contains("lbl_hd12=鈴木花子(女)", shownTexts)
+        Xunit.Assert.Contains("txt_Data1=300,000", shownTexts)
+        Xunit.Assert.Contains("txt_合計=518,000", shownTexts)           ' 基本給 of both
+    End Sub
+
+    <Xunit.Fact>
+    Public Sub CashListSplitsCashPayIntoNotesAndCoins()
+        Dim shownTexts = Shown(SLY1000_MENU.Print_現金支給金種一覧表(m_db.ConnectionString, 0, 2024, 4, 0))
+
+        Xunit.Assert.Contains("txt_休出=鈴木花子", shownTexts)
+        Xunit.Assert.DoesNotContain("txt_休出=佐藤一郎", shownTexts)     ' paid by bank only
+        Xunit.Assert.Contains("txt_特休=21", shownTexts)                ' 一万円
+        Xunit.Assert.Contains("txt_有休=1", shownTexts)                 ' 五千円
+        Xunit.Assert.Contains("txt_欠勤=3", shownTexts)                 ' 千円
+        Xunit.Assert.Contains("TextBox24=218,000", shownTexts)
+    End Sub
+
+    <Xunit.Fact>
+    Public Sub BankListShowsTheAccountOfEachTransfer()
+        Dim shownTexts = Shown(SLY1000_MENU.Print_銀行振込一覧表(m_db.ConnectionString, 0, 2024, 4, 0))
+
+        Xunit.Assert.Contains("txt_休出=佐藤一郎", shownTexts)
+        Xunit.Assert.Contains("txt_銀行名=みずほ銀行", shownTexts)
+        Xunit.Assert.Contains("txt_口座種別名=普通", shownTexts)
+        Xunit.Assert.Contains("txt_出勤時間=254,500", shownTexts)
+        Xunit.Assert.DoesNotContain("txt_休出=鈴木花子", shownTexts)     ' paid in cash only
+    End Sub
+
+    ''' <summary>The preview's 印刷 opens Dia_Print; its OK sends the pages to the document's printer.</summary>
+    <Xunit.Fact>
+    Public Sub PrintFromThePreviewWritesThePages()
+        Dim frm = SLY1000_MENU.Print_銀行振込一覧表(m_db.ConnectionString, 0, 2024, 4, 0)
+        Dim doc = frm.arv_プレビュー.Document
+        doc.Name = "rpt_" & Guid.NewGuid().ToString("N")
+        Dim clickOk As New Timer With {.Interval = 300}
+        AddHandler clickOk.Tick, Sub()
+                                     For Each dlg In Application.OpenForms.OfType(Of SLY1000_MENU.Dia_Print).ToList()
+                                         clickOk.Stop()
+                                         dlg.btn_OK.PerformClick()
+                                     Next
+                                 End Sub
+        clickOk.Start()
+        frm.btn_印刷.PerformClick()
+        clickOk.Stop()
+        frm.Close()
+
+        Dim strPrinter As String = If(String.IsNullOrEmpty(doc.Printer.PrinterName), "printer", doc.Printer.PrinterName)
+        Dim strFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "print", strPrinter, doc.Name & "_1.png")
+        Xunit.Assert.True(IO.File.Exists(strFile), strFile)
+        IO.File.Delete(strFile)
+    End Sub
+
+End Class
