@@ -207,13 +207,13 @@ Public Class Dia_PrintMargin
 
         '余白設定
         '横 余白と用紙幅
-        If CType(txtRight.Text, Integer) + CType(txtLeft.Text, Integer) + m_Pageset.PaperSize.Width > m_Pageset.PrintableArea.Width Then
+        If CType(txtRight.Text, Integer) + CType(txtLeft.Text, Integer) + m_Pageset.PrintableArea.Width > m_Pageset.PaperSize.Width Then
             MessageBox.Show("余白が重なるか、または用紙をはみ出します。" & vbCrLf & "余白サイズを入力し直してください。", "余白", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Function
         End If
 
         '縦 余白と用紙高さ
-        If CType(txtTop.Text, Integer) + CType(txtBottm.Text, Integer) + m_Pageset.PaperSize.Height > m_Pageset.PrintableArea.Height Then
+        If CType(txtTop.Text, Integer) + CType(txtBottm.Text, Integer) + m_Pageset.PrintableArea.Height > m_Pageset.PaperSize.Height Then
             MessageBox.Show("余白が重なるか、または用紙をはみ出します。" & vbCrLf & "余白サイズを入力し直してください。", "余白", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Function
         End If

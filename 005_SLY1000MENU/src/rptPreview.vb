@@ -22,6 +22,11 @@ Public Class rptPreview
         Call New cls_PelnotraCommonFunction().IsFileFolder(strPath)
         m_clsMargin.FilePath = strPath
         m_clsMargin.ReportID = strReportID
+        ' 用紙はレポートのもの（1/100 インチ）
+        m_clsMargin.PaperKind = Printing.PaperKind.Custom
+        m_clsMargin.PaerHeight = rpt.PageSettings.PaperHeight * 100
+        m_clsMargin.PaerWidth = rpt.PageSettings.PaperWidth * 100
+        m_clsMargin.LandScape = (rpt.PageSettings.Orientation = GrapeCity.ActiveReports.Document.Section.PageOrientation.Landscape)
         Me.Text = "印刷プレビュー"
         Me.Size = Screen.PrimaryScreen.WorkingArea.Size
         Me.WindowState = FormWindowState.Maximized
