@@ -149,4 +149,30 @@ Public Class ReportsTests
         IO.File.Delete(strFile)
     End Sub
 
+    ''' <summary>The preview's ページ設定 (Dia_PrintMargin, margins in mm) keeps the margins per report and lays the pages out again.</summary>
+    <Xunit.Fact>
+    Public Sub PageSetupKeepsTheMarginsOfTheReport()
+        Dim frm = SLY1000_MENU.Print_銀行振込一覧表(m_db.ConnectionString, 0, 2024, 4, 0)
+        Dim sglLeft As Single = frm.arv_プレビュー.Document.Pages(0).Items.First(Function(it) it.Name = "txt_休出").Bounds.Left
+        Dim clickOk As New Timer With {.Interval = 300}
+        AddHandler clickOk.Tick, Sub()
+                                     For Each dlg In Application.OpenForms.OfType(Of SLY1000_MENU.Dia_PrintMargin).ToList()
+                                         clickOk.Stop()
+                                         dlg.txtLeft.Text = CStr(CInt(dlg.txtLeft.Text) + 50)
+                                         dlg.btnOK.PerformClick()
+                                     Next
+                                 End Sub
+        clickOk.Start()
+        frm.btn_ページ設定.PerformClick()
+        clickOk.Stop()
+        Dim sglMoved As Single = frm.arv_プレビュー.Document.Pages(0).Items.First(Function(it) it.Name = "txt_休出").Bounds.Left
+        frm.Close()
+
+        ' 50 mm more: saved ×10 (1/10 mm), laid out in inches.
+        Xunit.Assert.Equal(sglLeft + 50 / 25.4F, sglMoved, 3)
+        Dim xml As New DataSet
+        xml.ReadXml(IO.Path.Combine(Environment.GetEnvironmentVariable("SystemDrive"), "pellalin", "給与", "PrintSetting.xml"))
+        Xunit.Assert.NotNull(xml.Tables("余白設定").Rows.Find("rptSLY0561"))
+    End Sub
+
 End Class
