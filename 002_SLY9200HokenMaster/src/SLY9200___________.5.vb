@@ -78,8 +78,8 @@ Partial Public Class SLY9200_保険率所得税率マスタ
         Try
             Me.Cursor = Cursors.WaitCursor
             For intKey As Integer = cls_ConstData.EN_計算率種別.健康保険率 To cls_ConstData.EN_計算率種別.雇用保険率
-                If arryCombo(intKey).SelectedItem Is Nothing Then Continue For
-                Dim int適用年月日 As Integer = CType(arryCombo(intKey).SelectedItem, cls_PelnotraCommonFunction.ListItem).Value
+                Dim int適用年月日 As Integer = Get_選択適用年月日(arryCombo(intKey))
+                If int適用年月日 = 0 Then Continue For
                 Select Case intKey
                     Case cls_ConstData.EN_計算率種別.健康保険率
                         Call Calc_保険料(spd_保険1, 4, 6)
@@ -109,8 +109,8 @@ Partial Public Class SLY9200_保険率所得税率マスタ
     Private Sub btn_前回COPY_Click(sender As Object, e As EventArgs) Handles btn_前回COPY.Click
         Dim enm種別 As cls_ConstData.EN_計算率種別 = Get_選択種別()
         Dim cmb As ComboBox = Get_適用年月コンボ(enm種別)
-        If cmb.SelectedItem Is Nothing Then Exit Sub
-        Dim dat適用 As Date = Format(CType(cmb.SelectedItem, cls_PelnotraCommonFunction.ListItem).Value, "0000/00/00")
+        If Get_選択適用年月日(cmb) = 0 Then Exit Sub
+        Dim dat適用 As Date = Format(Get_選択適用年月日(cmb), "0000/00/00")
         m_Local.blnDataLoad = True
         Call Disp_Data(enm種別, CInt(dat適用.AddDays(-1).ToString("yyyyMMdd")), "<=")
         m_Local.blnDataLoad = False
@@ -147,9 +147,9 @@ Partial Public Class SLY9200_保険率所得税率マスタ
     Private Sub btn_削除_Click(sender As Object, e As EventArgs) Handles btn_削除.Click
         Dim enm種別 As cls_ConstData.EN_計算率種別 = Get_選択種別()
         Dim cmb As ComboBox = Get_適用年月コンボ(enm種別)
-        If cmb.SelectedItem Is Nothing Then Exit Sub
+        Dim int適用年月日 As Integer = Get_選択適用年月日(cmb)
+        If int適用年月日 = 0 Then Exit Sub
         If MessageBox.Show(cmb.Text & " の表を削除します。よろしいですか？", "確認", MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Exit Sub
-        Dim int適用年月日 As Integer = CType(cmb.SelectedItem, cls_PelnotraCommonFunction.ListItem).Value
         Call Exec_SQL("DELETE FROM M_92_計算率 WHERE 適用年月日=@適用年月日 AND 種別=@種別", int適用年月日, enm種別)
         Call Exec_SQL("DELETE FROM M_91_計算率適用日付 WHERE 適用年月日=@適用年月日 AND 種別=@種別", int適用年月日, enm種別)
         Call Set_適用年月日(enm種別)
@@ -207,6 +207,15 @@ Partial Public Class SLY9200_保険率所得税率マスタ
         End With
     End Sub
 
+    ''' <summary>
+    ''' 選択中の適用年月日(なければ0)。Mono の ComboBox はキーで選んだ後に SelectedIndex を -1 に戻すことがあるので、そのときは表示中の文字で探す
+    ''' </summary>
+    Private Function Get_選択適用年月日(ByVal cmb As ComboBox) As Integer
+        Dim idx As Integer = IIf(cmb.SelectedIndex >= 0, cmb.SelectedIndex, cmb.FindStringExact(cmb.Text))
+        If idx < 0 Then Return 0
+        Return CType(cmb.Items(idx), cls_PelnotraCommonFunction.ListItem).Value
+    End Function
+
     Private Function Get_選択種別() As cls_ConstData.EN_計算率種別
         If TabControl1.SelectedTab Is 所得税率 Then Return cls_ConstData.EN_計算率種別.所得税率
         If TabControl1.SelectedTab Is 雇用保険率 Then Return cls_ConstData.EN_計算率種別.雇用保険率
@@ -225,9 +234,9 @@ Partial Public Class SLY9200_保険率所得税率マスタ
 
     ''' <summary>健康保険: 各等級の保険料を料率から計算し直し、選択中の適用年月日で登録する(健康保険 起動)</summary>
     Private Sub Save_健康保険()
-        If cmb_適用年月_健康保険.SelectedItem Is Nothing Then Exit Sub
+        If Get_選択適用年月日(cmb_適用年月_健康保険) = 0 Then Exit Sub
         Call Calc_保険料(spd_保険1, 4, 6)
-        Call Save_計算率(cls_ConstData.EN_計算率種別.健康保険率, CType(cmb_適用年月_健康保険.SelectedItem, cls_PelnotraCommonFunction.ListItem).Value)
+        Call Save_計算率(cls_ConstData.EN_計算率種別.健康保険率, Get_選択適用年月日(cmb_適用年月_健康保険))
     End Sub
 
     ''' <summary>シートの値を M_92_計算率 へ(Disp_Data が読む形: 表No, 行No, 列No, 数値/文字列, 型区分CD)</summary>

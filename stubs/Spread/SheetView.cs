@@ -100,7 +100,6 @@ namespace FarPoint.Win.Spread
         CellData First => data(r1, c1, false);
 
         public object Value { get => First?.Value; set => Set(d => d.Value = value); }
-        public string Text => text != null ? text(r1, c1) : Convert.ToString(Value);
         public ICellType CellType { get => First?.CellType; set => Set(d => d.CellType = value); }
         public bool Locked { get => First?.Locked ?? false; set => Set(d => d.Locked = value); }
         public Color BackColor { get => First?.BackColor ?? Color.Empty; set => Set(d => d.BackColor = value); }
@@ -115,7 +114,6 @@ namespace FarPoint.Win.Spread
         readonly Func<int, int, int, int, Cell> make;
         internal Cells(Func<int, int, int, int, Cell> make) { this.make = make; }
         public Cell Get(int row, int column) => make(row, column, row, column);
-        public Cell this[int row, int column] => Get(row, column);
         public Cell this[int row, int column, int row2, int column2] => make(row, column, row2, column2);
     }
 
@@ -148,7 +146,6 @@ namespace FarPoint.Win.Spread
         readonly Action changed;
         internal Column(ColumnData d, Action changed) { D = d; this.changed = changed; }
         public float Width { get => D.Width; set { D.Width = value; changed(); } }
-        public bool Visible { get => D.Visible; set { D.Visible = value; changed(); } }
         public bool Resizable { get => D.Resizable; set => D.Resizable = value; }
         public bool Locked { get => D.Locked ?? false; set { D.Locked = value; changed(); } }
         public string Label { get => D.Label; set { D.Label = value; changed(); } }
@@ -175,7 +172,6 @@ namespace FarPoint.Win.Spread
         internal Columns(Func<int, ColumnData> data, Action changed, ColumnData def) { this.data = data; this.changed = changed; Default = new Column(def, changed); }
         public Column Default { get; }
         public Column Get(int column) => new Column(data(column), changed);
-        public Column this[int column] => Get(column);
     }
 
     public class RowHeader
@@ -340,12 +336,6 @@ namespace FarPoint.Win.Spread
 
         public DocumentModels Models
         {
-            get
-            {
-                var m = new DocumentModels { RowCount = rowCount, ColumnCount = columnCount };
-                foreach (var kv in cells) if (kv.Value.Value != null) m.Values.Add(Tuple.Create((int)(kv.Key >> 32), (int)(kv.Key & 0xffffffff), Convert.ToString(kv.Value.Value)));
-                return m;
-            }
             set
             {
                 if (value == null) return;
@@ -382,7 +372,7 @@ namespace FarPoint.Win.Spread
         public void SetValue(int row, int column, object value) { CellAt(row, column, true).Value = value is DBNull ? null : value; Repaint(); }
 
         /// <summary>The value as its cell type shows it.</summary>
-        public string GetText(int row, int column)
+        internal string GetText(int row, int column)
         {
             var v = GetValue(row, column);
             var t = TypeAt(row, column);

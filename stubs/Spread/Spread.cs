@@ -43,10 +43,8 @@ namespace FarPoint.Win.Spread
 
     public class ChangeEventArgs : EventArgs
     {
-        public SheetView View { get; }
         public int Row { get; }
-        public int Column { get; }
-        public ChangeEventArgs(SheetView view, int row, int column) { View = view; Row = row; Column = column; }
+        public ChangeEventArgs(int row) { Row = row; }
     }
     public delegate void ChangeEventHandler(object sender, ChangeEventArgs e);
 
@@ -134,7 +132,6 @@ namespace FarPoint.Win.Spread
             {
                 var col = s.Columns.Get(c);
                 Columns[c].Width = Math.Max(2, (int)col.Width);
-                Columns[c].Visible = col.Visible;
             }
             int frozen = Math.Min(s.FrozenRowCount, s.RowCount);
             for (int r = 0; r < s.RowCount; r++)
@@ -177,7 +174,7 @@ namespace FarPoint.Win.Spread
             base.OnCellValuePushed(e);
             if (active == null) return;
             active.SetText(e.RowIndex, e.ColumnIndex, Convert.ToString(e.Value, CultureInfo.CurrentCulture) ?? "");
-            Change?.Invoke(this, new ChangeEventArgs(active, e.RowIndex, e.ColumnIndex));
+            Change?.Invoke(this, new ChangeEventArgs(e.RowIndex));
         }
 
         protected override void OnCellBeginEdit(DataGridViewCellCancelEventArgs e)
