@@ -215,7 +215,7 @@ namespace FarPoint.Win.Spread
             }
             return false;
         }
-        public bool Visible { get; set; } = true;
+        internal bool Visible { get; set; } = true;
         public int RowCount
         {
             get => rowCount;
