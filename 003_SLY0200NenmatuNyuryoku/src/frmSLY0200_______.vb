@@ -7,13 +7,13 @@ Partial Public Class frmSLY0200_年末調整入力
     Private Const CN_APPNAME As String = "給与君"
     Private m_Local As STRUCT_LOCAL
 
-    Private m_clsICF As cls_PelnotraCommonFunction
-    Private m_clsINP As cls_InputMAN
-    Private m_cls控除 As cls_控除
+    Private m_clsICF As New cls_PelnotraCommonFunction
+    Private m_clsINP As New cls_InputMAN
+    Private m_cls控除 As New cls_控除
 
-    Private m_cls社員 As cls_従業員
-    Private m_cls会社 As cls_SLY会社
-    Private m_clsSLY As cls_SLY
+    Private m_cls社員 As New cls_従業員
+    Private m_cls会社 As New cls_SLY会社
+    Private m_clsSLY As New cls_SLY
 
     Private components As System.ComponentModel.IContainer
 
@@ -92,7 +92,7 @@ Partial Public Class frmSLY0200_年末調整入力
     Friend WithEvents txt_非課税通勤手当 As GrapeCity.Win.Input.Interop.Number
 
 #Region " 都道府県 "
-    Private Sub btn_年末調整年_Click(sender As Object, e As EventArgs)
+    Private Sub btn_年末調整年_Click(sender As Object, e As EventArgs) Handles btn_年末調整年.Click
         Dim objSEL As New Dlg_SelectBox
         With objSEL
             .ConnectionString = Me.m_Local.strConnectionString
@@ -112,17 +112,16 @@ Partial Public Class frmSLY0200_年末調整入力
 
 #End Region
 
-    Private Sub frmSLY0200_年末調整入力_Load(sender As Object, e As EventArgs)
+    Private Sub frmSLY0200_年末調整入力_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim MDBFILE As String
         Dim drive As String
         drive = Environment.SystemDirectory
-        ' The first three characters of the system directory are its drive root. For
-        ' "C:\Windows\system32" the database folder is built under "C:\".
-        MDBFILE = drive.Substring(0, 3) & "pellalin\" & "給与"
+        ' The database folder is built under the system drive root, e.g. "C:\".
+        MDBFILE = Environ("SystemDrive") & "\" & "pellalin\" & "給与"
         MDBFILE = MDBFILE & "\" & CN_MDB
-        ' %PATH% in the connection template is replaced with the full database file path. Every
-        ' class below uses this string.
-        m_Local.strConnectionString = CN_CONNECTION.Replace("%PATH%", MDBFILE)
+        ' The "Salary" connection setting is used when present; otherwise %PATH% in the connection
+        ' template is replaced with the full database file path. Every class below uses this string.
+        m_Local.strConnectionString = If(Configuration.ConfigurationManager.ConnectionStrings("Salary")?.ConnectionString, CN_CONNECTION.Replace("%PATH%", MDBFILE))
 
         ' GetProcessesByName includes this process, so an upper bound above 0 means another copy
         ' is already running. End then stops the application before any database or settings are
@@ -179,6 +178,8 @@ Partial Public Class frmSLY0200_年末調整入力
             m_Local.enm起動 = cls_SLY会社.EN_起動PARAM.通常版
         End If
 
+        ' The rates of the adjustment year's last day are read.
+        m_Local.int支払日付 = m_Local.int調整年 * 10000 + 1231
         With m_cls控除
             .ConectionString = Me.m_Local.strConnectionString
             ' If the deduction settings cannot be read, the application ends without any message.
