@@ -230,6 +230,7 @@ Partial Public Class frmSLY0200_年末調整入力
     '機能      : 年調減税額（2024年分の定額減税：本人・同一生計配偶者・扶養親族 1人30,000円）
     '///////////////////////////////////////////////////////////////////////////////////////////////////////////
     Private Sub Set_定額減税2024()
+        If dgv_年末調整.Rows.Count <= EN_SPD_ROW.e24_差引超過不足額 Then Exit Sub
         Dim dec減税額 As Decimal = 0
         If m_Local.int調整年 = 2024 AndAlso chk_年末定額減税実行.Checked Then
             Dim int人数 As Integer = m_clsICF.ValEx(txt_扶養親族定額減税対象人数.Value & "")
@@ -526,7 +527,7 @@ Partial Public Class frmSLY0200_年末調整入力
     ''' <summary>社員を切り替える（変更中なら登録を尋ねる）</summary>
     Private Sub Change_社員(ByVal int社員No As Integer)
         If int社員No <= 0 OrElse m_clsICF.ValEx(Me.txt_氏名.Tag & "") = int社員No Then Exit Sub
-        If m_Local.blnChangeFlg AndAlso btn_登録.Enabled Then
+        If m_Local.blnChangeFlg AndAlso btn_登録.Enabled AndAlso Me.txt_氏名.Text <> "" Then
             If MessageBox.Show("入力内容が変更されています。登録しますか？", "確認 - " & CN_APPNAME, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 If Save_年末調整() = False Then Exit Sub
             End If
