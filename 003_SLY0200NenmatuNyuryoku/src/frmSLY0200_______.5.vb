@@ -548,7 +548,7 @@ Partial Public Class frmSLY0200_年末調整入力
     End Sub
 
     Private Sub opt_Click(sender As Object, e As EventArgs) Handles opt_寡婦01.Click, opt_寡婦02.Click, opt_寡婦03.Click, opt_寡婦04.Click,
-            opt_寡婦05.Click, opt_障害者01.Click, opt_障害者02.Click, opt_障害者03.Click, Chk_職業01.Click, Chk_前職情報.Click
+            opt_寡婦05.Click, opt_障害者01.Click, opt_障害者02.Click, opt_障害者03.Click, Chk_職業01.CheckedChanged, Chk_前職情報.CheckedChanged
         grp_前職情報.Enabled = Chk_前職情報.Checked
         '処理中はスルー
         If m_Local.blnDataLoad = True Then Exit Sub

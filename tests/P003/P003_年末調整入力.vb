@@ -108,6 +108,11 @@ Public Class P003_年末調整入力
         Click_社員(frm, 1)
         frm.txt_生命保険料1.Value = 100000D
         frm.opt_寡婦04.PerformClick()
+        frm.Chk_前職情報.Checked = True
+        frm.txt_前職所得.Value = 1000000D
+        frm.cmb_前職退職日付_年.SelectedValue = 2024
+        frm.cmb_前職退職日付_月.SelectedValue = 3
+        frm.cmb_前職退職日付_日.SelectedValue = 31
         Dim msgs As List(Of String) = Answer_Yes(Sub() frm.btn_登録.PerformClick())
         frm.Close()
         Xunit.Assert.Contains(msgs, Function(s) s.Contains("登録しました"))
@@ -116,7 +121,9 @@ Public Class P003_年末調整入力
         Click_社員(frm2, 1)
         Xunit.Assert.Equal(100000D, CDec(frm2.txt_生命保険料1.Value))
         Xunit.Assert.True(frm2.opt_寡婦04.Checked)
-        Xunit.Assert.Equal(41100D, Cell(frm2, 23, 2))      ' ひとり親 350,000 more: 806,000 x 5% x 102.1%
+        Xunit.Assert.Equal(31, CInt(frm2.cmb_前職退職日付_日.SelectedValue))
+        Xunit.Assert.Equal(5200000D, Cell(frm2, 0, 1))     ' 給与 4,200,000 + 前職 1,000,000
+        Xunit.Assert.Equal(81900D, Cell(frm2, 23, 2))      ' 給与所得控除後 4,200,000, ひとり親 350,000: 1,606,000 x 5% x 102.1%
         frm2.Close()
     End Sub
 
@@ -135,6 +142,18 @@ Public Class P003_年末調整入力
                 Xunit.Assert.Equal(0, CInt(cmd.ExecuteScalar()))
             End Using
         End Using
+    End Sub
+
+    <Xunit.Fact>
+    Public Sub FlatRateCut2024TakesThirtyThousandPerPerson()
+        Dim frm As frmSLY0200_年末調整入力 = Start("0202412")
+        Click_社員(frm, 1)
+        frm.chk_年末定額減税実行.Checked = True             ' 本人 + 配偶者 + 扶養親族 1人
+        Xunit.Assert.Equal(90000D, Cell(frm, 20, 2))
+        Xunit.Assert.Equal(30200D, Cell(frm, 22, 2))       ' 年調所得税額 59,800 を超える分
+        Xunit.Assert.Equal(0D, Cell(frm, 23, 2))
+        Xunit.Assert.Equal(92000D, Cell(frm, 24, 2))
+        frm.Close()
     End Sub
 
     <Xunit.Fact>
