@@ -31,7 +31,7 @@ namespace GrapeCity.Win.Containers
 {
     using GrapeCity.Win.Common;
 
-    /// <summary>The direction of the caption's text: Vertical / TopToBottom stack the characters.</summary>
+    /// <summary>The direction of the caption's text (kept; the text is drawn across and wrapped to the width).</summary>
     public enum CaptionOrientation { Default = 0, Vertical = 1, Horizontal = 2, TopToBottom = 3, Normal = 4, Top = 5, Auto = 6 }
     public enum CaptionPosition { Left = 0 }
 
@@ -103,8 +103,6 @@ namespace GrapeCity.Win.Containers
                 TextVAlign v = f?.VAlign ?? TextVAlign.Middle;
                 flags |= h == TextHAlign.Left ? TextFormatFlags.Left : h == TextHAlign.Center ? TextFormatFlags.HorizontalCenter : TextFormatFlags.Right;
                 flags |= v == TextVAlign.Top ? TextFormatFlags.Top : v == TextVAlign.Bottom || v == TextVAlign.Far ? TextFormatFlags.Bottom : TextFormatFlags.VerticalCenter;
-                if (f != null && (f.Orientation == CaptionOrientation.Vertical || f.Orientation == CaptionOrientation.TopToBottom))
-                    text = string.Join("\n", text.ToCharArray());
                 TextRenderer.DrawText(e.Graphics, text, f?.Font ?? Font, r,
                     f != null && !f.ForeColor.IsEmpty ? f.ForeColor : ForeColor, flags);
             }
