@@ -90,8 +90,8 @@ namespace GrapeCity.Win.Editors
         public IntegerPartField IntegerPart { get; } = new IntegerPartField();
     }
 
-    /// <summary>Number input: Value is Nothing when the box is empty; a typed value is brought within
-    /// MinValue..MaxValue on leaving, a value set by code outside it is refused.</summary>
+    /// <summary>Number input: an empty box reads as 0; a typed value is brought within MinValue..MaxValue on
+    /// leaving, a value set by code outside it is refused.</summary>
     public class GcNumber : TextBox, ISupportInitialize
     {
         decimal? value;
@@ -108,10 +108,10 @@ namespace GrapeCity.Win.Editors
         public bool HighlightText { get; set; }
         public ContentAlignment ContentAlignment { get => Align.From(TextAlign); set => TextAlign = Align.To(value); }
 
-        /// <summary>Nothing when empty, else a Decimal (Object, as Input.Interop.Number.Value).</summary>
+        /// <summary>0 when empty, as Input.Interop.Number.Value.</summary>
         public object Value
         {
-            get => value;
+            get => value ?? 0m;
             set
             {
                 decimal? v = GrapeCity.Win.Input.Interop.Number.ToDecimal(value);

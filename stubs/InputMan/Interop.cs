@@ -153,10 +153,11 @@ namespace GrapeCity.Win.Input.Interop
             : base(digit, positivePrefix, positiveSuffix, negativePrefix, negativeSuffix, zero, nullText) { }
     }
 
-    /// <summary>Number input. Value is Nothing when the box is empty, else a Decimal; it is typed as Object so that
-    /// the callers' sums over boxes (Option Strict Off) count an empty box as 0. The user types digits, a sign and a
-    /// point. It is shown with DisplayFormat, and with Format while the box has the focus; on leaving, a typed value
-    /// is brought within MinValue..MaxValue. A value set by code outside that range, or that is no number, is refused
+    /// <summary>Number input. An empty box (Clear(), Value = Nothing / "" / DBNull, or the text deleted) shows
+    /// nothing and reads as 0: the callers add boxes up and write Value straight into SQL (Insert_給与,
+    /// Insert_年末調整) right after clearing them. The user types digits, a sign and a point. The value is shown with
+    /// DisplayFormat, and with Format while the box has the focus; on leaving, a typed value is brought within
+    /// MinValue..MaxValue. A value set by code outside that range, or that is no number, is refused
     /// (ArgumentOutOfRangeException / FormatException).</summary>
     public class Number : InputTextBase
     {
@@ -179,7 +180,7 @@ namespace GrapeCity.Win.Input.Interop
 
         public object Value
         {
-            get => value;
+            get => value ?? 0m;
             set
             {
                 decimal? v = ToDecimal(value);
