@@ -153,9 +153,9 @@ namespace GrapeCity.Win.Input.Interop
             : base(digit, positivePrefix, positiveSuffix, negativePrefix, negativeSuffix, zero, nullText) { }
     }
 
-    /// <summary>Number input. An empty box (Clear(), Value = Nothing / "" / DBNull, or the text deleted) shows
-    /// nothing and reads as 0: the callers add boxes up and write Value straight into SQL (Insert_給与,
-    /// Insert_年末調整) right after clearing them. The user types digits, a sign and a point. The value is shown with
+    /// <summary>Number input. An empty box (Value = Nothing / "" / DBNull, or the text deleted) shows nothing and
+    /// reads as Nothing; Clear() sets 0 where MinValue..MaxValue allows it, as the callers write Value straight into
+    /// SQL (Insert_給与, Insert_年末調整) right after clearing the boxes. The user types digits, a sign and a point. The value is shown with
     /// DisplayFormat, and with Format while the box has the focus; on leaving, a typed value is brought within
     /// MinValue..MaxValue. A value set by code outside that range, or that is no number, is refused
     /// (ArgumentOutOfRangeException / FormatException).</summary>
@@ -180,7 +180,7 @@ namespace GrapeCity.Win.Input.Interop
 
         public object Value
         {
-            get => value ?? 0m;
+            get => value;
             set
             {
                 decimal? v = ToDecimal(value);
@@ -190,6 +190,8 @@ namespace GrapeCity.Win.Input.Interop
                 Show(true);
             }
         }
+
+        public new void Clear() { Value = MinValue <= 0m && MaxValue >= 0m ? (object)0m : null; }
 
         /// <summary>Nothing, DBNull and "" are empty; anything else must convert to a Decimal.</summary>
         internal static decimal? ToDecimal(object v)
