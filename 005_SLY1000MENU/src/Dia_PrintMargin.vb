@@ -44,13 +44,13 @@ Public Class Dia_PrintMargin
     '-----------------------------------------------------------------------------------
     Private Sub Dia_PrintMargin_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim ps1 As Printing.PaperSize
-        Dim bit As ListItem
+        Dim bit As cls_PelnotraCommonFunction.ListItem
         Dim index As Integer
         Dim selectIndex As Integer = 0
 
         '用紙一覧をセット
         For Each ps1 In m_Pageset.PrinterSettings.PaperSizes
-            bit = New ListItem
+            bit = New cls_PelnotraCommonFunction.ListItem
             bit.Text = ps1.PaperName
             bit.Value = CType(ps1.Kind, Integer)
             ' A size the printer lists but that matches no RawKind leaves selectIndex at 0, so the
@@ -102,7 +102,7 @@ Public Class Dia_PrintMargin
     '　備考：
     '-----------------------------------------------------------------------------------
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        Dim bit As ListItem
+        Dim bit As cls_PelnotraCommonFunction.ListItem
 
         ' DialogResult is set only after validation passes, because setting it closes a modal
         ' form.
@@ -117,8 +117,8 @@ Public Class Dia_PrintMargin
 
         '用紙の設定
         'サイズ
-        bit = New ListItem
-        bit = CType(cmbPaperSize.Items(cmbPaperSize.SelectedIndex), ListItem)
+        bit = New cls_PelnotraCommonFunction.ListItem
+        bit = CType(cmbPaperSize.Items(cmbPaperSize.SelectedIndex), cls_PelnotraCommonFunction.ListItem)
         m_Pageset.PaperSize.RawKind = CType(bit.Value, Integer)
         m_Pageset.PaperSize.Height = m_Pageset.PaperSize.Height
         m_Pageset.PaperSize.Width = m_Pageset.PaperSize.Width
@@ -207,13 +207,13 @@ Public Class Dia_PrintMargin
 
         '余白設定
         '横 余白と用紙幅
-        If CType(txtRight.Text, Integer) + CType(txtLeft.Text, Integer) + m_Pageset.PaperSize.Width > m_Pageset.PrintableArea.Width Then
+        If CType(txtRight.Text, Integer) + CType(txtLeft.Text, Integer) + m_Pageset.PrintableArea.Width > m_Pageset.PaperSize.Width Then
             MessageBox.Show("余白が重なるか、または用紙をはみ出します。" & vbCrLf & "余白サイズを入力し直してください。", "余白", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Function
         End If
 
         '縦 余白と用紙高さ
-        If CType(txtTop.Text, Integer) + CType(txtBottm.Text, Integer) + m_Pageset.PaperSize.Height > m_Pageset.PrintableArea.Height Then
+        If CType(txtTop.Text, Integer) + CType(txtBottm.Text, Integer) + m_Pageset.PrintableArea.Height > m_Pageset.PaperSize.Height Then
             MessageBox.Show("余白が重なるか、または用紙をはみ出します。" & vbCrLf & "余白サイズを入力し直してください。", "余白", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Function
         End If
