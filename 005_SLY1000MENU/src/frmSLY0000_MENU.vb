@@ -160,9 +160,6 @@ Public Class frmSLY0000_MENU
         m_clsICF.Exec_pg(IO.Path.Combine(m_clsICF.AppPath, "SLY0600_NenmatuInsatu.exe"), num_年.Value.ToString)
     End Sub
 
-#Region "帳票（賃金台帳 0550/0551、金種一覧 0560、銀行振込一覧 0561）"
-#End Region
-
     Private Sub btn_閉じる_Click(sender As Object, e As EventArgs) Handles btn_閉じる.Click
         Me.Close()
     End Sub
