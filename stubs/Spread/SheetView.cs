@@ -286,6 +286,7 @@ namespace FarPoint.Win.Spread
         public SheetView() { Reset(); }
 
         internal FpSpread Owner { get => owner; set => owner = value; }
+        internal bool Initializing => initDepth > 0;
         void Changed() { if (initDepth == 0 && owner != null && owner.ActiveSheet == this) owner.Rebuild(); }
         void Repaint() { if (initDepth == 0 && owner != null && owner.ActiveSheet == this) owner.Invalidate(); }
 

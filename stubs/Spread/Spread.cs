@@ -87,7 +87,7 @@ namespace FarPoint.Win.Spread
         }
 
         public SheetViewCollection Sheets { get; }
-        public SheetView ActiveSheet { get => active; set { active = value; if (value != null) value.Owner = this; Rebuild(); } }
+        public SheetView ActiveSheet { get => active; set { active = value; if (value != null) { value.Owner = this; if (!value.Initializing) Rebuild(); } } }
         public bool EditModeReplace { get; set; }
         public CustomFocusIndicatorRenderer FocusRenderer { get; set; }
         public ScrollBarPolicy HorizontalScrollBarPolicy { get => hPolicy; set { hPolicy = value; SetScrollBars(); } }
@@ -121,13 +121,17 @@ namespace FarPoint.Win.Spread
         {
             if (active == null) return;
             var s = active;
-            if (ColumnCount != s.ColumnCount)
+            if (ColumnCount != s.ColumnCount || RowCount != s.RowCount)
             {
-                Columns.Clear();
-                for (int c = 0; c < s.ColumnCount; c++)
-                    Columns.Add(new DataGridViewTextBoxColumn { SortMode = DataGridViewColumnSortMode.NotSortable });
+                Rows.Clear();
+                if (ColumnCount != s.ColumnCount)
+                {
+                    Columns.Clear();
+                    for (int c = 0; c < s.ColumnCount; c++)
+                        Columns.Add(new DataGridViewTextBoxColumn { SortMode = DataGridViewColumnSortMode.NotSortable });
+                }
+                if (s.RowCount > 0) RowCount = s.RowCount;
             }
-            if (RowCount != s.RowCount) { Rows.Clear(); if (s.RowCount > 0) RowCount = s.RowCount; }
             for (int c = 0; c < s.ColumnCount; c++)
             {
                 var col = s.Columns.Get(c);

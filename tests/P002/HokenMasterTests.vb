@@ -2,6 +2,7 @@
 ''' 002 SLY9200_HokenMaster: the rate tables typed in for two effective dates, shown per date, edited and saved with F9,
 ''' recalculated by the 健康保険 batch start, and locked in a read-only start.
 ''' </summary>
+<Xunit.Collection("MasterPrograms")>
 Public Class HokenMasterTests
     Implements Xunit.IClassFixture(Of SalaryDb)
 
