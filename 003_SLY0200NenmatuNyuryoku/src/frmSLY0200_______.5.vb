@@ -116,8 +116,6 @@ Partial Public Class frmSLY0200_年末調整入力
     Private Function Set_年末調整(ByVal int社員No As Integer, ByVal int年 As Integer) As Boolean
         If int社員No <= 0 Then Return False
 
-        m_cls社員.給与年 = int年
-        m_cls社員.給与月 = 12
         If m_cls社員.Read(int社員No) = False Then
             MsgBox("社員番号 " & int社員No & " は登録されていません", MsgBoxStyle.Information, "確認 - " & CN_APPNAME)
             Return False
