@@ -349,6 +349,8 @@ namespace GrapeCity.ActiveReports
             if (!s.Visible) return;
             float h = s.Height;
             int columns = isDetail ? Math.Max(1, m_detail.ColumnCount) : 1;
+            // Columns never overlap: a detail wider than one column prints one record across the page.
+            foreach (ARControl c in s.Controls) if (columns > 1 && c.Left + c.Width > m_rpt.PrintWidth / columns + 0.001f) columns = 1;
             if (!isDetail && m_inColumns) { m_y = Math.Max(m_y, m_colMaxY); m_inColumns = false; m_col = 0; }
             if (isDetail && columns > 1 && !m_inColumns) { m_inColumns = true; m_col = 0; m_colTop = m_y; m_colMaxY = m_y; }
             if (m_y + h > Bottom + 0.0001f && m_y > m_contentTop + 0.0001f && s != m_ph && s != m_rh)

@@ -42,10 +42,10 @@ Public Class P001_年末調整印刷
         Dim rpt = SLY0600_NenmatuInsatu.modSLY0600.Run_年末調整印刷(m_Db.ConnectionString, 0, int年, New ProgressBar)
 
         Xunit.Assert.Equal(str様式, rpt.GetType().Name)
-        Xunit.Assert.Equal(1, rpt.Document.Pages.Count)
-        ' 頁の項目を票ごとに分ける（同じ名前が再び出たら次の人）
+        Xunit.Assert.Equal(2, rpt.Document.Pages.Count)
+        ' 一人一頁：頁の項目を票ごとに分ける（同じ名前が再び出たら次の人）
         Dim 票 As New List(Of Dictionary(Of String, String))
-        For Each item In rpt.Document.Pages(0).Items
+        For Each item In rpt.Document.Pages.SelectMany(Function(p) p.Items)
             If 票.Count = 0 OrElse 票(票.Count - 1).ContainsKey(item.Name) Then 票.Add(New Dictionary(Of String, String))
             票(票.Count - 1)(item.Name) = item.Text
         Next
