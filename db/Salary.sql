@@ -555,3 +555,7 @@ CREATE TABLE D_99_LOG (
     更新日 int NULL DEFAULT 0,
     更新時間 int NULL DEFAULT 0
 );
+
+-- The one row the programs need to start: the menu and the other programs read company 0 (cls_SLY会社.Read) and
+-- show the first-start dialog (frmSLY0007_DB確認) while it is missing. Its details are typed in with 会社情報入力.
+INSERT INTO M_01_会社 (会社CD, 削除済FLG) VALUES (0, 0);

@@ -35,6 +35,7 @@ Public Class SalaryDb
         Port = CInt(strLine.Split(" "c)(2).Split(":"c)(1))
         ConnectionString = "Data Source=127.0.0.1," & Port & ";Initial Catalog=Salary;User ID=sa;Password=salary"
         Execute(IO.File.ReadAllText(IO.Path.Combine(strRoot, "db", "Salary.sql")))
+        Execute("DELETE FROM M_01_会社") ' each test types in its own company
     End Sub
 
     ''' <summary>Runs a batch on the stand-in (schema, rows typed in for a test).</summary>

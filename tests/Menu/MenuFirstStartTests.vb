@@ -39,7 +39,7 @@ Public Class MenuFirstStartTests
         Xunit.Assert.True(blnWelcome)
         Dim cls As New SLY1000_MENU.cls_PelnotraCommonFunction
         cls.ConectionString = m_Db.ConnectionString
-        Xunit.Assert.Equal(0, cls.GetQueryDataSet("SELECT 会社CD FROM M_01_会社").Tables(0).Rows.Count)
+        Xunit.Assert.Equal(1, cls.GetQueryDataSet("SELECT 会社CD FROM M_01_会社").Tables(0).Rows.Count)
     End Sub
 
     <Xunit.Fact>
