@@ -63,6 +63,10 @@ Public Class rptPreview
         arv_プレビュー.Document = m_rpt.Document
     End Sub
 
+    Private Sub rptPreview_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        m_clsMargin.Dispose()
+    End Sub
+
     Private Sub btn_ページ設定_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_ページ設定.Click
         m_clsMargin.Show()
         Run_Report()

@@ -28,6 +28,38 @@ Public Class ReportsTests
         m_db.Execute(sql.ToString)
     End Sub
 
+    Private Shared s_ui As Control
+
+    ''' <summary>
+    ''' Runs a test's body on one thread with a message loop, the same for every test (Mono's X11 forms keep to
+    ''' the thread that made the first one), and finalizes its reports' fonts and pages there before the next.
+    ''' </summary>
+    Private Shared Sub OnUi(ByVal body As Action)
+        If s_ui Is Nothing Then
+            Dim ready As New Threading.ManualResetEvent(False)
+            Dim t As New Threading.Thread(Sub()
+                                              s_ui = New Control()
+                                              s_ui.CreateControl()
+                                              ready.Set()
+                                              Application.Run()
+                                          End Sub) With {.IsBackground = True}
+            t.SetApartmentState(Threading.ApartmentState.STA)
+            t.Start()
+            ready.WaitOne()
+        End If
+        Dim err As Exception = Nothing
+        s_ui.Invoke(Sub()
+                        Try
+                            body()
+                        Catch ex As Exception
+                            err = ex
+                        End Try
+                        GC.Collect()
+                        GC.WaitForPendingFinalizers()
+                    End Sub)
+        If err IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(err).Throw()
+    End Sub
+
     ''' <summary>"name=text" of every text the preview's pages show.</summary>
     Private Shared Function Shown(ByVal frm As SLY1000_MENU.rptPreview) As List(Of String)
         Dim lst As List(Of String) = frm.arv_プレビュー.Document.Pages.SelectMany(Function(p) p.Items).Where(Function(it) it.Text IsNot Nothing).Select(Function(it) it.Name & "=" & it.Text).ToList()
@@ -35,144 +67,130 @@ Public Class ReportsTests
         Return lst
     End Function
 
-    ''' <summary>
-    ''' Runs the payslip program's Main in a domain of its own whose .config points at the test database, and
-    ''' gives what its preview shows.
-    ''' </summary>
-    Public Class PayslipRun
-        Inherits MarshalByRefObject
-
-        Public Function Run(ByVal strExe As String, ByVal strArg As String) As String()
-            Dim lst As New List(Of String)
-            AddHandler Application.Idle, Sub()
-                                             For Each frm In Application.OpenForms.OfType(Of SLY1000_MENU.rptPreview).ToList()
-                                                 lst.AddRange(Shown(frm))
-                                             Next
-                                         End Sub
-            AppDomain.CurrentDomain.ExecuteAssembly(strExe, {strArg})
-            Return lst.ToArray()
-        End Function
-    End Class
-
     <Xunit.Fact>
     Public Sub PayslipProgramShowsTheMonthOfItsArgument()
-        Dim strBin As String = AppDomain.CurrentDomain.BaseDirectory
-        Dim strConfig As String = IO.Path.Combine(IO.Path.GetTempPath(), "payslip_" & Guid.NewGuid().ToString("N") & ".config")
-        IO.File.WriteAllText(strConfig, "<?xml version=""1.0""?><configuration><connectionStrings><add name=""Salary"" connectionString=""" & m_db.ConnectionString & """ /></connectionStrings></configuration>")
-        Dim setup As New AppDomainSetup With {.ApplicationBase = strBin, .ConfigurationFile = strConfig}
-        Dim dom As AppDomain = AppDomain.CreateDomain("SLY0500_kyuyoInsatu", Nothing, setup)
-        Dim runner As PayslipRun = CType(dom.CreateInstanceAndUnwrap(GetType(PayslipRun).Assembly.FullName, GetType(PayslipRun).FullName), PayslipRun)
+        OnUi(Sub()
+                 ' frmSLY0100's print button: 種別 & 給与年 & Format(給与月, "00") & 社員No.
+                 Dim shownTexts = Shown(SLY0100_KyuyoNyuryoku.SLY0500_kyuyoInsatu.Show_明細(m_db.ConnectionString, 0 & 2024 & Format(4, "00") & 1))
 
-        ' frmSLY0100's print button: 種別 & 給与年 & Format(給与月, "00") & 社員No.
-        Dim shownTexts As String() = runner.Run(IO.Path.Combine(strBin, "SLY0500_kyuyoInsatu.exe"), 0 & 2024 & Format(4, "00") & 1)
-        AppDomain.Unload(dom)
-        IO.File.Delete(strConfig)
-
-        Xunit.Assert.Contains("TextBox16=300,000", shownTexts)          ' 基本給
-        Xunit.Assert.Contains("lbl_支給2=役職手当", shownTexts)          ' caption from M_02_ITEM
-        Xunit.Assert.Contains("TextBox36=20,000", shownTexts)           ' =健康保険+介護保険料
-        Xunit.Assert.Contains("TextBox43=4,500", shownTexts)            ' =所得税-定額減税控除
-        Xunit.Assert.Contains("txt_定額減税=3,000", shownTexts)          ' shown in a month with a flat tax cut
-        Xunit.Assert.Contains("txt_年月=令和06年4月勤務分給与", shownTexts)
-        Xunit.Assert.Contains("lbl_会社名=ペルノトラ商事", shownTexts)
-        Xunit.Assert.DoesNotContain("TextBox16=500,000", shownTexts)    ' the bonus is another run
+                 Xunit.Assert.Contains("TextBox16=300,000", shownTexts)          ' 基本給
+                 Xunit.Assert.Contains("lbl_支給2=役職手当", shownTexts)          ' caption from M_02_ITEM
+                 Xunit.Assert.Contains("TextBox36=20,000", shownTexts)           ' =健康保険+介護保険料
+                 Xunit.Assert.Contains("TextBox43=4,500", shownTexts)            ' =所得税-定額減税控除
+                 Xunit.Assert.Contains("txt_定額減税=3,000", shownTexts)          ' shown in a month with a flat tax cut
+                 Xunit.Assert.Contains("txt_年月=令和06年4月勤務分給与", shownTexts)
+                 Xunit.Assert.Contains("lbl_会社名=ペルノトラ商事", shownTexts)
+                 Xunit.Assert.DoesNotContain("TextBox16=500,000", shownTexts)    ' the bonus is another run
+             End Sub)
     End Sub
 
     <Xunit.Fact>
     Public Sub WageLedgerShowsTheYearOfOneEmployeeWithTotals()
-        Dim shownTexts = Shown(SLY1000_MENU.Print_賃金台帳(m_db.ConnectionString, 0, 2024, 1))
+        OnUi(Sub()
+                 Dim shownTexts = Shown(SLY1000_MENU.Print_賃金台帳(m_db.ConnectionString, 0, 2024, 1))
 
-        Xunit.Assert.Contains("txt_氏名=佐藤一郎", shownTexts)
-        Xunit.Assert.Contains("txt_性別=男性", shownTexts)
-        Xunit.Assert.Contains("txt_4月支給1=300,000", shownTexts)
-        Xunit.Assert.Contains("txt_賞与1支給1=500,000", shownTexts)
-        Xunit.Assert.Contains("txt_合計支給1=800,000", shownTexts)
-        ' 320,000 + 500,000 paid; 65,500 + 90,000 deducted (income tax net of the flat tax cut).
-        Xunit.Assert.Contains("txt_支給総合計=820,000", shownTexts)
-        Xunit.Assert.Contains("txt_差引総合計=664,500", shownTexts)
+                 Xunit.Assert.Contains("txt_氏名=佐藤一郎", shownTexts)
+                 Xunit.Assert.Contains("txt_性別=男性", shownTexts)
+                 Xunit.Assert.Contains("txt_4月支給1=300,000", shownTexts)
+                 Xunit.Assert.Contains("txt_賞与1支給1=500,000", shownTexts)
+                 Xunit.Assert.Contains("txt_合計支給1=800,000", shownTexts)
+                 ' 320,000 + 500,000 paid; 65,500 + 90,000 deducted (income tax net of the flat tax cut).
+                 Xunit.Assert.Contains("txt_支給総合計=820,000", shownTexts)
+                 Xunit.Assert.Contains("txt_差引総合計=664,500", shownTexts)
+             End Sub)
     End Sub
 
     <Xunit.Fact>
     Public Sub MonthlyLedgerListsTheMonthsEmployees()
-        Dim shownTexts = Shown(SLY1000_MENU.Print_社員一覧賃金台帳(m_db.ConnectionString, 0, 2024, 4, 0, 0))
+        OnUi(Sub()
+                 Dim shownTexts = Shown(SLY1000_MENU.Print_社員一覧賃金台帳(m_db.ConnectionString, 0, 2024, 4, 0, 0))
 
-        Xunit.Assert.Contains("lbl_hd11=佐藤一郎(男)", shownTexts)
-        Xunit.Assert.Contains("lbl_hd12=鈴木花子(女)", shownTexts)
-        Xunit.Assert.Contains("txt_Data1=300,000", shownTexts)
-        Xunit.Assert.Contains("txt_合計=518,000", shownTexts)           ' 基本給 of both
+                 Xunit.Assert.Contains("lbl_hd11=佐藤一郎(男)", shownTexts)
+                 Xunit.Assert.Contains("lbl_hd12=鈴木花子(女)", shownTexts)
+                 Xunit.Assert.Contains("txt_Data1=300,000", shownTexts)
+                 Xunit.Assert.Contains("txt_合計=518,000", shownTexts)           ' 基本給 of both
+             End Sub)
     End Sub
 
     <Xunit.Fact>
     Public Sub CashListSplitsCashPayIntoNotesAndCoins()
-        Dim shownTexts = Shown(SLY1000_MENU.Print_現金支給金種一覧表(m_db.ConnectionString, 0, 2024, 4, 0))
+        OnUi(Sub()
+                 Dim shownTexts = Shown(SLY1000_MENU.Print_現金支給金種一覧表(m_db.ConnectionString, 0, 2024, 4, 0))
 
-        Xunit.Assert.Contains("txt_休出=鈴木花子", shownTexts)
-        Xunit.Assert.DoesNotContain("txt_休出=佐藤一郎", shownTexts)     ' paid by bank only
-        Xunit.Assert.Contains("txt_特休=21", shownTexts)                ' 一万円
-        Xunit.Assert.Contains("txt_有休=1", shownTexts)                 ' 五千円
-        Xunit.Assert.Contains("txt_欠勤=3", shownTexts)                 ' 千円
-        Xunit.Assert.Contains("TextBox24=218,000", shownTexts)
+                 Xunit.Assert.Contains("txt_休出=鈴木花子", shownTexts)
+                 Xunit.Assert.DoesNotContain("txt_休出=佐藤一郎", shownTexts)     ' paid by bank only
+                 Xunit.Assert.Contains("txt_特休=21", shownTexts)                ' 一万円
+                 Xunit.Assert.Contains("txt_有休=1", shownTexts)                 ' 五千円
+                 Xunit.Assert.Contains("txt_欠勤=3", shownTexts)                 ' 千円
+                 Xunit.Assert.Contains("TextBox24=218,000", shownTexts)
+             End Sub)
     End Sub
 
     <Xunit.Fact>
     Public Sub BankListShowsTheAccountOfEachTransfer()
-        Dim shownTexts = Shown(SLY1000_MENU.Print_銀行振込一覧表(m_db.ConnectionString, 0, 2024, 4, 0))
+        OnUi(Sub()
+                 Dim shownTexts = Shown(SLY1000_MENU.Print_銀行振込一覧表(m_db.ConnectionString, 0, 2024, 4, 0))
 
-        Xunit.Assert.Contains("txt_休出=佐藤一郎", shownTexts)
-        Xunit.Assert.Contains("txt_銀行名=みずほ銀行", shownTexts)
-        Xunit.Assert.Contains("txt_口座種別名=普通", shownTexts)
-        Xunit.Assert.Contains("txt_出勤時間=254,500", shownTexts)
-        Xunit.Assert.DoesNotContain("txt_休出=鈴木花子", shownTexts)     ' paid in cash only
+                 Xunit.Assert.Contains("txt_休出=佐藤一郎", shownTexts)
+                 Xunit.Assert.Contains("txt_銀行名=みずほ銀行", shownTexts)
+                 Xunit.Assert.Contains("txt_口座種別名=普通", shownTexts)
+                 Xunit.Assert.Contains("txt_出勤時間=254,500", shownTexts)
+                 Xunit.Assert.DoesNotContain("txt_休出=鈴木花子", shownTexts)     ' paid in cash only
+             End Sub)
     End Sub
 
     ''' <summary>The preview's 印刷 opens Dia_Print; its OK sends the pages to the document's printer.</summary>
     <Xunit.Fact>
     Public Sub PrintFromThePreviewWritesThePages()
-        Dim frm = SLY1000_MENU.Print_銀行振込一覧表(m_db.ConnectionString, 0, 2024, 4, 0)
-        Dim doc = frm.arv_プレビュー.Document
-        doc.Name = "rpt_" & Guid.NewGuid().ToString("N")
-        Dim clickOk As New Timer With {.Interval = 300}
-        AddHandler clickOk.Tick, Sub()
-                                     For Each dlg In Application.OpenForms.OfType(Of SLY1000_MENU.Dia_Print).ToList()
-                                         clickOk.Stop()
-                                         dlg.btn_OK.PerformClick()
-                                     Next
-                                 End Sub
-        clickOk.Start()
-        frm.btn_印刷.PerformClick()
-        clickOk.Stop()
-        frm.Close()
+        OnUi(Sub()
+                      Dim frm = SLY1000_MENU.Print_銀行振込一覧表(m_db.ConnectionString, 0, 2024, 4, 0)
+                 Dim doc = frm.arv_プレビュー.Document
+                 doc.Name = "rpt_" & Guid.NewGuid().ToString("N")
+                 Dim clickOk As New Timer With {.Interval = 300}
+                 AddHandler clickOk.Tick, Sub()
+                                              For Each dlg In Application.OpenForms.OfType(Of SLY1000_MENU.Dia_Print).ToList()
+                                                  clickOk.Stop()
+                                                  dlg.btn_OK.PerformClick()
+                                              Next
+                                          End Sub
+                 clickOk.Start()
+                 frm.btn_印刷.PerformClick()
+                 clickOk.Stop()
+                 frm.Close()
 
-        Dim strPrinter As String = If(String.IsNullOrEmpty(doc.Printer.PrinterName), "printer", doc.Printer.PrinterName)
-        Dim strFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "print", strPrinter, doc.Name & "_1.png")
-        Xunit.Assert.True(IO.File.Exists(strFile), strFile)
-        IO.File.Delete(strFile)
+                 Dim strPrinter As String = If(String.IsNullOrEmpty(doc.Printer.PrinterName), "printer", doc.Printer.PrinterName)
+                 Dim strFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "print", strPrinter, doc.Name & "_1.png")
+                 Xunit.Assert.True(IO.File.Exists(strFile), strFile)
+                 IO.File.Delete(strFile)
+             End Sub)
     End Sub
 
     ''' <summary>The preview's ページ設定 (Dia_PrintMargin, margins in mm) keeps the margins per report and lays the pages out again.</summary>
     <Xunit.Fact>
     Public Sub PageSetupKeepsTheMarginsOfTheReport()
-        Dim frm = SLY1000_MENU.Print_銀行振込一覧表(m_db.ConnectionString, 0, 2024, 4, 0)
-        Dim sglLeft As Single = frm.arv_プレビュー.Document.Pages(0).Items.First(Function(it) it.Name = "txt_休出").Bounds.Left
-        Dim clickOk As New Timer With {.Interval = 300}
-        AddHandler clickOk.Tick, Sub()
-                                     For Each dlg In Application.OpenForms.OfType(Of SLY1000_MENU.Dia_PrintMargin).ToList()
-                                         clickOk.Stop()
-                                         dlg.txtLeft.Text = CStr(CInt(dlg.txtLeft.Text) + 50)
-                                         dlg.btnOK.PerformClick()
-                                     Next
-                                 End Sub
-        clickOk.Start()
-        frm.btn_ページ設定.PerformClick()
-        clickOk.Stop()
-        Dim sglMoved As Single = frm.arv_プレビュー.Document.Pages(0).Items.First(Function(it) it.Name = "txt_休出").Bounds.Left
-        frm.Close()
+        OnUi(Sub()
+                      Dim frm = SLY1000_MENU.Print_銀行振込一覧表(m_db.ConnectionString, 0, 2024, 4, 0)
+                 Dim sglLeft As Single = frm.arv_プレビュー.Document.Pages(0).Items.First(Function(it) it.Name = "txt_休出").Bounds.Left
+                 Dim clickOk As New Timer With {.Interval = 300}
+                 AddHandler clickOk.Tick, Sub()
+                                              For Each dlg In Application.OpenForms.OfType(Of SLY1000_MENU.Dia_PrintMargin).ToList()
+                                                  clickOk.Stop()
+                                                  dlg.txtLeft.Text = CStr(CInt(dlg.txtLeft.Text) + 50)
+                                                  dlg.btnOK.PerformClick()
+                                              Next
+                                          End Sub
+                 clickOk.Start()
+                 frm.btn_ページ設定.PerformClick()
+                 clickOk.Stop()
+                 Dim sglMoved As Single = frm.arv_プレビュー.Document.Pages(0).Items.First(Function(it) it.Name = "txt_休出").Bounds.Left
+                 frm.Close()
 
-        ' 50 mm more: saved ×10 (1/10 mm), laid out in inches.
-        Xunit.Assert.Equal(sglLeft + 50 / 25.4F, sglMoved, 3)
-        Dim xml As New DataSet
-        xml.ReadXml(IO.Path.Combine(Environment.GetEnvironmentVariable("SystemDrive"), "pellalin", "給与", "PrintSetting.xml"))
-        Xunit.Assert.NotNull(xml.Tables("余白設定").Rows.Find("rptSLY0561"))
+                 ' 50 mm more: saved ×10 (1/10 mm), laid out in inches.
+                 Xunit.Assert.Equal(sglLeft + 50 / 25.4F, sglMoved, 3)
+                 Dim xml As New DataSet
+                 xml.ReadXml(IO.Path.Combine(Environment.GetEnvironmentVariable("SystemDrive"), "pellalin", "給与", "PrintSetting.xml"))
+                 Xunit.Assert.NotNull(xml.Tables("余白設定").Rows.Find("rptSLY0561"))
+             End Sub)
     End Sub
 
 End Class
