@@ -43,10 +43,8 @@ namespace FarPoint.Win.Spread
 
     public class ChangeEventArgs : EventArgs
     {
-        public SheetView View { get; }
         public int Row { get; }
-        public int Column { get; }
-        public ChangeEventArgs(SheetView view, int row, int column) { View = view; Row = row; Column = column; }
+        public ChangeEventArgs(int row) { Row = row; }
     }
     public delegate void ChangeEventHandler(object sender, ChangeEventArgs e);
 
@@ -89,7 +87,7 @@ namespace FarPoint.Win.Spread
         }
 
         public SheetViewCollection Sheets { get; }
-        public SheetView ActiveSheet { get => active; set { active = value; if (value != null) value.Owner = this; Rebuild(); } }
+        public SheetView ActiveSheet { get => active; set { active = value; if (value != null) { value.Owner = this; if (!value.Initializing) Rebuild(); } } }
         public bool EditModeReplace { get; set; }
         public CustomFocusIndicatorRenderer FocusRenderer { get; set; }
         public ScrollBarPolicy HorizontalScrollBarPolicy { get => hPolicy; set { hPolicy = value; SetScrollBars(); } }
@@ -123,18 +121,21 @@ namespace FarPoint.Win.Spread
         {
             if (active == null) return;
             var s = active;
-            if (ColumnCount != s.ColumnCount)
+            if (ColumnCount != s.ColumnCount || RowCount != s.RowCount)
             {
-                Columns.Clear();
-                for (int c = 0; c < s.ColumnCount; c++)
-                    Columns.Add(new DataGridViewTextBoxColumn { SortMode = DataGridViewColumnSortMode.NotSortable });
+                Rows.Clear();
+                if (ColumnCount != s.ColumnCount)
+                {
+                    Columns.Clear();
+                    for (int c = 0; c < s.ColumnCount; c++)
+                        Columns.Add(new DataGridViewTextBoxColumn { SortMode = DataGridViewColumnSortMode.NotSortable });
+                }
+                if (s.RowCount > 0) RowCount = s.RowCount;
             }
-            if (RowCount != s.RowCount) { Rows.Clear(); if (s.RowCount > 0) RowCount = s.RowCount; }
             for (int c = 0; c < s.ColumnCount; c++)
             {
                 var col = s.Columns.Get(c);
                 Columns[c].Width = Math.Max(2, (int)col.Width);
-                Columns[c].Visible = col.Visible;
             }
             int frozen = Math.Min(s.FrozenRowCount, s.RowCount);
             for (int r = 0; r < s.RowCount; r++)
@@ -177,7 +178,7 @@ namespace FarPoint.Win.Spread
             base.OnCellValuePushed(e);
             if (active == null) return;
             active.SetText(e.RowIndex, e.ColumnIndex, Convert.ToString(e.Value, CultureInfo.CurrentCulture) ?? "");
-            Change?.Invoke(this, new ChangeEventArgs(active, e.RowIndex, e.ColumnIndex));
+            Change?.Invoke(this, new ChangeEventArgs(e.RowIndex));
         }
 
         protected override void OnCellBeginEdit(DataGridViewCellCancelEventArgs e)
