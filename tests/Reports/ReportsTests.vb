@@ -2,6 +2,7 @@
 ''' 005's salary reports run from their callers (the payslip program SLY0500_kyuyoInsatu, the menu's report
 ''' runners in rptPrint) on salary rows of April 2024 and a bonus, and the pages their preview shows.
 ''' </summary>
+<Xunit.Collection("Reports")>
 Public Class ReportsTests
     Implements Xunit.IClassFixture(Of SalaryDb)
 
@@ -32,7 +33,7 @@ Public Class ReportsTests
 
     ''' <summary>
     ''' Runs a test's body on one thread with a message loop, the same for every test (Mono's X11 forms keep to
-    ''' the thread that made the first one), and finalizes its reports' fonts and pages there before the next.
+    ''' the thread that made the first one).
     ''' </summary>
     Private Shared Sub OnUi(ByVal body As Action)
         If s_ui Is Nothing Then
@@ -54,8 +55,6 @@ Public Class ReportsTests
                         Catch ex As Exception
                             err = ex
                         End Try
-                        GC.Collect()
-                        GC.WaitForPendingFinalizers()
                     End Sub)
         If err IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(err).Throw()
     End Sub
@@ -193,4 +192,9 @@ Public Class ReportsTests
              End Sub)
     End Sub
 
+End Class
+
+''' <summary>The report tests make forms: they run alone, after the other classes, not beside their forms.</summary>
+<Xunit.CollectionDefinition("Reports", DisableParallelization:=True)>
+Public Class ReportsCollection
 End Class
