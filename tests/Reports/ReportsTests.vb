@@ -2,6 +2,7 @@
 ''' 005's salary reports run from their callers (the payslip program SLY0500_kyuyoInsatu, the menu's report
 ''' runners in rptPrint) on salary rows of April 2024 and a bonus, and the pages their preview shows.
 ''' </summary>
+<Xunit.Collection("Reports")>
 Public Class ReportsTests
     Implements Xunit.IClassFixture(Of SalaryDb)
 
@@ -193,4 +194,9 @@ Public Class ReportsTests
              End Sub)
     End Sub
 
+End Class
+
+''' <summary>The report tests make forms: they run alone, after the other classes, not beside their forms.</summary>
+<Xunit.CollectionDefinition("Reports", DisableParallelization:=True)>
+Public Class ReportsCollection
 End Class
