@@ -327,10 +327,20 @@ namespace GrapeCity.ActiveReports.SectionReportModel
             catch (Exception) { return fallback; }
         }
 
+        // One Font per family, size and style, shared by every box that has it (thousands of boxes each with a Font
+        // of their own left libgdiplus finalizing them on another thread while the report draws).
+        private static readonly Dictionary<string, Font> s_fonts = new Dictionary<string, Font>();
+
         public Font CreateFont()
         {
             var st = (Bold ? FontStyle.Bold : FontStyle.Regular) | (Italic ? FontStyle.Italic : FontStyle.Regular);
-            return new Font(FontFamily, FontSize, st, GraphicsUnit.Point);
+            string key = FontFamily + "|" + FontSize + "|" + (int)st;
+            lock (s_fonts)
+            {
+                Font f;
+                if (!s_fonts.TryGetValue(key, out f)) s_fonts[key] = f = new Font(FontFamily, FontSize, st, GraphicsUnit.Point);
+                return f;
+            }
         }
     }
 }

@@ -33,7 +33,7 @@ Public Class ReportsTests
 
     ''' <summary>
     ''' Runs a test's body on one thread with a message loop, the same for every test (Mono's X11 forms keep to
-    ''' the thread that made the first one), and finalizes its reports' fonts and pages there before the next.
+    ''' the thread that made the first one).
     ''' </summary>
     Private Shared Sub OnUi(ByVal body As Action)
         If s_ui Is Nothing Then
@@ -55,8 +55,6 @@ Public Class ReportsTests
                         Catch ex As Exception
                             err = ex
                         End Try
-                        GC.Collect()
-                        GC.WaitForPendingFinalizers()
                     End Sub)
         If err IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(err).Throw()
     End Sub
