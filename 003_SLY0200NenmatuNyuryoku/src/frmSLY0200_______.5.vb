@@ -531,6 +531,7 @@ Partial Public Class frmSLY0200_年末調整入力
             End If
         End If
         Call Clear_Form()
+        Me.txt_氏名.Tag = Nothing
         If Set_年末調整(int社員No, m_Local.int調整年) Then Me.txt_氏名.Tag = int社員No
     End Sub
 

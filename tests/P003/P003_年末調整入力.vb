@@ -157,6 +157,21 @@ Public Class P003_年末調整入力
     End Sub
 
     <Xunit.Fact>
+    Public Sub EmployeeShownBeforeReloadsAfterAnUnknownNumber()
+        Dim frm As frmSLY0200_年末調整入力 = Start("0202412")
+        Click_社員(frm, 1)
+        frm.txt_社員番号.Value = 99D                        ' typed, then Tab
+        Dim msgs As List(Of String) = Answer_Yes(Sub() GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+            .Invoke(frm.txt_社員番号, {EventArgs.Empty}))
+        Xunit.Assert.Contains(msgs, Function(s) s.Contains("登録されていません"))
+        Xunit.Assert.Equal("", frm.txt_氏名.Text)
+        Click_社員(frm, 1)
+        Xunit.Assert.Equal("山田太郎", frm.txt_氏名.Text)
+        Xunit.Assert.Equal(4800000D, Cell(frm, 2, 1))
+        frm.Close()
+    End Sub
+
+    <Xunit.Fact>
     Public Sub ExpiredStartModeDisablesSave()
         Dim frm As frmSLY0200_年末調整入力 = Start("1202412")
         Xunit.Assert.False(frm.btn_登録.Enabled)
