@@ -45,8 +45,7 @@ Partial Public Class frmSLY9100_従業員入力
     End Sub
 
     Private Sub Set_従業員一覧()
-        Dim strSQL As String = "SELECT 社員No, 氏名 FROM M_09_社員 WHERE 会社CD=" & m_Local.int会社CD & " AND 削除済FLG=0 ORDER BY 社員No"
-        Dim ds As DataSet = m_clsICF.GetQueryDataSet(strSQL, "t_Tmp")
+        Dim ds As DataSet = Get_DataSet("SELECT 社員No, 氏名 FROM M_09_社員 WHERE 会社CD=@会社CD AND 削除済FLG=0 ORDER BY 社員No", "@会社CD", m_Local.int会社CD)
         dgv_従業員.Rows.Clear()
         For Each dr As DataRow In ds.Tables(0).Rows
             dgv_従業員.Rows.Add(dr("社員No"), dr("氏名").ToString)
@@ -99,13 +98,14 @@ Partial Public Class frmSLY9100_従業員入力
         m_Local.blnDataLoad = blnLoad
     End Sub
 
-    Private Iterator Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
-        For Each ctl As Control In parent.Controls
-            Yield ctl
-            For Each c As Control In AllControls(ctl)
-                Yield c
-            Next
+    'コンテナの中も含めたすべてのコントロール
+    Private Function AllControls(ByVal objParent As Control) As ArrayList
+        Dim arryCtl As New ArrayList
+        For Each ctl As Control In objParent.Controls
+            arryCtl.Add(ctl)
+            arryCtl.AddRange(AllControls(ctl))
         Next
+        Return arryCtl
     End Function
 
     '扶養等の数（一般・特定・老人・同居老親等）
@@ -121,11 +121,9 @@ Partial Public Class frmSLY9100_従業員入力
     Private Sub Set_定額減税2024(ByVal int社員No As Integer)
         m_定額減税区分CD = cls_SLY.EN_定額減税区分CD.e未設定
         txt_定額減税_残額.Value = 0
-        Dim strSQL As String = "SELECT 定額減税区分CD FROM M_09_社員 WHERE 会社CD=" & m_Local.int会社CD & " AND 社員No=" & int社員No
-        Dim ds As DataSet = m_clsICF.GetQueryDataSet(strSQL, "t_Tmp")
+        Dim ds As DataSet = Get_DataSet("SELECT 定額減税区分CD FROM M_09_社員 WHERE 会社CD=@会社CD AND 社員No=@社員No", "@会社CD", m_Local.int会社CD, "@社員No", int社員No)
         If ds.Tables(0).Rows.Count > 0 Then m_定額減税区分CD = Val(ds.Tables(0).Rows(0)("定額減税区分CD").ToString)
-        strSQL = "SELECT 定額減税残額 FROM D_20_定額減税 WHERE 会社CD=" & m_Local.int会社CD & " AND 対象年=" & CN_定額減税_対象年 & " AND 社員No=" & int社員No & " AND 削除済FLG=0"
-        ds = m_clsICF.GetQueryDataSet(strSQL, "t_Tmp")
+        ds = Get_DataSet("SELECT 定額減税残額 FROM D_20_定額減税 WHERE 会社CD=@会社CD AND 対象年=@対象年 AND 社員No=@社員No AND 削除済FLG=0", "@会社CD", m_Local.int会社CD, "@対象年", CN_定額減税_対象年, "@社員No", int社員No)
         If ds.Tables(0).Rows.Count > 0 Then txt_定額減税_残額.Value = Val(ds.Tables(0).Rows(0)("定額減税残額").ToString)
         ds.Dispose()
         Select Case m_定額減税区分CD
@@ -172,9 +170,11 @@ Partial Public Class frmSLY9100_従業員入力
     End Sub
 
     Private Function Get_日付(ByVal cmb年 As GrapeCity.Win.Input.Interop.ClassicComboBox, ByVal cmb月 As GrapeCity.Win.Input.Interop.ClassicComboBox, ByVal cmb日 As GrapeCity.Win.Input.Interop.ClassicComboBox) As Integer
-        Dim y As Integer = Val(cmb年.SelectedValue & ""), m As Integer = Val(cmb月.SelectedValue & ""), d As Integer = Val(cmb日.SelectedValue & "")
-        If y = 0 OrElse m = 0 OrElse d = 0 Then Return 0
-        Return y * 10000 + m * 100 + d
+        Dim int年 As Integer = Val(cmb年.SelectedValue & "")
+        Dim int月 As Integer = Val(cmb月.SelectedValue & "")
+        Dim int日 As Integer = Val(cmb日.SelectedValue & "")
+        If int年 = 0 OrElse int月 = 0 OrElse int日 = 0 Then Return 0
+        Return int年 * 10000 + int月 * 100 + int日
     End Function
 
     Private Function Get_日付(ByVal dte As GrapeCity.Win.Input.Interop.Date) As Integer
@@ -201,64 +201,70 @@ Partial Public Class frmSLY9100_従業員入力
         Next
 
         '（STAFF_CMNT・扶養等人数・定額減税区分CD は登録済の値のまま）
-        Dim col As New List(Of KeyValuePair(Of String, Object)) From {
-            New KeyValuePair(Of String, Object)("氏名", txt_氏名.Text),
-            New KeyValuePair(Of String, Object)("カナ氏名", txt_KANA.Text),
-            New KeyValuePair(Of String, Object)("性別CD", CInt(Val(cmb_性別.SelectedValue & ""))),
-            New KeyValuePair(Of String, Object)("生年月日", Get_日付(cmb_生年月日_年, cmb_生年月日_月, cmb_生年月日_日)),
-            New KeyValuePair(Of String, Object)("入社日付", Get_日付(cmb_入社日付_年, cmb_入社日付_月, cmb_入社日付_日)),
-            New KeyValuePair(Of String, Object)("退職日付", Get_日付(cmb_退職日付_年, cmb_退職日付_月, cmb_退職日付_日)),
-            New KeyValuePair(Of String, Object)("郵便番号", msk_郵便番号.Value),
-            New KeyValuePair(Of String, Object)("住所1", txt_住所1.Text),
-            New KeyValuePair(Of String, Object)("住所2", txt_住所2.Text),
-            New KeyValuePair(Of String, Object)("健康保険有無CD", CInt(Val(cmb_健康保険.SelectedValue & ""))),
-            New KeyValuePair(Of String, Object)("介護保険控除FLG", If(cmb_介護保険.SelectedIndex = 0, 1, 0)),
-            New KeyValuePair(Of String, Object)("厚生年金有無CD", CInt(Val(cmb_厚生年金.SelectedValue & ""))),
-            New KeyValuePair(Of String, Object)("雇用保険有無CD", CInt(Val(cmb_雇用保険.SelectedValue & ""))),
-            New KeyValuePair(Of String, Object)("住民税控除FLG", If(Chk_住民税.Checked, 1, 0)),
-            New KeyValuePair(Of String, Object)("住民税初回金額", Val(txt_住民税6月.Value & "")),
-            New KeyValuePair(Of String, Object)("住民税金額", Val(txt_住民税7月.Value & "")),
-            New KeyValuePair(Of String, Object)("所得税控除FLG", If(Chk_所得税.Checked, 1, 0)),
-            New KeyValuePair(Of String, Object)("源泉所得税CD", CInt(Val(cmb_源泉所得税.SelectedValue & ""))),
-            New KeyValuePair(Of String, Object)("障害者区分CD", CInt(Val(cmb_障害者区分.SelectedValue & ""))),
-            New KeyValuePair(Of String, Object)("老年者CD", CInt(Val(cmb_老年者.SelectedValue & ""))),
-            New KeyValuePair(Of String, Object)("寡婦区分CD", CInt(Val(cmb_寡婦区分.SelectedValue & ""))),
-            New KeyValuePair(Of String, Object)("勤労学生区分CD", CInt(Val(cmb_勤労学生区分.SelectedValue & ""))),
-            New KeyValuePair(Of String, Object)("配偶者区分CD", CInt(Val(cmb_配偶者区分.SelectedValue & ""))),
-            New KeyValuePair(Of String, Object)("配偶者障害区分CD", CInt(Val(cmb_配偶者障害区分.SelectedValue & ""))),
-            New KeyValuePair(Of String, Object)("一般扶養親族数", CInt(Val(txt_一般扶養親族.Value & ""))),
-            New KeyValuePair(Of String, Object)("特定扶養親族数", CInt(Val(txt_特定扶養親族.Value & ""))),
-            New KeyValuePair(Of String, Object)("老人扶養親族数", CInt(Val(txt_老人扶養親族.Value & ""))),
-            New KeyValuePair(Of String, Object)("同居老親等数", CInt(Val(txt_同居老親等.Value & ""))),
-            New KeyValuePair(Of String, Object)("一般障害者数", CInt(Val(txt_一般障害者.Value & ""))),
-            New KeyValuePair(Of String, Object)("同居特別障害一般数", CInt(Val(txt_同居特別障害一般.Value & ""))),
-            New KeyValuePair(Of String, Object)("同居特別障害特定数", CInt(Val(txt_同居特別障害特定.Value & ""))),
-            New KeyValuePair(Of String, Object)("同居特別障害老人数", CInt(Val(txt_同居特別障害老人.Value & ""))),
-            New KeyValuePair(Of String, Object)("同居特別障害老親数", CInt(Val(txt_同居特別障害老親.Value & ""))),
-            New KeyValuePair(Of String, Object)("特別障害者数", CInt(Val(txt_特別障害者.Value & ""))),
-            New KeyValuePair(Of String, Object)("給与支払方法CD", If(opt_給与支払方法1.Checked, 1, 2)),
-            New KeyValuePair(Of String, Object)("銀行名", txt_銀行名.Text),
-            New KeyValuePair(Of String, Object)("支店名", txt_支店名.Text),
-            New KeyValuePair(Of String, Object)("口座番号", txt_口座番号.Text),
-            New KeyValuePair(Of String, Object)("時間外単価", Val(txt_時間外単価.Value & "")),
-            New KeyValuePair(Of String, Object)("休日出勤単価", Val(txt_休日出勤単価.Value & "")),
-            New KeyValuePair(Of String, Object)("深夜単価", Val(txt_深夜単価.Value & "")),
-            New KeyValuePair(Of String, Object)("部署CD", CInt(Val(cmb_部署.SelectedValue & ""))),
-            New KeyValuePair(Of String, Object)("役職", txt_役職.Text),
-            New KeyValuePair(Of String, Object)("健康保険等級", CInt(Val(txt_健康保険_等級.Value & ""))),
-            New KeyValuePair(Of String, Object)("厚生年金等級", CInt(Val(txt_厚生年金_等級.Value & ""))),
-            New KeyValuePair(Of String, Object)("年末調整有無FLG", If(cmb_年末調整有無.SelectedIndex = 0, 1, 0)),
-            New KeyValuePair(Of String, Object)("定額減税しないFLG", If(Chk_定額減税しない.Checked, 1, 0)),
-            New KeyValuePair(Of String, Object)("更新日", CInt(Now.ToString("yyyyMMdd"))),
-            New KeyValuePair(Of String, Object)("更新時間", CInt(Now.ToString("HHmmss")))}
+        Dim obj項目() As Object = {
+            "氏名", txt_氏名.Text,
+            "カナ氏名", txt_KANA.Text,
+            "性別CD", CInt(Val(cmb_性別.SelectedValue & "")),
+            "生年月日", Get_日付(cmb_生年月日_年, cmb_生年月日_月, cmb_生年月日_日),
+            "入社日付", Get_日付(cmb_入社日付_年, cmb_入社日付_月, cmb_入社日付_日),
+            "退職日付", Get_日付(cmb_退職日付_年, cmb_退職日付_月, cmb_退職日付_日),
+            "郵便番号", msk_郵便番号.Value,
+            "住所1", txt_住所1.Text,
+            "住所2", txt_住所2.Text,
+            "健康保険有無CD", CInt(Val(cmb_健康保険.SelectedValue & "")),
+            "介護保険控除FLG", If(cmb_介護保険.SelectedIndex = 0, 1, 0),
+            "厚生年金有無CD", CInt(Val(cmb_厚生年金.SelectedValue & "")),
+            "雇用保険有無CD", CInt(Val(cmb_雇用保険.SelectedValue & "")),
+            "住民税控除FLG", If(Chk_住民税.Checked, 1, 0),
+            "住民税初回金額", Val(txt_住民税6月.Value & ""),
+            "住民税金額", Val(txt_住民税7月.Value & ""),
+            "所得税控除FLG", If(Chk_所得税.Checked, 1, 0),
+            "源泉所得税CD", CInt(Val(cmb_源泉所得税.SelectedValue & "")),
+            "障害者区分CD", CInt(Val(cmb_障害者区分.SelectedValue & "")),
+            "老年者CD", CInt(Val(cmb_老年者.SelectedValue & "")),
+            "寡婦区分CD", CInt(Val(cmb_寡婦区分.SelectedValue & "")),
+            "勤労学生区分CD", CInt(Val(cmb_勤労学生区分.SelectedValue & "")),
+            "配偶者区分CD", CInt(Val(cmb_配偶者区分.SelectedValue & "")),
+            "配偶者障害区分CD", CInt(Val(cmb_配偶者障害区分.SelectedValue & "")),
+            "一般扶養親族数", CInt(Val(txt_一般扶養親族.Value & "")),
+            "特定扶養親族数", CInt(Val(txt_特定扶養親族.Value & "")),
+            "老人扶養親族数", CInt(Val(txt_老人扶養親族.Value & "")),
+            "同居老親等数", CInt(Val(txt_同居老親等.Value & "")),
+            "一般障害者数", CInt(Val(txt_一般障害者.Value & "")),
+            "同居特別障害一般数", CInt(Val(txt_同居特別障害一般.Value & "")),
+            "同居特別障害特定数", CInt(Val(txt_同居特別障害特定.Value & "")),
+            "同居特別障害老人数", CInt(Val(txt_同居特別障害老人.Value & "")),
+            "同居特別障害老親数", CInt(Val(txt_同居特別障害老親.Value & "")),
+            "特別障害者数", CInt(Val(txt_特別障害者.Value & "")),
+            "給与支払方法CD", If(opt_給与支払方法1.Checked, 1, 2),
+            "銀行名", txt_銀行名.Text,
+            "支店名", txt_支店名.Text,
+            "口座番号", txt_口座番号.Text,
+            "時間外単価", Val(txt_時間外単価.Value & ""),
+            "休日出勤単価", Val(txt_休日出勤単価.Value & ""),
+            "深夜単価", Val(txt_深夜単価.Value & ""),
+            "部署CD", CInt(Val(cmb_部署.SelectedValue & "")),
+            "役職", txt_役職.Text,
+            "健康保険等級", CInt(Val(txt_健康保険_等級.Value & "")),
+            "厚生年金等級", CInt(Val(txt_厚生年金_等級.Value & "")),
+            "年末調整有無FLG", If(cmb_年末調整有無.SelectedIndex = 0, 1, 0),
+            "定額減税しないFLG", If(Chk_定額減税しない.Checked, 1, 0),
+            "更新日", CInt(Now.ToString("yyyyMMdd")),
+            "更新時間", CInt(Now.ToString("HHmmss"))}
 
         Dim strSQL As String
+        Dim strSET As String = ""
+        Dim str項目 As String = ""
+        Dim str値 As String = ""
+        For i As Integer = 0 To obj項目.Length - 1 Step 2
+            strSET = strSET & ", " & obj項目(i) & "=@" & obj項目(i)
+            str項目 = str項目 & ", " & obj項目(i)
+            str値 = str値 & ", @" & obj項目(i)
+        Next
         If m_Local.intMode = 1 Then
-            strSQL = "UPDATE M_09_社員 SET " & String.Join(", ", col.Select(Function(c) c.Key & "=@" & c.Key)) & " WHERE 会社CD=@会社CD AND 社員No=@社員No"
+            strSQL = "UPDATE M_09_社員 SET " & strSET.Substring(2) & " WHERE 会社CD=@会社CD AND 社員No=@社員No"
         Else
-            col.Add(New KeyValuePair(Of String, Object)("登録日", CInt(Now.ToString("yyyyMMdd"))))
-            col.Add(New KeyValuePair(Of String, Object)("削除済FLG", 0))
-            strSQL = "INSERT INTO M_09_社員 (会社CD, 社員No, " & String.Join(", ", col.Select(Function(c) c.Key)) & ") VALUES (@会社CD, @社員No, " & String.Join(", ", col.Select(Function(c) "@" & c.Key)) & ")"
+            strSQL = "INSERT INTO M_09_社員 (会社CD, 社員No" & str項目 & ", 登録日, 削除済FLG) VALUES (@会社CD, @社員No" & str値 & ", @更新日, 0)"
         End If
 
         Try
@@ -268,8 +274,8 @@ Partial Public Class frmSLY9100_従業員入力
                     Using cmd As New SqlClient.SqlCommand(strSQL, cn, trn)
                         cmd.Parameters.AddWithValue("@会社CD", m_Local.int会社CD)
                         cmd.Parameters.AddWithValue("@社員No", int社員No)
-                        For Each c As KeyValuePair(Of String, Object) In col
-                            cmd.Parameters.AddWithValue("@" & c.Key, c.Value)
+                        For i As Integer = 0 To obj項目.Length - 1 Step 2
+                            cmd.Parameters.AddWithValue("@" & obj項目(i), obj項目(i + 1))
                         Next
                         cmd.ExecuteNonQuery()
                     End Using
@@ -369,6 +375,18 @@ Partial Public Class frmSLY9100_従業員入力
         End Try
     End Function
 
+    '値を名前・値の組で渡して読む（Exec_SQL と同じ）
+    Private Function Get_DataSet(ByVal strSQL As String, ParamArray prm() As Object) As DataSet
+        Dim ds As New DataSet
+        Using da As New SqlClient.SqlDataAdapter(strSQL, m_Local.strConnectionString)
+            For i As Integer = 0 To prm.Length - 1 Step 2
+                da.SelectCommand.Parameters.AddWithValue(CStr(prm(i)), prm(i + 1))
+            Next
+            da.Fill(ds, "t_Tmp")
+        End Using
+        Return ds
+    End Function
+
     Private Sub btn_削除_Click(sender As Object, e As EventArgs) Handles btn_削除.Click
         If m_Local.intMode <> 1 Then Exit Sub
         If MsgBox(txt_氏名.Text & " を削除します。よろしいですか?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo, "確認 - " & CN_APPNAME) = MsgBoxResult.No Then Exit Sub
@@ -401,7 +419,7 @@ Partial Public Class frmSLY9100_従業員入力
         Dim prm() As Object = {"@会社CD", m_Local.int会社CD, "@対象年", CN_定額減税_対象年, "@社員No", int社員No, "@残額", CDec(txt_定額減税_額.Value), "@区分", CInt(cls_SLY.EN_定額減税区分CD.e定額減税開始), "@日", int日, "@時間", int時間}
         If Exec_SQL("UPDATE M_09_社員 SET 定額減税区分CD=@区分, 更新日=@日, 更新時間=@時間 WHERE 会社CD=@会社CD AND 社員No=@社員No", prm) = False Then Exit Sub
         'その年の定額減税（005 の給与入力が月ごとに減税額・残額を更新する行）
-        Dim ds As DataSet = m_clsICF.GetQueryDataSet("SELECT 社員No FROM D_20_定額減税 WHERE 会社CD=" & m_Local.int会社CD & " AND 対象年=" & CN_定額減税_対象年 & " AND 社員No=" & int社員No, "t_Tmp")
+        Dim ds As DataSet = Get_DataSet("SELECT 社員No FROM D_20_定額減税 WHERE 会社CD=@会社CD AND 対象年=@対象年 AND 社員No=@社員No", prm)
         If ds.Tables(0).Rows.Count = 0 Then
             Exec_SQL("INSERT INTO D_20_定額減税 (会社CD, 対象年, 社員No, 定額減税残額, 削除済FLG, 登録日, 更新日, 更新時間) VALUES (@会社CD, @対象年, @社員No, @残額, 0, @日, @日, @時間)", prm)
         Else
@@ -437,12 +455,14 @@ Partial Public Class frmSLY9100_従業員入力
             End Using
         End Using
         dgv.Rows.Clear()
-        For Each grp In dt.Rows.Cast(Of DataRow).GroupBy(Function(r) CInt(r("行No")))
-            Dim val(3) As Object
-            For Each r As DataRow In grp
-                val(CInt(r("列No"))) = r("数値")
-            Next
-            If Val(val(EN_VSGCOL.等級) & "") > 0 Then dgv.Rows.Add(val)
+        Dim obj行(3) As Object
+        For i As Integer = 0 To dt.Rows.Count - 1
+            obj行(CInt(dt.Rows(i)("列No"))) = dt.Rows(i)("数値")
+            '行Noの最後の列で1行
+            If i = dt.Rows.Count - 1 OrElse CInt(dt.Rows(i + 1)("行No")) <> CInt(dt.Rows(i)("行No")) Then
+                If Val(obj行(EN_VSGCOL.等級) & "") > 0 Then dgv.Rows.Add(obj行)
+                ReDim obj行(3)
+            End If
         Next
     End Sub
 
@@ -459,7 +479,7 @@ Partial Public Class frmSLY9100_従業員入力
         Dim int旧 As Integer = CInt(txt_社員番号.Value)
         Dim int新 As Integer = Val(InputBox("新しい社員番号（1～999）を入力してください", "社員番号変更 - " & CN_APPNAME, ""))
         If int新 < 1 OrElse int新 > 999 OrElse int新 = int旧 Then Exit Sub
-        If m_clsICF.GetQueryDataSet("SELECT 社員No FROM M_09_社員 WHERE 会社CD=" & m_Local.int会社CD & " AND 社員No=" & int新, "t_Tmp").Tables(0).Rows.Count > 0 Then
+        If Get_DataSet("SELECT 社員No FROM M_09_社員 WHERE 会社CD=@会社CD AND 社員No=@社員No", "@会社CD", m_Local.int会社CD, "@社員No", int新).Tables(0).Rows.Count > 0 Then
             MsgBox("社員番号 " & int新 & " は使用されています", MsgBoxStyle.Information, "確認 - " & CN_APPNAME)
             Exit Sub
         End If

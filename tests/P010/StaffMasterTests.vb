@@ -148,26 +148,27 @@ Public Class StaffMasterTests
 
     <Xunit.Fact>
     Public Sub GradeChosenFromTheLatestTableSetsTheGrade()
-        ' 厚生年金 (種別 2): grade rows from 行No 2; the older table's grade 9 must not show.
-        m_Db.Execute("INSERT INTO M_92_計算率 (適用年月日,種別,表No,行No,列No,数値) VALUES (20200901,2,0,2,0,9);" &
-                     "INSERT INTO M_92_計算率 (適用年月日,種別,表No,行No,列No,数値) VALUES (20240401,2,0,0,4,18.3);" &
-                     "INSERT INTO M_92_計算率 (適用年月日,種別,表No,行No,列No,数値) VALUES (20240401,2,0,2,0,1);" &
-                     "INSERT INTO M_92_計算率 (適用年月日,種別,表No,行No,列No,数値) VALUES (20240401,2,0,2,1,88000);" &
-                     "INSERT INTO M_92_計算率 (適用年月日,種別,表No,行No,列No,数値) VALUES (20240401,2,0,3,0,2);" &
-                     "INSERT INTO M_92_計算率 (適用年月日,種別,表No,行No,列No,数値) VALUES (20240401,2,0,2,2,0);" &
-                     "INSERT INTO M_92_計算率 (適用年月日,種別,表No,行No,列No,数値) VALUES (20240401,2,0,2,3,93000);" &
-                     "INSERT INTO M_92_計算率 (適用年月日,種別,表No,行No,列No,数値) VALUES (20240401,2,0,3,1,98000);" &
-                     "INSERT INTO M_92_計算率 (適用年月日,種別,表No,行No,列No,数値) VALUES (20240401,2,0,3,2,93000);" &
-                     "INSERT INTO M_92_計算率 (適用年月日,種別,表No,行No,列No,数値) VALUES (20240401,2,0,3,3,101000);" &
-                     "INSERT INTO M_09_社員 (会社CD,社員No,氏名,削除済FLG) VALUES (0,6,'渡辺',0)")
+        ' 厚生年金 (種別 2): grades 1-5 from 行No 2, 月額 88,000 + 10,000 a grade; the older table's grade 9 must not show.
+        Dim sb As New Text.StringBuilder("INSERT INTO M_92_計算率 (適用年月日,種別,表No,行No,列No,数値) VALUES (20200901,2,0,2,0,9);")
+        sb.Append("INSERT INTO M_92_計算率 (適用年月日,種別,表No,行No,列No,数値) VALUES (20240401,2,0,0,4,18.3);")
+        For int等級 As Integer = 1 To 5
+            Dim int列() As Integer = {int等級, 78000 + int等級 * 10000, 73000 + int等級 * 10000, 83000 + int等級 * 10000}
+            For i As Integer = 0 To 3
+                sb.Append("INSERT INTO M_92_計算率 (適用年月日,種別,表No,行No,列No,数値) VALUES (20240401,2,0," & (int等級 + 1) & "," & i & "," & int列(i) & ");")
+            Next
+        Next
+        m_Db.Execute(sb.ToString & "INSERT INTO M_09_社員 (会社CD,社員No,氏名,削除済FLG) VALUES (0,6,'渡辺',0)")
         Dim frm As SLY9100_StaffMaster.frmSLY9100_従業員入力 = Open(6)
 
         frm.btn_厚生年金_等級.PerformClick()
-        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm.dgv_厚生年金, {New DataGridViewCellEventArgs(0, 1)})
-
-        Xunit.Assert.Equal(2, frm.dgv_厚生年金.Rows.Count)
-        Xunit.Assert.Equal(98000D, CDec(frm.dgv_厚生年金.Rows(1).Cells(1).Value))
-        Xunit.Assert.Equal(2D, frm.txt_厚生年金_等級.Value)
+        Xunit.Assert.Equal(5, frm.dgv_厚生年金.Rows.Count)
+        Xunit.Assert.Equal(118000D, CDec(frm.dgv_厚生年金.Rows(3).Cells(1).Value))
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm.dgv_厚生年金, {New DataGridViewCellEventArgs(0, 3)})
+        Answer_Msg(Sub() frm.btn_登録.PerformClick())
         frm.Close()
+
+        Dim frm2 As SLY9100_StaffMaster.frmSLY9100_従業員入力 = Open(6)
+        Xunit.Assert.Equal(4D, frm2.txt_厚生年金_等級.Value)
+        frm2.Close()
     End Sub
 End Class
