@@ -49,21 +49,19 @@ Public Class frmSLY0000_MENU
         frmStart.ProgressBar1.Visible = True
         frmStart.Timer1.Enabled = True
         frmStart.Show()
+        frmStart.Refresh()
         Dim strDDL As String = IO.File.ReadAllText(IO.Path.Combine(m_clsICF.AppPath, "Salary.sql"))
-        Dim tsk As Task = Task.Run(Sub()
-                                       For Each strSQL As String In System.Text.RegularExpressions.Regex.Split(strDDL, "^\s*GO\s*$", System.Text.RegularExpressions.RegexOptions.Multiline Or System.Text.RegularExpressions.RegexOptions.IgnoreCase)
-                                           If strSQL.Trim <> "" Then m_clsICF.ExecQuery(strSQL)
-                                       Next
-                                   End Sub)
-        Do Until tsk.IsCompleted
-            Application.DoEvents()
-            Threading.Thread.Sleep(50)
-        Loop
-        frmStart.Close()
-        If tsk.IsFaulted Then
-            MsgBox(tsk.Exception.InnerException.Message, MsgBoxStyle.Critical, "起動エラー")
+        Try
+            For Each strSQL As String In System.Text.RegularExpressions.Regex.Split(strDDL, "^\s*GO\s*$", System.Text.RegularExpressions.RegexOptions.Multiline Or System.Text.RegularExpressions.RegexOptions.IgnoreCase)
+                If strSQL.Trim <> "" Then m_clsICF.ExecQuery(strSQL)
+                Application.DoEvents()
+            Next
+        Catch ex As Exception
+            frmStart.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "起動エラー")
             Return False
-        End If
+        End Try
+        frmStart.Close()
 
         Dim frmWelcome As New frmSC_COPY9003_ようこそ
         frmWelcome.MODE = frmSC_COPY9003_ようこそ.EN_MODE.e新規または更新

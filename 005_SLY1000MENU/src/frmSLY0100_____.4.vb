@@ -425,7 +425,7 @@ Partial Public Class frmSLY0100_給与入力
     ''' </summary>
     Private Sub 入力欄_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_社員番号.Enter, txt_支給1.Enter, txt_支給10.Enter, txt_支給9.Enter, txt_支給8.Enter, txt_支給7.Enter, txt_支給6.Enter, txt_支給5.Enter, txt_支給4.Enter, txt_支給3.Enter, txt_支給2.Enter, txt_支給18.Enter, txt_支給20.Enter, txt_支給19.Enter, txt_支給17.Enter, txt_支給16.Enter, txt_支給15.Enter, txt_支給14.Enter, txt_支給13.Enter, txt_支給12.Enter, txt_支給11.Enter, txt_控除20.Enter, txt_控除19.Enter, txt_控除18.Enter, txt_控除17.Enter, txt_控除16.Enter, txt_控除15.Enter, txt_控除14.Enter, txt_控除13.Enter, txt_控除12.Enter, txt_控除11.Enter, txt_控除10.Enter, txt_控除9.Enter, txt_控除8.Enter, txt_控除7.Enter, txt_控除6.Enter, txt_控除5.Enter, txt_控除4.Enter, txt_控除3.Enter, txt_控除2.Enter, txt_控除1.Enter, txt_合計8.Enter, txt_合計7.Enter, txt_合計6.Enter, txt_合計5.Enter, txt_合計4.Enter, txt_合計3.Enter, txt_合計2.Enter, txt_合計1.Enter, txt_有休残.Enter, txt_欠勤.Enter, txt_有休.Enter, txt_特休.Enter, txt_休出.Enter, txt_出勤.Enter, dte_遅早分.Enter, dte_休日出勤分.Enter, dte_時間外分.Enter, dte_出勤分.Enter, dte_深夜出勤分.Enter, txt_年末調整還付金.Enter, txt_年末調整徴収金.Enter
 
-        ' Shows the focus message for the field that was entered, whichever case matched above.
+        ' Shows the focus message for the field that was entered.
         Call Show_FocusMessage(sender.name)
     End Sub
 

@@ -359,8 +359,8 @@ Partial Public Class frmSLY0100_給与入力
         Me.txt_控除6.Value = _int支給合計 - Me.txt_控除5.Value
 
         Dim _int控除合計 As Integer = 0
-        ' 控除5 stands in for 控除1-4 so they are counted once. 控除6 is left out because it is a
-        ' derived amount, not a deduction.
+        ' 控除5 stands in for 控除1-4 (and 控除21) so they are counted once. 控除6 is left out because
+        ' it is a derived amount, not a deduction.
         _int控除合計 = Me.txt_控除5.Value + Me.txt_控除7.Value _
             + Me.txt_控除8.Value + Me.txt_控除9.Value _
             + Me.txt_控除10.Value + Me.txt_控除11.Value _

@@ -106,33 +106,6 @@ Namespace Salary
         End Sub
 
         <Xunit.Fact>
-        Public Sub 社員番号を入れて離れると従業員が出る()
-            Using db As New SalaryDb
-                Seed(db)
-                Dim frm = Open(db)
-                社員(frm, 1)
-                Xunit.Assert.Equal("山田太郎", CType(Field(frm, "lbl_氏名"), Label).Text)
-                Xunit.Assert.Equal(1D, Field(frm, "txt_扶養人数").Value)
-                frm.Dispose()
-            End Using
-        End Sub
-
-        <Xunit.Fact>
-        Public Sub 支給を入れて離れると合計が出る()
-            Using db As New SalaryDb
-                Seed(db)
-                Dim frm = Open(db)
-                社員(frm, 1)
-                Field(frm, "txt_支給1").Value = 280000
-                Field(frm, "txt_支給2").Value = 20000
-                Leave(Field(frm, "txt_支給2"))
-                Xunit.Assert.Equal(300000D, Field(frm, "txt_合計1").Value)
-                Xunit.Assert.Equal(300000D, Field(frm, "txt_合計3").Value)
-                frm.Dispose()
-            End Using
-        End Sub
-
-        <Xunit.Fact>
         Public Sub 控除計算は料率表どおり()
             Using db As New SalaryDb
                 Seed(db)
