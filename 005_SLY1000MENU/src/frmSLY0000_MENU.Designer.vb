@@ -11,6 +11,8 @@ Partial Class frmSLY0000_MENU
         Me.num_月 = New System.Windows.Forms.NumericUpDown
         Me.lbl_社員No = New System.Windows.Forms.Label
         Me.num_社員No = New System.Windows.Forms.NumericUpDown
+        Me.opt_給与 = New System.Windows.Forms.RadioButton
+        Me.opt_賞与 = New System.Windows.Forms.RadioButton
         Me.pnl_ボタン = New System.Windows.Forms.FlowLayoutPanel
         Me.btn_給与入力 = New System.Windows.Forms.Button
         Me.btn_給与基本設定 = New System.Windows.Forms.Button
@@ -42,7 +44,16 @@ Partial Class frmSLY0000_MENU
         Me.num_社員No.Location = New System.Drawing.Point(290, 12)
         Me.num_社員No.Size = New System.Drawing.Size(80, 19)
         Me.num_社員No.Maximum = 99999999
-        Me.pnl_ボタン.Location = New System.Drawing.Point(12, 45)
+        Me.opt_給与.Location = New System.Drawing.Point(80, 40)
+        Me.opt_給与.AutoSize = True
+        Me.opt_給与.Checked = True
+        Me.opt_給与.Name = "opt_給与"
+        Me.opt_給与.Text = "給与"
+        Me.opt_賞与.Location = New System.Drawing.Point(160, 40)
+        Me.opt_賞与.AutoSize = True
+        Me.opt_賞与.Name = "opt_賞与"
+        Me.opt_賞与.Text = "賞与"
+        Me.pnl_ボタン.Location = New System.Drawing.Point(12, 70)
         Me.pnl_ボタン.Size = New System.Drawing.Size(430, 290)
         Me.pnl_ボタン.Controls.AddRange(New System.Windows.Forms.Control() {Me.btn_給与入力, Me.btn_給与基本設定, Me.btn_給与賞与項目設定, Me.btn_給与入力確認, Me.btn_DATA出力, Me.btn_MN扶養, Me.btn_従業員, Me.btn_会社情報, Me.btn_保険率, Me.btn_年末調整入力, Me.btn_年末調整印刷, Me.btn_閉じる})
         Me.btn_給与入力.Name = "btn_給与入力"
@@ -81,8 +92,8 @@ Partial Class frmSLY0000_MENU
         Me.btn_閉じる.Name = "btn_閉じる"
         Me.btn_閉じる.Size = New System.Drawing.Size(200, 40)
         Me.btn_閉じる.Text = "閉じる"
-        Me.ClientSize = New System.Drawing.Size(454, 345)
-        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.lbl_年月, Me.num_年, Me.num_月, Me.lbl_社員No, Me.num_社員No, Me.pnl_ボタン})
+        Me.ClientSize = New System.Drawing.Size(454, 370)
+        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.lbl_年月, Me.num_年, Me.num_月, Me.lbl_社員No, Me.num_社員No, Me.opt_給与, Me.opt_賞与, Me.pnl_ボタン})
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.Name = "frmSLY0000_MENU"
@@ -95,6 +106,8 @@ Partial Class frmSLY0000_MENU
     Friend WithEvents num_月 As System.Windows.Forms.NumericUpDown
     Friend WithEvents lbl_社員No As System.Windows.Forms.Label
     Friend WithEvents num_社員No As System.Windows.Forms.NumericUpDown
+    Friend WithEvents opt_給与 As System.Windows.Forms.RadioButton
+    Friend WithEvents opt_賞与 As System.Windows.Forms.RadioButton
     Friend WithEvents pnl_ボタン As System.Windows.Forms.FlowLayoutPanel
     Friend WithEvents btn_給与入力 As System.Windows.Forms.Button
     Friend WithEvents btn_給与基本設定 As System.Windows.Forms.Button

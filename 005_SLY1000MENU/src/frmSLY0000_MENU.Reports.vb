@@ -6,7 +6,7 @@ Partial Class frmSLY0000_MENU
     Private WithEvents btn_賃金台帳 As New Button With {.Name = "btn_賃金台帳", .Text = "賃金台帳", .Size = New Size(200, 40)}
     Private WithEvents btn_社員一覧賃金台帳 As New Button With {.Name = "btn_社員一覧賃金台帳", .Text = "社員一覧賃金台帳", .Size = New Size(200, 40)}
     Private WithEvents btn_現金支給金種一覧表 As New Button With {.Name = "btn_現金支給金種一覧表", .Text = "現金支給金種一覧表", .Size = New Size(200, 40)}
-    Private WithEvents btn_銀行振込一覧表 As New Button With {.Name = "btn_銀行振込一覧表", .Text = "銀行振込一覧表", .Size = New Size(200, 40)}
+    Friend WithEvents btn_銀行振込一覧表 As New Button With {.Name = "btn_銀行振込一覧表", .Text = "銀行振込一覧表", .Size = New Size(200, 40)}
 
     Private Sub frmSLY0000_MENU_Reports_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         pnl_ボタン.Controls.AddRange(New Control() {btn_賃金台帳, btn_社員一覧賃金台帳, btn_現金支給金種一覧表, btn_銀行振込一覧表})
@@ -17,6 +17,7 @@ Partial Class frmSLY0000_MENU
 
     '賃金台帳（印刷年・社員番号）
     Private Sub btn_賃金台帳_Click(sender As Object, e As EventArgs) Handles btn_賃金台帳.Click
+        Set_入力値()
         If num_社員No.Value = 0 Then
             MsgBox("社員を選択してください", vbInformation, "確認")
             num_社員No.Focus()
@@ -26,6 +27,7 @@ Partial Class frmSLY0000_MENU
     End Sub
 
     Private Sub btn_月別帳票_Click(sender As Object, e As EventArgs) Handles btn_社員一覧賃金台帳.Click, btn_現金支給金種一覧表.Click, btn_銀行振込一覧表.Click
+        Set_入力値()
         '給与・賞与の選択（frmSLY0101）
         Dim frm As New frmSLY0101_給与種別選択
         With frm
@@ -33,7 +35,7 @@ Partial Class frmSLY0000_MENU
             .会社CD = m_Local.int会社CD
             .給与年 = num_年.Value
             .給与月 = num_月.Value
-            .給与種別 = frmSLY0101_給与種別選択.EN_給与種別.en給与
+            .給与種別 = 給与種別
             .ShowDialog()
         End With
         If sender Is btn_社員一覧賃金台帳 Then

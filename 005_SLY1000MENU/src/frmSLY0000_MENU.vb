@@ -76,17 +76,34 @@ Public Class frmSLY0000_MENU
         End Get
     End Property
 
+    '給与種別（給与・賞与の選択。給与入力と月別の帳票が frmSLY0101 に渡す）
+    Private ReadOnly Property 給与種別() As frmSLY0101_給与種別選択.EN_給与種別
+        Get
+            If opt_賞与.Checked Then Return frmSLY0101_給与種別選択.EN_給与種別.en賞与
+            Return frmSLY0101_給与種別選択.EN_給与種別.en給与
+        End Get
+    End Property
+
+    '入力中の年・月・社員No を Value にする（Mono の NumericUpDown は入力した文字を遅れて Value にする）
+    Private Sub Set_入力値()
+        For Each num As NumericUpDown In New NumericUpDown() {num_年, num_月, num_社員No}
+            If IsNumeric(num.Text) Then num.Value = Math.Min(Math.Max(CDec(num.Text), num.Minimum), num.Maximum)
+        Next
+    End Sub
+
     Private Sub btn_給与入力_Click(sender As Object, e As EventArgs) Handles btn_給与入力.Click
         '給与種別選択（frmSLY0101）は給与入力のLoadで開く
         Dim frm As New frmSLY0100_給与入力
         With frm
             .ConectionString = m_Local.strConnectionString
             .会社CD = m_Local.int会社CD
+            .給与種別 = 給与種別
             .ShowDialog()
         End With
     End Sub
 
     Private Sub btn_給与基本設定_Click(sender As Object, e As EventArgs) Handles btn_給与基本設定.Click
+        Set_入力値()
         Dim frm As New frmSLY0910_給与基本設定
         With frm
             .ConectionString = m_Local.strConnectionString
@@ -108,6 +125,7 @@ Public Class frmSLY0000_MENU
     End Sub
 
     Private Sub btn_給与入力確認_Click(sender As Object, e As EventArgs) Handles btn_給与入力確認.Click
+        Set_入力値()
         Dim frm As New frmSLY0011_給与入力確認
         With frm
             .ConnectionString = m_Local.strConnectionString
@@ -119,6 +137,7 @@ Public Class frmSLY0000_MENU
     End Sub
 
     Private Sub btn_DATA出力_Click(sender As Object, e As EventArgs) Handles btn_DATA出力.Click
+        Set_入力値()
         Dim frm As New frmSLY0700_DATA出力
         With frm
             .ConectionString = m_Local.strConnectionString
@@ -129,6 +148,7 @@ Public Class frmSLY0000_MENU
     End Sub
 
     Private Sub btn_MN扶養_Click(sender As Object, e As EventArgs) Handles btn_MN扶養.Click
+        Set_入力値()
         Dim frm As New frmSLY0010_MN扶養
         With frm
             .ConnectionString = m_Local.strConnectionString
@@ -151,10 +171,12 @@ Public Class frmSLY0000_MENU
     End Sub
 
     Private Sub btn_年末調整入力_Click(sender As Object, e As EventArgs) Handles btn_年末調整入力.Click
+        Set_入力値()
         m_clsICF.Exec_pg(IO.Path.Combine(m_clsICF.AppPath, "SLY0200_NenmatuNyuryoku.exe"), 起動PARAM & (num_年.Value * 100 + num_月.Value))
     End Sub
 
     Private Sub btn_年末調整印刷_Click(sender As Object, e As EventArgs) Handles btn_年末調整印刷.Click
+        Set_入力値()
         m_clsICF.Exec_pg(IO.Path.Combine(m_clsICF.AppPath, "SLY0600_NenmatuInsatu.exe"), num_年.Value.ToString)
     End Sub
 

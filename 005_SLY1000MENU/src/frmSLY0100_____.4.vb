@@ -11,7 +11,7 @@ Partial Public Class frmSLY0100_給与入力
         Dim cls As String = Environ("SystemDrive") & "\"
         Dim str_path = cls + "pellalin\給与"
         Dim str_name = "\Salary.mdb"
-        ' The menu hands the connection string (and 会社CD, start mode) on through the properties; standing alone,
+        ' The menu hands the connection string (and 会社CD, 給与種別) on through the properties; standing alone,
         ' the setting or the Jet file, and the arguments of the command line.
         Dim bln呼出 As Boolean = Not String.IsNullOrEmpty(m_Local.strConnectionString)
         If String.IsNullOrEmpty(m_Local.strConnectionString) Then m_Local.strConnectionString = If(Configuration.ConfigurationManager.ConnectionStrings("Salary")?.ConnectionString, CN_CONNECTION.Replace("%PATH%", str_path + str_name))
@@ -69,14 +69,12 @@ Partial Public Class frmSLY0100_給与入力
                 m_Local.enm起動 = CInt(My.Application.CommandLineArgs(0).Substring(7, 1))
             End If
         Else
-            'パラメータなし（呼び出し元が給与年月・種別を渡した時はそれを使う）
-            If m_Local.int給与年 = 0 Then
-                m_Local.int給与年 = System.DateTime.Now.AddMonths(-1).ToString("yyyy")
-                m_Local.int給与月 = System.DateTime.Now.AddMonths(-1).ToString("MM")
-            End If
+            'パラメータなし（呼び出し元が給与種別を渡した時はそれを使う）
+            m_Local.int給与年 = System.DateTime.Now.AddMonths(-1).ToString("yyyy")
+            m_Local.int給与月 = System.DateTime.Now.AddMonths(-1).ToString("MM")
             If Not bln呼出 Then m_Local.int給与種別 = EN_給与種別.en給与
             '起動パラメータ追加
-            If Not bln呼出 Then m_Local.enm起動 = cls_SLY会社.EN_起動PARAM.通常版
+            m_Local.enm起動 = cls_SLY会社.EN_起動PARAM.通常版
         End If
 
         ' The dialog always overrides the year, month and type, and also supplies the payment date

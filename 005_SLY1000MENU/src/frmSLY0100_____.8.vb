@@ -16,26 +16,7 @@ Partial Public Class frmSLY0100_給与入力
         End Set
     End Property
 
-    ''' <summary>起動区分（呼び出し元から）</summary>
-    Public WriteOnly Property 起動PARAM As cls_SLY会社.EN_起動PARAM
-        Set(value As cls_SLY会社.EN_起動PARAM)
-            m_Local.enm起動 = value
-        End Set
-    End Property
-
-    ''' <summary>給与年・給与月・給与種別（呼び出し元から。渡さない時は前月の給与）</summary>
-    Public WriteOnly Property 給与年 As Integer
-        Set(value As Integer)
-            m_Local.int給与年 = value
-        End Set
-    End Property
-
-    Public WriteOnly Property 給与月 As Integer
-        Set(value As Integer)
-            m_Local.int給与月 = value
-        End Set
-    End Property
-
+    ''' <summary>給与種別（呼び出し元から。渡さない時は給与）</summary>
     Friend WriteOnly Property 給与種別 As EN_給与種別
         Set(value As EN_給与種別)
             m_Local.int給与種別 = value

@@ -19,13 +19,13 @@ Public Class MenuJobTests
         Return cls.GetQueryDataSet(strSQL).Tables(0)
     End Function
 
-    ''' <summary>Opens the menu with the year/month (and employee) a user would set, then clicks the button.</summary>
+    ''' <summary>Opens the menu, types the year/month (and employee) as a user would and clicks the button at once.</summary>
     Private Sub Click(ByVal drv As MenuDriver, ByVal btn As Func(Of SLY1000_MENU.frmSLY0000_MENU, Button), Optional ByVal int年 As Integer = 2026, Optional ByVal int月 As Integer = 11, Optional ByVal int社員No As Integer = 0)
         Using menu As New SLY1000_MENU.frmSLY0000_MENU
             menu.Show()
-            menu.num_年.Value = int年
-            menu.num_月.Value = int月
-            menu.num_社員No.Value = int社員No
+            menu.num_年.Text = int年.ToString
+            menu.num_月.Text = int月.ToString
+            menu.num_社員No.Text = int社員No.ToString
             btn(menu).PerformClick()
             menu.Close()
         End Using
@@ -144,5 +144,37 @@ Public Class MenuJobTests
         Xunit.Assert.NotEqual("123456789012", strStored)
         Xunit.Assert.Equal("123456789012", New SLY1000_MENU.cls_SLY().Move_String(strStored, 20240405, False))
         Xunit.Assert.Equal("123456789012", strShown)
+    End Sub
+
+    <Xunit.Fact>
+    Public Sub 銀行振込一覧表_賞与を選ぶと賞与の振込を出す()
+        m_Db.Execute("UPDATE M_01_会社 SET 給与締日CD=31,給与支払日CD=25,給与支払月CD=1 WHERE 会社CD=0;" &
+                     "INSERT INTO M_05_給与 (会社CD,給与年,給与月,給与区分,支払日,支払タイトル) VALUES (0,2027,12,1,20271225,N'12月給与'),(0,2027,21,2,20271210,N'冬季賞与');" &
+                     "INSERT INTO M_09_社員 (会社CD,社員No,氏名,銀行名,支店名,口座種別CD,口座番号,有効FLG,削除済FLG) VALUES (0,61,N'高橋三郎',N'みずほ銀行',N'本店',1,'7654321',0,0);" &
+                     "INSERT INTO D_10_給与 (会社CD,年月,種別,社員No,氏名,銀行1振込額,削除済FLG) VALUES (0,202712,0,61,N'高橋三郎',254500,0),(0,202721,1,61,N'高橋三郎',410000,0)")
+        Dim lst As New List(Of String)
+        Using drv As New MenuDriver(m_Db.ConnectionString)
+            drv.OnForm(Of SLY1000_MENU.frmSLY0101_給与種別選択)(Sub(f) f.btn_選択.PerformClick())
+            Using menu As New SLY1000_MENU.frmSLY0000_MENU
+                menu.Show()
+                menu.num_年.Text = "2027"
+                menu.num_月.Text = "12"
+                menu.opt_賞与.Checked = True
+                menu.btn_銀行振込一覧表.PerformClick()
+                menu.Close()
+            End Using
+        End Using
+
+        For Each frm As Form In Application.OpenForms.OfType(Of SLY1000_MENU.rptPreview)().ToList()
+            For Each pg As Object In CType(frm, SLY1000_MENU.rptPreview).arv_プレビュー.Document.Pages
+                For Each it As Object In pg.Items
+                    lst.Add(it.Name & "=" & it.Text)
+                Next
+            Next
+            frm.Close()
+        Next
+        Xunit.Assert.Contains("lbl_タイトル=冬季賞与", lst)
+        Xunit.Assert.Contains("txt_出勤時間=410,000", lst)
+        Xunit.Assert.DoesNotContain("txt_出勤時間=254,500", lst)
     End Sub
 End Class

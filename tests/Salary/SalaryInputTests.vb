@@ -54,12 +54,10 @@ Namespace Salary
         End Function
 
         ''' <summary>Opens 給与入力 as the menu does; frmSLY0101 is answered with the month (and what pick does to it).</summary>
-        Private Function Open(db As SalaryDb, Optional pick As Action(Of SLY1000_MENU.frmSLY0101_給与種別選択) = Nothing,
-                              Optional 種別 As SLY1000_MENU.frmSLY0100_給与入力.EN_給与種別 = SLY1000_MENU.frmSLY0100_給与入力.EN_給与種別.en給与) As SLY1000_MENU.frmSLY0100_給与入力
+        Private Function Open(db As SalaryDb, Optional pick As Action(Of SLY1000_MENU.frmSLY0101_給与種別選択) = Nothing) As SLY1000_MENU.frmSLY0100_給与入力
             Dim frm As New SLY1000_MENU.frmSLY0100_給与入力
             frm.ConectionString = db.ConnectionString
             frm.会社CD = 0
-            frm.給与種別 = 種別
             Using New Dialogs(Function(f)
                                   Dim sel = TryCast(f, SLY1000_MENU.frmSLY0101_給与種別選択)
                                   If sel Is Nothing Then Return False
@@ -93,15 +91,29 @@ Namespace Salary
         End Sub
 
         <Xunit.Fact>
-        Public Sub 賞与を選ぶと支払タイトルがM_05に残り入力種別に出る()
+        Public Sub メニューで賞与を選ぶと支払タイトルがM_05に残り賞与入力が開く()
             Using db As New SalaryDb
                 Seed(db)
-                Dim frm = Open(db, Sub(sel) sel.Controls.Find("txt_タイトル13", True)(0).Text = "冬季賞与",
-                               SLY1000_MENU.frmSLY0100_給与入力.EN_給与種別.en賞与)
+                Dim strShown As String = Nothing
+                Using drv As New MenuDriver(db.ConnectionString)
+                    drv.OnForm(Of SLY1000_MENU.frmSLY0101_給与種別選択)(Sub(f)
+                                                                  f.txt_タイトル13.Text = "冬季賞与"
+                                                                  f.btn_選択.PerformClick()
+                                                              End Sub)
+                    drv.OnForm(Of SLY1000_MENU.frmSLY0100_給与入力)(Sub(f)
+                                                             strShown = f.Text & " " & f.btn_入力種別.Text
+                                                             f.Close()
+                                                         End Sub)
+                    Using menu As New SLY1000_MENU.frmSLY0000_MENU
+                        menu.Show()
+                        menu.opt_賞与.Checked = True
+                        menu.btn_給与入力.PerformClick()
+                        menu.Close()
+                    End Using
+                End Using
                 Xunit.Assert.Equal("冬季賞与", Scalar(db, "SELECT 支払タイトル FROM M_05_給与 WHERE 給与年=" & m_月.Year & " AND 給与月=21"))
-                Xunit.Assert.EndsWith("：賞与(1)", CType(Field(frm, "btn_入力種別"), Button).Text)
-                Xunit.Assert.StartsWith("賞与入力", frm.Text)
-                frm.Dispose()
+                Xunit.Assert.StartsWith("賞与入力", strShown)
+                Xunit.Assert.EndsWith("：賞与(1)", strShown)
             End Using
         End Sub
 
