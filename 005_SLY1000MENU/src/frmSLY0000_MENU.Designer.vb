@@ -45,12 +45,12 @@ Partial Class frmSLY0000_MENU
         Me.num_社員No.Size = New System.Drawing.Size(80, 19)
         Me.num_社員No.Maximum = 99999999
         Me.opt_給与.Location = New System.Drawing.Point(80, 40)
-        Me.opt_給与.AutoSize = True
+        Me.opt_給与.Size = New System.Drawing.Size(70, 20)
         Me.opt_給与.Checked = True
         Me.opt_給与.Name = "opt_給与"
         Me.opt_給与.Text = "給与"
         Me.opt_賞与.Location = New System.Drawing.Point(160, 40)
-        Me.opt_賞与.AutoSize = True
+        Me.opt_賞与.Size = New System.Drawing.Size(70, 20)
         Me.opt_賞与.Name = "opt_賞与"
         Me.opt_賞与.Text = "賞与"
         Me.pnl_ボタン.Location = New System.Drawing.Point(12, 70)
