@@ -190,15 +190,18 @@ Partial Public Class rptSLY0600_年末調整印刷2016
             If m_Local.intDetailCnt Mod 2 = 0 Then
                 eArgs.EOF = False
                 sLineColor = Drawing.Color.Green
-                ' This extra pass clears no text. Only the right-hand boxes and labels are
-                ' restyled, with green borders instead of blue.
+                ' This extra pass clears the text boxes, and restyles the right-hand boxes and
+                ' labels with green borders instead of blue.
                 For Each Obj In Me.Detail.Controls
                     If Obj.name.ToString.Substring(0, 5) = "txt_r" Then
+                        Obj.text = ""
                         CType(Obj, GrapeCity.ActiveReports.SectionReportModel.TextBox).ForeColor = Drawing.Color.Black
                         CType(Obj, GrapeCity.ActiveReports.SectionReportModel.TextBox).Border.TopColor = sLineColor
                         CType(Obj, GrapeCity.ActiveReports.SectionReportModel.TextBox).Border.BottomColor = sLineColor
                         CType(Obj, GrapeCity.ActiveReports.SectionReportModel.TextBox).Border.LeftColor = sLineColor
                         CType(Obj, GrapeCity.ActiveReports.SectionReportModel.TextBox).Border.RightColor = sLineColor
+                    ElseIf Obj.name.ToString.Substring(0, 3) = "txt" Then
+                        Obj.text = ""
                     ElseIf Obj.name.ToString.Substring(0, 5) = "lbl_r" Then
                         CType(Obj, GrapeCity.ActiveReports.SectionReportModel.Label).ForeColor = sLineColor
                         CType(Obj, GrapeCity.ActiveReports.SectionReportModel.Label).Border.TopColor = sLineColor

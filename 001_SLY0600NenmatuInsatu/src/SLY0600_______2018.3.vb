@@ -151,11 +151,14 @@ Partial Public Class rptSLY0600_年末調整印刷2018
                 Dim cntl        As Object
                 For Each cntl In Detail.Controls
                     If cntl.name.ToString().Substring(0, 5) = "txt_r" Then
+                        cntl.text = ""
                         CType(cntl, GrapeCity.ActiveReports.SectionReportModel.TextBox).ForeColor = Color.Black
                         CType(cntl, GrapeCity.ActiveReports.SectionReportModel.TextBox).Border.TopColor = borderColor
                         CType(cntl, GrapeCity.ActiveReports.SectionReportModel.TextBox).Border.BottomColor = borderColor
                         CType(cntl, GrapeCity.ActiveReports.SectionReportModel.TextBox).Border.LeftColor = borderColor
                         CType(cntl, GrapeCity.ActiveReports.SectionReportModel.TextBox).Border.RightColor = borderColor
+                    ElseIf cntl.name.ToString().Substring(0, 3) = "txt" Then
+                        cntl.text = ""
                     ElseIf cntl.name.ToString().Substring(0, 5) = "lbl_r" Then
                         CType(cntl, GrapeCity.ActiveReports.SectionReportModel.Label).ForeColor = borderColor
                         CType(cntl, GrapeCity.ActiveReports.SectionReportModel.Label).Border.TopColor = borderColor

@@ -144,11 +144,14 @@ Partial Public Class rptSLY0600_年末調整印刷2020
                 Dim obj As Object
                 For Each obj In Detail.Controls
                     If obj.name.ToString().Substring(0, 5) = "txt_r" Then
+                        obj.text = ""
                         CType(obj, SectionReportModel.TextBox).ForeColor = Color.Black
                         CType(obj, SectionReportModel.TextBox).Border.TopColor = col
                         CType(obj, SectionReportModel.TextBox).Border.BottomColor = col
                         CType(obj, SectionReportModel.TextBox).Border.LeftColor = col
                         CType(obj, SectionReportModel.TextBox).Border.RightColor = col
+                    ElseIf obj.name.ToString().Substring(0, 3) = "txt" Then
+                        obj.text = ""
                     ElseIf obj.name.ToString().Substring(0, 5) = "lbl_r" Then
                         CType(obj, SectionReportModel.Label).ForeColor = col
                         CType(obj, SectionReportModel.Label).Border.TopColor = col

@@ -142,11 +142,14 @@ Partial Public Class rptSLY0600_年末調整印刷2024
                 Dim objDetail As Object
                 For Each objDetail In Detail.Controls
                     If objDetail.name.ToString.Substring(0, 5) = "txt_r" Then
+                        objDetail.text = ""
                         CType(objDetail, GrapeCity.ActiveReports.SectionReportModel.TextBox).ForeColor = System.Drawing.Color.Black
                         CType(objDetail, GrapeCity.ActiveReports.SectionReportModel.TextBox).Border.TopColor = colo
                         CType(objDetail, GrapeCity.ActiveReports.SectionReportModel.TextBox).Border.BottomColor = colo
                         CType(objDetail, GrapeCity.ActiveReports.SectionReportModel.TextBox).Border.LeftColor = colo
                         CType(objDetail, GrapeCity.ActiveReports.SectionReportModel.TextBox).Border.RightColor = colo
+                    ElseIf objDetail.name.ToString.Substring(0, 3) = "txt" Then
+                        objDetail.text = ""
                     Else
                         If objDetail.name.ToString.Substring(0, 5) = "lbl_r" Then
                             CType(objDetail, GrapeCity.ActiveReports.SectionReportModel.Label).ForeColor = colo

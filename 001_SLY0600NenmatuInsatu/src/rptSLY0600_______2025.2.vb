@@ -185,17 +185,22 @@ Partial Public Class rptSLY0600_年末調整印刷2025
 
                 Dim data As Object
                 ' The padding detail gets green borders on its right-side fields, while record
-                ' details get blue. Its text boxes are not cleared here.
+                ' details get blue. Its text boxes are cleared here.
                 Dim objColor As Color = Color.Green
 
                 For Each data In Me.Detail.Controls
                     If CType(data, Object).name.ToString.Substring(0, 5) = "txt_r" Then
 
+                        data.text = ""
                         CType(data, GrapeCity.ActiveReports.SectionReportModel.TextBox).ForeColor = Color.Black
                         CType(data, GrapeCity.ActiveReports.SectionReportModel.TextBox).Border.TopColor = objColor
                         CType(data, GrapeCity.ActiveReports.SectionReportModel.TextBox).Border.BottomColor = objColor
                         CType(data, GrapeCity.ActiveReports.SectionReportModel.TextBox).Border.LeftColor = objColor
                         CType(data, GrapeCity.ActiveReports.SectionReportModel.TextBox).Border.RightColor = objColor
+
+                    ElseIf CType(data, Object).name.ToString.Substring(0, 3) = "txt" Then
+
+                        data.text = ""
 
                     ElseIf CType(data, Object).name.ToString.Substring(0, 5) = "lbl_r" Then
 

@@ -1,4 +1,4 @@
-''' <summary>年末調整データを入れた２人（山田：配偶者・扶養３人、佐藤：扶養なし）</summary>
+''' <summary>年末調整データを入れた２人（山田：配偶者・扶養３人、佐藤：扶養なし）。2018年・2021年は山田１人</summary>
 Public Class P001Db
     Inherits SalaryDb
 
@@ -18,6 +18,9 @@ Public Class P001Db
             Execute("INSERT INTO D_11_年末調整 (会社CD,年,社員No,氏名,小計金額,給与所得控除後の金額,給与所得控除後の金額調整控除後,社会保険料給与分,生命保険料控除,配偶者特別控除,基礎控除額,所得控除額の合計,年調年税額,配偶者控除区分Cd,住宅借入金等特別控除) VALUES " &
                 "(0," & y & ",1,N'山田 太郎',6000000,4360000,4360000,880000,40000,380000,480000,2430000,98500,1,120000)," &
                 "(0," & y & ",2,N'佐藤 花子',1800000,1180000,1180000,260000,0,0,480000,740000,21900,0,0);")
+        Next
+        For Each y As Integer In {2018, 2021}
+            Execute("INSERT INTO D_11_年末調整 (会社CD,年,社員No,氏名,小計金額,給与所得控除後の金額,配偶者控除区分Cd) VALUES (0," & y & ",1,N'山田 太郎',6000000,4360000,1)")
         Next
     End Sub
 End Class
@@ -65,6 +68,21 @@ Public Class P001_年末調整印刷
         Xunit.Assert.Equal("1,800,000", 佐藤("txt_l_支払金額"))
         Xunit.Assert.Equal("21,900", 佐藤("txt_r_源泉徴収税額"))
         Xunit.Assert.Equal(If(int年 = 2024, "*", ""), 佐藤("txt_l_中途就退職_就職"))
+    End Sub
+
+    ''' <summary>人数が奇数なら両面印刷の埋め草の頁が付き、前の人の欄を何も持たない</summary>
+    <Xunit.Theory>
+    <Xunit.InlineData(2018)>
+    <Xunit.InlineData(2021)>
+    Public Sub 埋め草の頁は空欄(ByVal int年 As Integer)
+        Dim rpt As GrapeCity.ActiveReports.SectionReport = SLY0600_NenmatuInsatu.modSLY0600.Run_年末調整印刷(m_Db.ConnectionString, 0, int年, New ProgressBar)
+
+        Xunit.Assert.Equal(2, rpt.Document.Pages.Count)
+        Dim lst As New List(Of String)
+        For Each item As GrapeCity.ActiveReports.Document.Page.Item In rpt.Document.Pages(1).Items
+            If item.Name.StartsWith("txt") AndAlso item.Text <> "" Then lst.Add(item.Name & "=" & item.Text)
+        Next
+        Xunit.Assert.Empty(lst)
     End Sub
 
 End Class
