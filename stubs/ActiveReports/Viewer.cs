@@ -1,6 +1,6 @@
 // Stands in for the report viewers of GrapeCity ActiveReports and of the older DataDynamics ActiveReports (outside
 // products that cannot be had here): Windows Forms controls that show a document's pages one at a time, drawn
-// plainly with System.Drawing, with a toolbar to turn the pages.
+// plainly with System.Drawing, with a toolbar to turn the pages and to print them.
 using System;
 using System.Collections.Generic;
 using System.Drawing;
@@ -77,7 +77,7 @@ namespace GrapeCity.ActiveReports.Viewer.Win
         }
     }
 
-    /// <summary>Shows the pages of Document; the toolbar turns the pages.</summary>
+    /// <summary>Shows the pages of Document; the toolbar turns the pages and prints them.</summary>
     public class Viewer : UserControl
     {
         private readonly PageView m_view = new PageView();
@@ -91,6 +91,7 @@ namespace GrapeCity.ActiveReports.Viewer.Win
             m_bar.Items.Add(new ToolStripButton("◀", null, (s, e) => m_view.Current--) { Name = "btnPrev" });
             m_bar.Items.Add(m_pageLabel);
             m_bar.Items.Add(new ToolStripButton("▶", null, (s, e) => m_view.Current++) { Name = "btnNext" });
+            m_bar.Items.Add(new ToolStripButton("印刷", null, (s, e) => Print()) { Name = "btnPrint" });
             m_view.PageChanged += (s, e) => ShowPageNumber();
             Controls.Add(m_view);
             Controls.Add(m_bar);
@@ -117,6 +118,18 @@ namespace GrapeCity.ActiveReports.Viewer.Win
         }
 
         public float Zoom { get => m_view.Zoom; set { m_view.Zoom = value; m_view.Invalidate(); } }
+
+        /// <summary>The print tool: a print dialog on the document's printer settings, then the document's printer.</summary>
+        private void Print()
+        {
+            if (m_doc == null || m_doc.Pages.Count == 0) return;
+            var ps = m_doc.Printer.PrinterSettings;
+            ps.MinimumPage = ps.FromPage = 1;
+            ps.MaximumPage = ps.ToPage = m_doc.Pages.Count;
+            using (var dlg = new PrintDialog { PrinterSettings = ps, AllowSomePages = true })
+                if (dlg.ShowDialog(FindForm()) != DialogResult.OK) return;
+            m_doc.Print();
+        }
 
         private void ShowPageNumber() =>
             m_pageLabel.Text = m_view.Pages.Count == 0 ? "0 / 0" : (m_view.Current + 1) + " / " + m_view.Pages.Count;

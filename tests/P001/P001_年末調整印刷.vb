@@ -85,4 +85,39 @@ Public Class P001_年末調整印刷
         Xunit.Assert.Empty(lst)
     End Sub
 
+    ''' <summary>プレビューの印刷ボタン：印刷ダイアログのOKで全頁がプリンタへ（頁ごとのPNGファイル）</summary>
+    <Xunit.Fact>
+    Public Sub プレビューから印刷()
+        Dim rpt As GrapeCity.ActiveReports.SectionReport = SLY0600_NenmatuInsatu.modSLY0600.Run_年末調整印刷(m_Db.ConnectionString, 0, 2022, New ProgressBar)
+        Dim doc As GrapeCity.ActiveReports.Document.SectionDocument = rpt.Document
+        doc.Name = "rpt_" & Guid.NewGuid().ToString("N")
+        Dim frm As New Form
+        Dim arv As New GrapeCity.ActiveReports.Viewer.Win.Viewer With {.Dock = DockStyle.Fill}
+        frm.Controls.Add(arv)
+        arv.Document = doc
+        frm.Show()
+        Dim tmr As New Timer With {.Interval = 300}
+        AddHandler tmr.Tick, Sub()
+                                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                     If f.Text = "Print" AndAlso f.AcceptButton IsNot Nothing Then
+                                         tmr.Stop()
+                                         f.AcceptButton.PerformClick()
+                                     End If
+                                 Next
+                             End Sub
+        tmr.Start()
+        For Each c As Control In arv.Controls
+            If TypeOf c Is ToolStrip Then CType(c, ToolStrip).Items("btnPrint").PerformClick()
+        Next
+        tmr.Stop()
+        frm.Close()
+
+        Dim strPrinter As String = If(String.IsNullOrEmpty(doc.Printer.PrinterName), "printer", doc.Printer.PrinterName)
+        For i As Integer = 1 To 2
+            Dim strFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "print", strPrinter, doc.Name & "_" & i & ".png")
+            Xunit.Assert.True(IO.File.Exists(strFile), strFile)
+            IO.File.Delete(strFile)
+        Next
+    End Sub
+
 End Class
