@@ -85,35 +85,30 @@ Module modSLY0600
     Friend Function Set_明細(ByVal rpt As GrapeCity.ActiveReports.SectionReport, ByVal sec As GrapeCity.ActiveReports.SectionReportModel.Section,
                             ByVal cmp As cls_SLY会社, ByVal strCon As String, ByVal int会社CD As Integer, ByVal int調整年度 As Integer) As Boolean
         Dim icf As New cls_PelnotraCommonFunction
-        Dim F = Function(s As String) rpt.Fields(s).Value & ""
-        Dim 日付 = Function(s As String) As Date?
-                     Dim str As String = Format(Val(F(s)), "0000/00/00")
-                     Return If(Val(F(s)) > 0 AndAlso IsDate(str), CDate(str), CType(Nothing, Date?))
-                 End Function
+        Dim dte As Date
         Dim dte年末 As Date = CDate(int調整年度 & "/12/31")
-        Dim bln中途退職 As Boolean = Val(F("中途退職FLG")) = 1 OrElse Val(F("年末調整有無FLG")) = 0
+        Dim bln中途退職 As Boolean = Val(Get_値(rpt, "中途退職FLG")) = 1 OrElse Val(Get_値(rpt, "年末調整有無FLG")) = 0
 
         '中途就・退職
         For Each str As String In {"入社日付", "退職日付"}
-            Dim d As Date? = 日付(str)
-            If d.HasValue AndAlso d.Value.Year = int調整年度 Then
+            If Get_日付(rpt, str, dte) AndAlso dte.Year = int調整年度 Then
                 Set_値(sec, "*", If(str = "入社日付", {"txt_l_中途就退職_就職", "txt_r_中途就退職_就職"}, {"txt_l_中途就退職_退職", "txt_r_中途就退職_退職"}))
-                Set_値(sec, icf.WarekiFormat(d.Value, "yy"), "txt_l_中途就退職_年", "txt_r_中途就退職_年")
-                Set_値(sec, Format(d.Value.Month, "00"), "txt_l_中途就退職_月", "txt_r_中途就退職_月")
-                Set_値(sec, Format(d.Value.Day, "00"), "txt_l_中途就退職_日", "txt_r_中途就退職_日")
+                Set_値(sec, icf.WarekiFormat(dte, "yy"), "txt_l_中途就退職_年", "txt_r_中途就退職_年")
+                Set_値(sec, Format(dte.Month, "00"), "txt_l_中途就退職_月", "txt_r_中途就退職_月")
+                Set_値(sec, Format(dte.Day, "00"), "txt_l_中途就退職_日", "txt_r_中途就退職_日")
             End If
         Next
 
         '受給者の生年月日（元号欄・未成年者）
-        Dim dte生年月日 As Date? = 日付("生年月日")
-        If dte生年月日.HasValue Then
-            Dim str元号 As String = icf.WarekiFormat(dte生年月日.Value, "ggg")
+        Dim dte生年月日 As Date
+        If Get_日付(rpt, "生年月日", dte生年月日) Then
+            Dim str元号 As String = icf.WarekiFormat(dte生年月日, "ggg")
             Set_値(sec, str元号, "txt_元号")
             Set_値(sec, "*", "txt_l_" & str元号, "txt_r_" & str元号)
-            Set_値(sec, icf.WarekiFormat(dte生年月日.Value, "yy"), "txt_l_生年", "txt_r_生年")
-            Set_値(sec, Format(dte生年月日.Value.Month, "00"), "txt_l_生月", "txt_r_生月")
-            Set_値(sec, Format(dte生年月日.Value.Day, "00"), "txt_l_生日", "txt_r_生日")
-            If Val(icf.Get_年齢(dte生年月日.Value, cls_PelnotraCommonFunction.EN_年齢.年齢_歳のみ, dte年末)) < 20 Then Set_値(sec, "*", "txt_未成年者", "txt_r_未成年者")
+            Set_値(sec, icf.WarekiFormat(dte生年月日, "yy"), "txt_l_生年", "txt_r_生年")
+            Set_値(sec, Format(dte生年月日.Month, "00"), "txt_l_生月", "txt_r_生月")
+            Set_値(sec, Format(dte生年月日.Day, "00"), "txt_l_生日", "txt_r_生日")
+            If Val(icf.Get_年齢(dte生年月日, cls_PelnotraCommonFunction.EN_年齢.年齢_歳のみ, dte年末)) < 20 Then Set_値(sec, "*", "txt_未成年者", "txt_r_未成年者")
         End If
 
         '扶養親族・障害者の数、配偶者の合計所得（年齢は年末で判定）
@@ -121,7 +116,7 @@ Module modSLY0600
         Dim int特障 As Integer, int特障同居 As Integer, int障害 As Integer
         Dim dbl配偶者所得 As Double = 0, dbl特親控除 As Double = 0
         Dim cls控除 As New cls_控除
-        For Each dr As DataRow In Get_表(strCon, "SELECT * FROM M_10_扶養 WHERE 会社CD = @p0 AND 社員No = @p1 AND 氏名 <> '' ORDER BY 扶養区分", int会社CD, Val(F("社員No"))).Rows
+        For Each dr As DataRow In Get_表(strCon, "SELECT * FROM M_10_扶養 WHERE 会社CD = @p0 AND 社員No = @p1 AND 氏名 <> '' ORDER BY 扶養区分", int会社CD, Val(Get_値(rpt, "社員No"))).Rows
             Dim intAge As Integer = -1
             If Val(dr("生年月日").ToString) > 0 AndAlso IsDate(Format(Val(dr("生年月日").ToString), "0000/00/00")) Then
                 intAge = Val(icf.Get_年齢(CDate(Format(Val(dr("生年月日").ToString), "0000/00/00")), cls_PelnotraCommonFunction.EN_年齢.年齢_歳のみ, dte年末))
@@ -151,56 +146,54 @@ Module modSLY0600
                 intその他 += 1
             End If
         Next
-        Dim N = Function(i As Double) If(i = 0, Nothing, CObj(i))
-        Set_値(sec, N(int特定), "txt_l_扶養家族数特定", "txt_r_扶養家族数特定")
-        Set_値(sec, N(int特親), "txt_l_扶養家族数特親")
-        Set_値(sec, N(dbl特親控除), "txt_l_特定親族特別控除")
-        Set_値(sec, N(int老人), "txt_l_扶養家族数老人", "txt_r_扶養家族数老人")
-        Set_値(sec, N(int老人同居), "txt_l_扶養家族数老人_同居", "txt_r_扶養家族数老人_同居")
-        Set_値(sec, N(intその他), "txt_l_扶養家族数その他", "txt_r_扶養家族数その他")
-        Set_値(sec, N(int年少), "txt_l_扶養家族数年少")
-        Set_値(sec, N(int特障), "txt_l_障害者数特別", "txt_r_障害者数特別")
-        Set_値(sec, N(int特障同居), "txt_l_障害者数特別_同居", "txt_r_障害者数特別_同居")
-        Set_値(sec, N(int障害), "txt_l_障害者数その他", "txt_r_障害者数その他")
-        Set_値(sec, N(dbl配偶者所得), "txt_配偶者所得", "txt_l_配偶者所得", "txt_r_配偶者所得")
+        Set_値(sec, Get_数値(int特定), "txt_l_扶養家族数特定", "txt_r_扶養家族数特定")
+        Set_値(sec, Get_数値(int特親), "txt_l_扶養家族数特親")
+        Set_値(sec, Get_数値(dbl特親控除), "txt_l_特定親族特別控除")
+        Set_値(sec, Get_数値(int老人), "txt_l_扶養家族数老人", "txt_r_扶養家族数老人")
+        Set_値(sec, Get_数値(int老人同居), "txt_l_扶養家族数老人_同居", "txt_r_扶養家族数老人_同居")
+        Set_値(sec, Get_数値(intその他), "txt_l_扶養家族数その他", "txt_r_扶養家族数その他")
+        Set_値(sec, Get_数値(int年少), "txt_l_扶養家族数年少")
+        Set_値(sec, Get_数値(int特障), "txt_l_障害者数特別", "txt_r_障害者数特別")
+        Set_値(sec, Get_数値(int特障同居), "txt_l_障害者数特別_同居", "txt_r_障害者数特別_同居")
+        Set_値(sec, Get_数値(int障害), "txt_l_障害者数その他", "txt_r_障害者数その他")
+        Set_値(sec, Get_数値(dbl配偶者所得), "txt_配偶者所得", "txt_l_配偶者所得", "txt_r_配偶者所得")
 
         '控除対象配偶者の有無・老人（配偶者控除区分CD：1,4 一般 / 2,5 老人）
-        Select Case Val(F("配偶者控除区分CD"))
+        Select Case Val(Get_値(rpt, "配偶者控除区分CD"))
             Case 1, 4
                 Set_値(sec, "*", "txt_控除対象配偶者有", "txt_l_控除対象配偶者有", "txt_r_控除対象配偶者有")
             Case 2, 5
                 Set_値(sec, "*", "txt_控除対象配偶者有", "txt_l_控除対象配偶者有", "txt_r_控除対象配偶者有", "txt_控除対象配偶者老人", "txt_l_控除対象配偶者老人", "txt_r_控除対象配偶者老人")
             Case Else
-                If dbl配偶者所得 > 0 OrElse Val(F("配偶者特別控除")) > 0 Then Set_値(sec, "*", "txt_r_控除対象配偶者無")
+                If dbl配偶者所得 > 0 OrElse Val(Get_値(rpt, "配偶者特別控除")) > 0 Then Set_値(sec, "*", "txt_r_控除対象配偶者無")
         End Select
 
         '保険料の内訳（2016様式は非連結）
-        Set_値(sec, N(Val(F("生命保険料"))), "txt_l_新生命保険料金額", "txt_r_新生命保険料金額")
-        Set_値(sec, N(Val(F("生命保険料2"))), "txt_r_旧生命保険料金額")
-        Set_値(sec, N(Val(F("介護医療保険料"))), "txt_l_介護医療保険料", "txt_r_介護医療保険料")
-        Set_値(sec, N(Val(F("年金保険料2"))), "txt_r_旧個人年金保険料")
-        If Val(F("国民年金料")) > 0 Then Set_値(sec, "国民年金保険料等の金額 " & Format(Val(F("国民年金料")), "#,##0") & "円", "txt_r_国民年金")
+        Set_値(sec, Get_数値(Val(Get_値(rpt, "生命保険料"))), "txt_l_新生命保険料金額", "txt_r_新生命保険料金額")
+        Set_値(sec, Get_数値(Val(Get_値(rpt, "生命保険料2"))), "txt_r_旧生命保険料金額")
+        Set_値(sec, Get_数値(Val(Get_値(rpt, "介護医療保険料"))), "txt_l_介護医療保険料", "txt_r_介護医療保険料")
+        Set_値(sec, Get_数値(Val(Get_値(rpt, "年金保険料2"))), "txt_r_旧個人年金保険料")
+        If Val(Get_値(rpt, "国民年金料")) > 0 Then Set_値(sec, "国民年金保険料等の金額 " & Format(Val(Get_値(rpt, "国民年金料")), "#,##0") & "円", "txt_r_国民年金")
 
         '住宅借入金等特別控除
-        Set_値(sec, N(Val(F("住宅借入金等特別控除"))), "txt_l_住宅借入金等特別控除額", "txt_r_住宅借入金等特別控除額")
-        Set_値(sec, N(Val(F("住宅借入_特別控除適用数"))), "txt_l_住宅借入金等_特別控除適用数")
-        Set_値(sec, N(Val(F("住宅借入_特別控除可能額"))), "txt_l_住宅借入金等_特別控除可能額")
-        If Val(F("住宅借入_特別控除可能額")) > 0 Then Set_値(sec, "住宅借入金等特別控除可能額 " & Format(Val(F("住宅借入_特別控除可能額")), "#,##0") & "円", "txt_r_住宅借入")
+        Set_値(sec, Get_数値(Val(Get_値(rpt, "住宅借入金等特別控除"))), "txt_l_住宅借入金等特別控除額", "txt_r_住宅借入金等特別控除額")
+        Set_値(sec, Get_数値(Val(Get_値(rpt, "住宅借入_特別控除適用数"))), "txt_l_住宅借入金等_特別控除適用数")
+        Set_値(sec, Get_数値(Val(Get_値(rpt, "住宅借入_特別控除可能額"))), "txt_l_住宅借入金等_特別控除可能額")
+        If Val(Get_値(rpt, "住宅借入_特別控除可能額")) > 0 Then Set_値(sec, "住宅借入金等特別控除可能額 " & Format(Val(Get_値(rpt, "住宅借入_特別控除可能額")), "#,##0") & "円", "txt_r_住宅借入")
         For i As Integer = 1 To 2
-            Dim d As Date? = 日付(If(i = 1, "居住開始年月日", "居住開始年月日2"))
-            If d.HasValue Then
-                Set_値(sec, icf.WarekiFormat(d.Value, "gggyy年MM月dd日"), "txt_l_居住開始年月" & i)
-                If i = 1 Then Set_値(sec, "居住開始年月日 " & icf.WarekiFormat(d.Value, "gggyy年MM月dd日"), "txt_r_居住開始年月日")
+            If Get_日付(rpt, If(i = 1, "居住開始年月日", "居住開始年月日2"), dte) Then
+                Set_値(sec, icf.WarekiFormat(dte, "gggyy年MM月dd日"), "txt_l_居住開始年月" & i)
+                If i = 1 Then Set_値(sec, "居住開始年月日 " & icf.WarekiFormat(dte, "gggyy年MM月dd日"), "txt_r_居住開始年月日")
             End If
-            If Val(F("住宅借入_特別控除区分" & i)) <> 0 OrElse Not IsNumeric(F("住宅借入_特別控除区分" & i)) Then Set_値(sec, F("住宅借入_特別控除区分" & i), "txt_l_住宅借入金等_特別控除区分" & i)
-            Set_値(sec, N(Val(F("住宅借入_年末残高" & i))), "txt_l_住宅借入金等_年末残高" & i)
+            If Val(Get_値(rpt, "住宅借入_特別控除区分" & i)) <> 0 OrElse Not IsNumeric(Get_値(rpt, "住宅借入_特別控除区分" & i)) Then Set_値(sec, Get_値(rpt, "住宅借入_特別控除区分" & i), "txt_l_住宅借入金等_特別控除区分" & i)
+            Set_値(sec, Get_数値(Val(Get_値(rpt, "住宅借入_年末残高" & i))), "txt_l_住宅借入金等_年末残高" & i)
         Next
 
         '個人番号（受給者）・法人番号（支払者）を１桁ずつ
         Dim clsEmp As New cls_従業員
         clsEmp.ConnectionString = strCon
         clsEmp.会社CD = int会社CD
-        Dim strMN As String = If(clsEmp.Read(Val(F("社員No"))), clsEmp.MN, "")
+        Dim strMN As String = If(clsEmp.Read(Val(Get_値(rpt, "社員No"))), clsEmp.MN, "")
         For i As Integer = 1 To Math.Min(strMN.Length, 12)
             Set_値(sec, strMN.Substring(i - 1, 1), "txt_個人番号" & i)
         Next
@@ -215,6 +208,27 @@ Module modSLY0600
         Next
 
         Return bln中途退職
+    End Function
+
+    ''' <summary>行の項目の値（文字列）</summary>
+    Private Function Get_値(ByVal rpt As GrapeCity.ActiveReports.SectionReport, ByVal strName As String) As String
+        Return rpt.Fields(strName).Value & ""
+    End Function
+
+    ''' <summary>行の日付項目（yyyymmdd）を日付にする。0や日付でない値ならFalse</summary>
+    Private Function Get_日付(ByVal rpt As GrapeCity.ActiveReports.SectionReport, ByVal strName As String, ByRef dte As Date) As Boolean
+        Dim str As String = Format(Val(Get_値(rpt, strName)), "0000/00/00")
+        If Val(Get_値(rpt, strName)) > 0 AndAlso IsDate(str) Then
+            dte = CDate(str)
+            Return True
+        End If
+        Return False
+    End Function
+
+    ''' <summary>0は空欄（Nothing）、それ以外は数値のまま</summary>
+    Private Function Get_数値(ByVal dbl As Double) As Object
+        If dbl = 0 Then Return Nothing
+        Return dbl
     End Function
 
     ''' <summary>明細にある名前の欄へ値を入れる（様式に無い欄は飛ばす）</summary>
