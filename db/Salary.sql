@@ -1,13 +1,17 @@
 -- Schema of the Salary database (T-SQL DDL). Every table and column the parts read or write;
 -- dates are int yyyyMMdd, times int HHmmss, amounts decimal, codes and flags int (0 when not set).
--- The menu's first start and the test fixture run this file as it is. No rows are needed to start.
+-- The menu's first start and the test fixture run this file as it is; the rows at its end are what the jobs read
+-- and no job writes.
 
--- M_01_会社: company; cls_SLY会社.Read, 002, 009
+-- M_01_会社: company; cls_SLY会社.Read, 002, 009 (the kana and 連絡者名 only 009)
 CREATE TABLE M_01_会社 (
     会社CD int NOT NULL,
     会社名称 nvarchar(255) NULL,
+    会社名カナ nvarchar(255) NULL,
     代表者名 nvarchar(255) NULL,
+    連絡者名 nvarchar(255) NULL,
     住所 nvarchar(255) NULL,
+    住所カナ nvarchar(255) NULL,
     BKUP_Folder1 nvarchar(255) NULL,
     BKUP_Folder2 nvarchar(255) NULL,
     BKUP_Folder3 nvarchar(255) NULL,
@@ -448,8 +452,8 @@ CREATE TABLE D_11_年末調整 (
     住宅借入_特別控除適用数 int NULL DEFAULT 0,
     住宅借入_特別控除可能額 decimal(12,0) NULL DEFAULT 0,
     居住開始年月日2 int NULL DEFAULT 0,
-    住宅借入_特別控除区分1 int NULL DEFAULT 0,
-    住宅借入_特別控除区分2 int NULL DEFAULT 0,
+    住宅借入_特別控除区分1 nvarchar(10) NULL,
+    住宅借入_特別控除区分2 nvarchar(10) NULL,
     住宅借入_年末残高1 decimal(12,0) NULL DEFAULT 0,
     住宅借入_年末残高2 decimal(12,0) NULL DEFAULT 0,
     非課税通勤手当 decimal(12,0) NULL DEFAULT 0,
@@ -559,3 +563,49 @@ CREATE TABLE D_99_LOG (
 -- The one row the programs need to start: the menu and the other programs read company 0 (cls_SLY会社.Read) and
 -- show the first-start dialog (frmSLY0007_DB確認) while it is missing. Its details are typed in with 会社情報入力.
 INSERT INTO M_01_会社 (会社CD, 削除済FLG) VALUES (0, 0);
+
+
+-- M_02_ITEM rows that the jobs read and no job writes (給与賞与項目設定 writes only its editable slots), for salary (K)
+-- and bonus (S): the pay (SIKYU) and deduction (KOUJYO) item slots 1–20, the totals 1–8 (KEI) and the taxable flags
+-- (TAXFLG, 処理区分1: 0 課税, 1 非課税; salary 支給20 is left out of 課税対象額 by 控除計算). The fixed items carry the
+-- names the code gives them (D_10_給与 columns, 給与入力's 時間外/休日出勤/深夜出勤 hours that give 支給2–4, the labels of
+-- 給与賞与項目設定, the reports' 支給合計/控除合計/差引支給額, 社員一覧賃金台帳's 健康保険/介護保険); editable slots are blank.
+INSERT INTO M_02_ITEM (ITEM区分, 見出区分, SUB区分, ITEMCD, 名称) VALUES
+    ('SLY_K_SIKYU', 0, 0, 1, N'基本給'), ('SLY_K_SIKYU', 0, 0, 2, N'時間外'), ('SLY_K_SIKYU', 0, 0, 3, N'休日出勤'), ('SLY_K_SIKYU', 0, 0, 4, N'深夜出勤'), ('SLY_K_SIKYU', 0, 0, 5, N''),
+    ('SLY_K_SIKYU', 0, 0, 6, N''), ('SLY_K_SIKYU', 0, 0, 7, N''), ('SLY_K_SIKYU', 0, 0, 8, N''), ('SLY_K_SIKYU', 0, 0, 9, N''), ('SLY_K_SIKYU', 0, 0, 10, N''),
+    ('SLY_K_SIKYU', 0, 0, 11, N''), ('SLY_K_SIKYU', 0, 0, 12, N''), ('SLY_K_SIKYU', 0, 0, 13, N''), ('SLY_K_SIKYU', 0, 0, 14, N''), ('SLY_K_SIKYU', 0, 0, 15, N''),
+    ('SLY_K_SIKYU', 0, 0, 16, N''), ('SLY_K_SIKYU', 0, 0, 17, N'出張時交通費'), ('SLY_K_SIKYU', 0, 0, 18, N'勤怠控除'), ('SLY_K_SIKYU', 0, 0, 19, N'課税通勤費'), ('SLY_K_SIKYU', 0, 0, 20, N'非課税通勤費'),
+    ('SLY_K_KOUJYO', 0, 0, 1, N'健康保険'), ('SLY_K_KOUJYO', 0, 0, 2, N'介護保険'), ('SLY_K_KOUJYO', 0, 0, 3, N'厚生年金'), ('SLY_K_KOUJYO', 0, 0, 4, N'雇用保険'), ('SLY_K_KOUJYO', 0, 0, 5, N'社会保険合計'),
+    ('SLY_K_KOUJYO', 0, 0, 6, N'課税対象額'), ('SLY_K_KOUJYO', 0, 0, 7, N'所得税'), ('SLY_K_KOUJYO', 0, 0, 8, N'住民税'), ('SLY_K_KOUJYO', 0, 0, 9, N''), ('SLY_K_KOUJYO', 0, 0, 10, N''),
+    ('SLY_K_KOUJYO', 0, 0, 11, N''), ('SLY_K_KOUJYO', 0, 0, 12, N''), ('SLY_K_KOUJYO', 0, 0, 13, N''), ('SLY_K_KOUJYO', 0, 0, 14, N''), ('SLY_K_KOUJYO', 0, 0, 15, N''),
+    ('SLY_K_KOUJYO', 0, 0, 16, N''), ('SLY_K_KOUJYO', 0, 0, 17, N''), ('SLY_K_KOUJYO', 0, 0, 18, N''), ('SLY_K_KOUJYO', 0, 0, 19, N''), ('SLY_K_KOUJYO', 0, 0, 20, N''),
+    ('SLY_K_KEI', 0, 0, 1, N'支給合計'), ('SLY_K_KEI', 0, 0, 2, N'控除合計'), ('SLY_K_KEI', 0, 0, 3, N'差引支給額'), ('SLY_K_KEI', 0, 0, 4, N'銀行1振込額'), ('SLY_K_KEI', 0, 0, 5, N'銀行2振込額'),
+    ('SLY_K_KEI', 0, 0, 6, N'現金支給額'), ('SLY_K_KEI', 0, 0, 7, N'翌月繰越額'), ('SLY_K_KEI', 0, 0, 8, N'前月繰越額'),
+    ('SLY_S_SIKYU', 0, 0, 1, N'賞与'), ('SLY_S_SIKYU', 0, 0, 2, N''), ('SLY_S_SIKYU', 0, 0, 3, N''), ('SLY_S_SIKYU', 0, 0, 4, N''), ('SLY_S_SIKYU', 0, 0, 5, N''),
+    ('SLY_S_SIKYU', 0, 0, 6, N''), ('SLY_S_SIKYU', 0, 0, 7, N''), ('SLY_S_SIKYU', 0, 0, 8, N''), ('SLY_S_SIKYU', 0, 0, 9, N''), ('SLY_S_SIKYU', 0, 0, 10, N''),
+    ('SLY_S_SIKYU', 0, 0, 11, N''), ('SLY_S_SIKYU', 0, 0, 12, N''), ('SLY_S_SIKYU', 0, 0, 13, N''), ('SLY_S_SIKYU', 0, 0, 14, N''), ('SLY_S_SIKYU', 0, 0, 15, N''),
+    ('SLY_S_SIKYU', 0, 0, 16, N''), ('SLY_S_SIKYU', 0, 0, 17, N''), ('SLY_S_SIKYU', 0, 0, 18, N''), ('SLY_S_SIKYU', 0, 0, 19, N''), ('SLY_S_SIKYU', 0, 0, 20, N''),
+    ('SLY_S_KOUJYO', 0, 0, 1, N'健康保険'), ('SLY_S_KOUJYO', 0, 0, 2, N'介護保険'), ('SLY_S_KOUJYO', 0, 0, 3, N'厚生年金'), ('SLY_S_KOUJYO', 0, 0, 4, N'雇用保険'), ('SLY_S_KOUJYO', 0, 0, 5, N'社会保険合計'),
+    ('SLY_S_KOUJYO', 0, 0, 6, N'課税対象額'), ('SLY_S_KOUJYO', 0, 0, 7, N'所得税'), ('SLY_S_KOUJYO', 0, 0, 8, N'住民税'), ('SLY_S_KOUJYO', 0, 0, 9, N''), ('SLY_S_KOUJYO', 0, 0, 10, N''),
+    ('SLY_S_KOUJYO', 0, 0, 11, N''), ('SLY_S_KOUJYO', 0, 0, 12, N''), ('SLY_S_KOUJYO', 0, 0, 13, N''), ('SLY_S_KOUJYO', 0, 0, 14, N''), ('SLY_S_KOUJYO', 0, 0, 15, N''),
+    ('SLY_S_KOUJYO', 0, 0, 16, N''), ('SLY_S_KOUJYO', 0, 0, 17, N''), ('SLY_S_KOUJYO', 0, 0, 18, N''), ('SLY_S_KOUJYO', 0, 0, 19, N''), ('SLY_S_KOUJYO', 0, 0, 20, N''),
+    ('SLY_S_KEI', 0, 0, 1, N'支給合計'), ('SLY_S_KEI', 0, 0, 2, N'控除合計'), ('SLY_S_KEI', 0, 0, 3, N'差引支給額'), ('SLY_S_KEI', 0, 0, 4, N'銀行1振込額'), ('SLY_S_KEI', 0, 0, 5, N'銀行2振込額'),
+    ('SLY_S_KEI', 0, 0, 6, N'現金支給額'), ('SLY_S_KEI', 0, 0, 7, N'翌月繰越額'), ('SLY_S_KEI', 0, 0, 8, N'前月繰越額');
+INSERT INTO M_02_ITEM (ITEM区分, 見出区分, SUB区分, ITEMCD, 処理区分1) VALUES
+    ('SLY_K_TAXFLG_SIKYU', 0, 0, 1, 0), ('SLY_K_TAXFLG_SIKYU', 0, 0, 2, 0), ('SLY_K_TAXFLG_SIKYU', 0, 0, 3, 0), ('SLY_K_TAXFLG_SIKYU', 0, 0, 4, 0), ('SLY_K_TAXFLG_SIKYU', 0, 0, 5, 0),
+    ('SLY_K_TAXFLG_SIKYU', 0, 0, 6, 0), ('SLY_K_TAXFLG_SIKYU', 0, 0, 7, 0), ('SLY_K_TAXFLG_SIKYU', 0, 0, 8, 0), ('SLY_K_TAXFLG_SIKYU', 0, 0, 9, 0), ('SLY_K_TAXFLG_SIKYU', 0, 0, 10, 0),
+    ('SLY_K_TAXFLG_SIKYU', 0, 0, 11, 0), ('SLY_K_TAXFLG_SIKYU', 0, 0, 12, 0), ('SLY_K_TAXFLG_SIKYU', 0, 0, 13, 0), ('SLY_K_TAXFLG_SIKYU', 0, 0, 14, 0), ('SLY_K_TAXFLG_SIKYU', 0, 0, 15, 0),
+    ('SLY_K_TAXFLG_SIKYU', 0, 0, 16, 0), ('SLY_K_TAXFLG_SIKYU', 0, 0, 17, 0), ('SLY_K_TAXFLG_SIKYU', 0, 0, 18, 0), ('SLY_K_TAXFLG_SIKYU', 0, 0, 19, 0), ('SLY_K_TAXFLG_SIKYU', 0, 0, 20, 1),
+    ('SLY_S_TAXFLG_SIKYU', 0, 0, 1, 0), ('SLY_S_TAXFLG_SIKYU', 0, 0, 2, 0), ('SLY_S_TAXFLG_SIKYU', 0, 0, 3, 0), ('SLY_S_TAXFLG_SIKYU', 0, 0, 4, 0), ('SLY_S_TAXFLG_SIKYU', 0, 0, 5, 0),
+    ('SLY_S_TAXFLG_SIKYU', 0, 0, 6, 0), ('SLY_S_TAXFLG_SIKYU', 0, 0, 7, 0), ('SLY_S_TAXFLG_SIKYU', 0, 0, 8, 0), ('SLY_S_TAXFLG_SIKYU', 0, 0, 9, 0), ('SLY_S_TAXFLG_SIKYU', 0, 0, 10, 0),
+    ('SLY_S_TAXFLG_SIKYU', 0, 0, 11, 0), ('SLY_S_TAXFLG_SIKYU', 0, 0, 12, 0), ('SLY_S_TAXFLG_SIKYU', 0, 0, 13, 0), ('SLY_S_TAXFLG_SIKYU', 0, 0, 14, 0), ('SLY_S_TAXFLG_SIKYU', 0, 0, 15, 0),
+    ('SLY_S_TAXFLG_SIKYU', 0, 0, 16, 0), ('SLY_S_TAXFLG_SIKYU', 0, 0, 17, 0), ('SLY_S_TAXFLG_SIKYU', 0, 0, 18, 0), ('SLY_S_TAXFLG_SIKYU', 0, 0, 19, 0), ('SLY_S_TAXFLG_SIKYU', 0, 0, 20, 0);
+
+-- The years of the year pickers (Dlg_SelectBox): those the code's tax tables and year-end report classes cover
+-- (from 2010), through the current year, named as the code names a year (WarekiFormat "gggyy年" of 1 January).
+INSERT INTO M_02_ITEM (ITEM区分, 見出区分, SUB区分, ITEMCD, 名称) VALUES
+    ('SLY_NEN', 0, 0, 2010, N'平成22年'), ('SLY_NEN', 0, 0, 2011, N'平成23年'), ('SLY_NEN', 0, 0, 2012, N'平成24年'), ('SLY_NEN', 0, 0, 2013, N'平成25年'),
+    ('SLY_NEN', 0, 0, 2014, N'平成26年'), ('SLY_NEN', 0, 0, 2015, N'平成27年'), ('SLY_NEN', 0, 0, 2016, N'平成28年'), ('SLY_NEN', 0, 0, 2017, N'平成29年'),
+    ('SLY_NEN', 0, 0, 2018, N'平成30年'), ('SLY_NEN', 0, 0, 2019, N'平成31年'), ('SLY_NEN', 0, 0, 2020, N'令和02年'), ('SLY_NEN', 0, 0, 2021, N'令和03年'),
+    ('SLY_NEN', 0, 0, 2022, N'令和04年'), ('SLY_NEN', 0, 0, 2023, N'令和05年'), ('SLY_NEN', 0, 0, 2024, N'令和06年'), ('SLY_NEN', 0, 0, 2025, N'令和07年'),
+    ('SLY_NEN', 0, 0, 2026, N'令和08年');

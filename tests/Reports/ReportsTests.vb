@@ -11,13 +11,10 @@ Public Class ReportsTests
     Public Sub New(ByVal db As SalaryDb)
         m_db = db
         Dim sql As New Text.StringBuilder
-        sql.AppendLine("DELETE FROM M_01_会社; DELETE FROM M_02_ITEM; DELETE FROM M_05_給与; DELETE FROM M_09_社員; DELETE FROM D_10_給与; DELETE FROM D_10_給与_控除;")
+        sql.AppendLine("DELETE FROM M_01_会社; DELETE FROM M_02_ITEM WHERE ITEM区分='SLY_BUSYO'; DELETE FROM M_05_給与; DELETE FROM M_09_社員; DELETE FROM D_10_給与; DELETE FROM D_10_給与_控除;")
         sql.AppendLine("INSERT INTO M_01_会社 (会社CD, 会社名称, 住所, 削除済FLG) VALUES (0, N'ペルノトラ商事', N'東京都千代田区1-1', 0);")
-        ' The master holds 20 pay and 20 deduction items, as the item settings save them.
-        For i As Integer = 1 To 20
-            sql.AppendFormat("INSERT INTO M_02_ITEM (ITEM区分, 見出区分, SUB区分, ITEMCD, 名称, 有効FLG, 削除済FLG) VALUES ('SLY_K_SIKYU', 0, 0, {0}, N'{1}', 0, 0), ('SLY_K_KOUJYO', 0, 0, {0}, N'{2}', 0, 0);", i, If(i = 1, "基本給", If(i = 2, "役職手当", "")), If(i = 3, "厚生年金", "")).AppendLine()
-        Next
-        sql.AppendLine("INSERT INTO M_02_ITEM (ITEM区分, 見出区分, SUB区分, ITEMCD, 名称, 有効FLG, 削除済FLG) VALUES ('SLY_K_KEI', 0, 0, 1, N'総支給額', 0, 0), ('SLY_BUSYO', 0, 0, 1, N'総務部', 0, 0);")
+        ' The item captions are the rows db/Salary.sql ships; a department is typed in.
+        sql.AppendLine("INSERT INTO M_02_ITEM (ITEM区分, 見出区分, SUB区分, ITEMCD, 名称, 有効FLG, 削除済FLG) VALUES ('SLY_BUSYO', 0, 0, 1, N'総務部', 0, 0);")
         sql.AppendLine("INSERT INTO M_05_給与 (会社CD, 給与年, 給与月, 給与区分, 支払日, 給与集計期間開始, 給与集計期間終了, 支払タイトル) VALUES (0, 2024, 4, 1, 20240425, 20240321, 20240420, N'令和06年4月勤務分給与'), (0, 2024, 21, 2, 20240710, 0, 0, N'令和06年分賞与');")
         sql.AppendLine("INSERT INTO M_09_社員 (会社CD, 社員No, 氏名, 性別CD, 部署CD, 銀行名, 支店名, 口座種別CD, 口座番号, 削除済FLG) VALUES (0, 1, N'佐藤一郎', 1, 1, N'みずほ銀行', N'本店', 1, '1234567', 0), (0, 2, N'鈴木花子', 2, 1, NULL, NULL, 0, NULL, 0);")
         sql.AppendLine("INSERT INTO D_10_給与 (会社CD, 年月, 種別, 社員No, 部署CD, 氏名, 出勤日数, 基本給, 支給2, 総支給金額, 控除合計額, 差引支給額, 銀行1振込額, 現金支給額, 削除済FLG) VALUES")
@@ -73,7 +70,7 @@ Public Class ReportsTests
                  Dim shownTexts = Shown(SLY0100_KyuyoNyuryoku.SLY0500_kyuyoInsatu.Show_明細(m_db.ConnectionString, 0 & 2024 & Format(4, "00") & 1))
 
                  Xunit.Assert.Contains("TextBox16=300,000", shownTexts)          ' 基本給
-                 Xunit.Assert.Contains("lbl_支給2=役職手当", shownTexts)          ' caption from M_02_ITEM
+                 Xunit.Assert.Contains("lbl_支給2=時間外", shownTexts)            ' caption from M_02_ITEM
                  Xunit.Assert.Contains("TextBox36=20,000", shownTexts)           ' =健康保険+介護保険料
                  Xunit.Assert.Contains("TextBox43=4,500", shownTexts)            ' =所得税-定額減税控除
                  Xunit.Assert.Contains("txt_定額減税=3,000", shownTexts)          ' shown in a month with a flat tax cut
