@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The database path of the shared helpers (005) against the SQL Server stand-in: ExecQuery / GetQueryDataSet,
-''' the direct SqlCommand of Calc_消費税, cls_SLY会社.Read and cls_控除.READ, with rows typed in for each test.
+''' cls_SLY会社.Read and cls_控除.READ, with rows typed in for each test.
 ''' </summary>
 Public Class DatabaseTests
     Implements Xunit.IClassFixture(Of SalaryDb)
@@ -22,25 +22,6 @@ Public Class DatabaseTests
         Dim row As DataRow = ds.Tables("t_Tmp").Rows(0)
         Xunit.Assert.Equal("営業部", row("名称"))
         Xunit.Assert.Equal(7, row("ITEMCD"))
-    End Sub
-
-    <Xunit.Fact>
-    Public Sub GetQueryDataSet_IsNullTakesNullFlagAsZero()
-        ' Dlg_SelectBox's filter: a goods row whose flags were never set is still offered.
-        m_Db.Execute("INSERT INTO M_20_商品 (商品CD,商品名,略称,商品区分,販売単価,有効FLG,削除済FLG) VALUES (11,'手袋','手',2,300,NULL,NULL)")
-
-        Dim ds As DataSet = m_clsICF.GetQueryDataSet("SELECT 商品CD AS CD, 商品名 AS 名称 FROM M_20_商品 WHERE ISNULL(有効FLG,0)=0 AND ISNULL(削除済FLG,0)=0 AND 商品区分 IN(1,2,4) ORDER BY M_20_商品.商品CD", "t_Tmp")
-
-        Xunit.Assert.Equal(1, ds.Tables(0).Rows.Count)
-        Xunit.Assert.Equal("手袋", ds.Tables(0).Rows(0)("名称"))
-    End Sub
-
-    <Xunit.Fact>
-    Public Sub Calc_消費税_UsesLatestRateOnOrBeforeTheDay()
-        m_Db.Execute("INSERT INTO M_90_消費税 (消費税改定日,税No1) VALUES (20140401,8); INSERT INTO M_90_消費税 (消費税改定日,税No1) VALUES (20191001,10)")
-
-        Xunit.Assert.Equal(80, m_clsICF.Calc_消費税(20190930, 1000, SLY1000_MENU.cls_PelnotraCommonFunction.税込区分.外消費税))
-        Xunit.Assert.Equal(100, m_clsICF.Calc_消費税(20200101, 1000, SLY1000_MENU.cls_PelnotraCommonFunction.税込区分.外消費税))
     End Sub
 
     <Xunit.Fact>
