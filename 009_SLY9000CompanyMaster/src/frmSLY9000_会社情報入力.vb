@@ -28,9 +28,18 @@ Partial Class frmSLY9000_会社情報入力
         m_clsLog.会社CD = m_Local.int会社CD
 
         '支払者（個人）は従業員から選ぶ
-        Dim strSQL As String = "SELECT 社員No, 氏名 FROM M_09_社員 WHERE 会社CD=" & m_Local.int会社CD & " AND 削除済FLG=0 ORDER BY 社員No"
+        Dim dt社員 As New DataTable
+        Using cn As New SqlClient.SqlConnection
+            If m_clsICF.Get_SqlConnecttion(cn) Then
+                Using cmd As New SqlClient.SqlCommand("SELECT 社員No, 氏名 FROM M_09_社員 WHERE 会社CD=@会社CD AND 削除済FLG=0 ORDER BY 社員No", cn)
+                    cmd.Parameters.AddWithValue("@会社CD", m_Local.int会社CD)
+                    Dim da As New SqlClient.SqlDataAdapter(cmd)
+                    da.Fill(dt社員)
+                End Using
+            End If
+        End Using
         cmb_支払者.Items.Clear()
-        cmb_支払者.DataSource = m_clsICF.GetQueryDataSet(strSQL, "t_Tmp").Tables(0)
+        cmb_支払者.DataSource = dt社員
         cmb_支払者.DisplayMember = "氏名"
         cmb_支払者.ValueMember = "社員No"
         cmb_支払者.SelectedIndex = -1
@@ -38,9 +47,12 @@ Partial Class frmSLY9000_会社情報入力
         m_Local.bln登録済 = m_cls会社.Read(m_Local.int会社CD)
         If m_Local.bln登録済 Then
             txt_会社名.Text = m_cls会社.会社名
+            txt_会社名カナ.Text = m_cls会社("会社名カナ")
             txt_代表者名.Text = m_cls会社.代表者名
+            txt_連絡者名.Text = m_cls会社("連絡者名")
             txt_郵便番号.Value = m_cls会社("郵便番号")
             txt_住所.Text = m_cls会社.住所
+            txt_住所カナ.Text = m_cls会社("住所カナ")
             txt_TEL.Text = m_cls会社.TEL
             If m_cls会社.支払者区分CD = cls_SLY会社.EN_支払者区分CD.e個人 Then
                 opt_支払者_個人.Checked = True
@@ -120,17 +132,17 @@ Partial Class frmSLY9000_会社情報入力
 
         Dim strSQL As String
         If m_Local.bln登録済 Then
-            strSQL = "UPDATE M_01_会社 SET 会社名称=@会社名称, 代表者名=@代表者名, 郵便番号=@郵便番号, 住所=@住所, TEL=@TEL," &
+            strSQL = "UPDATE M_01_会社 SET 会社名称=@会社名称, 会社名カナ=@会社名カナ, 代表者名=@代表者名, 連絡者名=@連絡者名, 郵便番号=@郵便番号, 住所=@住所, 住所カナ=@住所カナ, TEL=@TEL," &
                      " 法人番号=@法人番号, 支払者区分CD=@支払者区分CD, 支払者CD=@支払者CD, 保険料徴収方法=@保険料徴収方法," &
                      " 保険料都道府県=@保険料都道府県, 給与締日CD=@給与締日CD, 給与支払日CD=@給与支払日CD, 給与支払月CD=@給与支払月CD," &
                      " 年末調整方法CD=@年末調整方法CD, 労働保険適用事業所CD=@労働保険適用事業所CD, PASS管理FLG=@PASS管理FLG, PASS=@PASS," &
                      " 自動BKUP区分CD=@自動BKUP区分CD, BKUP_Folder1=@BKUP_Folder1, BKUP_Folder2=@BKUP_Folder2, BKUP_Folder3=@BKUP_Folder3," &
                      " 削除済FLG=0, 更新日=@更新日, 更新時間=@更新時間 WHERE 会社CD=@会社CD"
         Else
-            strSQL = "INSERT INTO M_01_会社 (会社CD, 会社名称, 代表者名, 郵便番号, 住所, TEL, 法人番号, 支払者区分CD, 支払者CD, 保険料徴収方法," &
+            strSQL = "INSERT INTO M_01_会社 (会社CD, 会社名称, 会社名カナ, 代表者名, 連絡者名, 郵便番号, 住所, 住所カナ, TEL, 法人番号, 支払者区分CD, 支払者CD, 保険料徴収方法," &
                      " 保険料都道府県, 給与締日CD, 給与支払日CD, 給与支払月CD, 年末調整方法CD, 労働保険適用事業所CD, PASS管理FLG, PASS," &
                      " 自動BKUP区分CD, BKUP_Folder1, BKUP_Folder2, BKUP_Folder3, 削除済FLG, 登録日, 更新日, 更新時間) VALUES (" &
-                     "@会社CD, @会社名称, @代表者名, @郵便番号, @住所, @TEL, @法人番号, @支払者区分CD, @支払者CD, @保険料徴収方法," &
+                     "@会社CD, @会社名称, @会社名カナ, @代表者名, @連絡者名, @郵便番号, @住所, @住所カナ, @TEL, @法人番号, @支払者区分CD, @支払者CD, @保険料徴収方法," &
                      " @保険料都道府県, @給与締日CD, @給与支払日CD, @給与支払月CD, @年末調整方法CD, @労働保険適用事業所CD, @PASS管理FLG, @PASS," &
                      " @自動BKUP区分CD, @BKUP_Folder1, @BKUP_Folder2, @BKUP_Folder3, 0, @更新日, @更新日, @更新時間)"
         End If
@@ -142,9 +154,12 @@ Partial Class frmSLY9000_会社情報入力
                     With cmd.Parameters
                         .AddWithValue("@会社CD", m_Local.int会社CD)
                         .AddWithValue("@会社名称", txt_会社名.Text)
+                        .AddWithValue("@会社名カナ", txt_会社名カナ.Text)
                         .AddWithValue("@代表者名", txt_代表者名.Text)
+                        .AddWithValue("@連絡者名", txt_連絡者名.Text)
                         .AddWithValue("@郵便番号", txt_郵便番号.Value)
                         .AddWithValue("@住所", txt_住所.Text)
+                        .AddWithValue("@住所カナ", txt_住所カナ.Text)
                         .AddWithValue("@TEL", txt_TEL.Text)
                         .AddWithValue("@法人番号", txt_法人番号.Text)
                         .AddWithValue("@支払者区分CD", If(opt_支払者_個人.Checked, cls_SLY会社.EN_支払者区分CD.e個人, cls_SLY会社.EN_支払者区分CD.e法人))

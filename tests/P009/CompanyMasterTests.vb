@@ -20,6 +20,9 @@ Public Class CompanyMasterTests
         Dim frm As New SLY9000_CompanyMaster.frmSLY9000_会社情報入力
         frm.Show()
         frm.txt_会社名.Text = "株式会社テスト"
+        frm.txt_会社名カナ.Text = "カブシキガイシャテスト"
+        frm.txt_住所カナ.Text = "トウキョウト"
+        frm.txt_連絡者名.Text = "鈴木一郎"
         frm.txt_代表者名.Text = "山田太郎"
         frm.txt_郵便番号.Value = "1000001"
         frm.txt_住所.Text = "東京都千代田区1-1"
@@ -40,6 +43,9 @@ Public Class CompanyMasterTests
         frm2.Show()
         Xunit.Assert.Equal("株式会社テスト", frm2.txt_会社名.Text)
         Xunit.Assert.Equal("東京都千代田区1-1", frm2.txt_住所.Text)
+        Xunit.Assert.Equal("カブシキガイシャテスト", frm2.txt_会社名カナ.Text)
+        Xunit.Assert.Equal("トウキョウト", frm2.txt_住所カナ.Text)
+        Xunit.Assert.Equal("鈴木一郎", frm2.txt_連絡者名.Text)
         Xunit.Assert.True(frm2.opt_支払者_個人.Checked)
         Xunit.Assert.Equal("山田太郎", frm2.cmb_支払者.Text)
         Xunit.Assert.Equal("月末締", frm2.cmb_締日.Text)
