@@ -13,14 +13,6 @@ Public Class ShippedRowsTests
         db.Execute("DELETE FROM M_01_会社; INSERT INTO M_01_会社 (会社CD,会社名称,削除済FLG) VALUES (0,N'ペルノ商事',0)")
     End Sub
 
-    Private Sub Click(ByVal btn As Func(Of SLY1000_MENU.frmSLY0000_MENU, Button))
-        Using menu As New SLY1000_MENU.frmSLY0000_MENU
-            menu.Show()
-            btn(menu).PerformClick()
-            menu.Close()
-        End Using
-    End Sub
-
     <Xunit.Fact>
     Public Sub 給与賞与項目設定_ShowsTheFixedItemsCaptions()
         Dim strShown As String = Nothing
@@ -29,7 +21,7 @@ Public Class ShippedRowsTests
                                                     strShown = f.txt_給与支給2.Text & "," & f.txt_給与控除1.Text & "," & f.txt_給与控除8.Text & "," & f.txt_賞与控除5.Text
                                                     f.btn_閉じる.PerformClick()
                                                 End Sub)
-            Click(Function(m) m.btn_給与賞与項目設定)
+            drv.Click(Function(m) m.btn_給与賞与項目設定)
         End Using
 
         Xunit.Assert.Equal("時間外,健康保険,住民税,社会保険合計", strShown)
@@ -50,7 +42,7 @@ Public Class ShippedRowsTests
                                          Next
                                          If f.Visible Then f.btn_閉じる.PerformClick()
                                      End Sub)
-            Click(Function(m) m.btn_DATA出力)
+            drv.Click(Function(m) m.btn_DATA出力)
         End Using
 
         Xunit.Assert.Equal("令和07年", strYear)

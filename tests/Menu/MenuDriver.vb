@@ -39,6 +39,19 @@ Friend Class MenuDriver
         End If
     End Sub
 
+    ''' <summary>Opens the menu, types the year/month/employee given as a user would, picks 賞与 when asked and clicks the button at once.</summary>
+    Public Sub Click(ByVal btn As Func(Of SLY1000_MENU.frmSLY0000_MENU, Button), Optional ByVal int年 As Integer = 0, Optional ByVal int月 As Integer = 0, Optional ByVal int社員No As Integer = 0, Optional ByVal bln賞与 As Boolean = False)
+        Using menu As New SLY1000_MENU.frmSLY0000_MENU
+            menu.Show()
+            If int年 > 0 Then menu.num_年.Text = int年.ToString
+            If int月 > 0 Then menu.num_月.Text = int月.ToString
+            If int社員No > 0 Then menu.num_社員No.Text = int社員No.ToString
+            menu.opt_賞与.Checked = bln賞与
+            btn(menu).PerformClick()
+            menu.Close()
+        End Using
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         m_Timer.Dispose()
     End Sub

@@ -19,18 +19,6 @@ Public Class MenuJobTests
         Return cls.GetQueryDataSet(strSQL).Tables(0)
     End Function
 
-    ''' <summary>Opens the menu, types the year/month (and employee) as a user would and clicks the button at once.</summary>
-    Private Sub Click(ByVal drv As MenuDriver, ByVal btn As Func(Of SLY1000_MENU.frmSLY0000_MENU, Button), Optional ByVal int年 As Integer = 2026, Optional ByVal int月 As Integer = 11, Optional ByVal int社員No As Integer = 0)
-        Using menu As New SLY1000_MENU.frmSLY0000_MENU
-            menu.Show()
-            menu.num_年.Text = int年.ToString
-            menu.num_月.Text = int月.ToString
-            menu.num_社員No.Text = int社員No.ToString
-            btn(menu).PerformClick()
-            menu.Close()
-        End Using
-    End Sub
-
     <Xunit.Fact>
     Public Sub 給与基本設定_SavesTheYearsPayRuns()
         Using drv As New MenuDriver(m_Db.ConnectionString)
@@ -39,7 +27,7 @@ Public Class MenuJobTests
                                                  f.Chk_賞与01.Checked = True
                                                  f.OK_Button.PerformClick()
                                              End Sub)
-            Click(drv, Function(m) m.btn_給与基本設定, 2031)
+            drv.Click(Function(m) m.btn_給与基本設定, 2031)
         End Using
 
         Dim dt As DataTable = Query("SELECT 給与月,給与区分,有効FLG FROM M_05_給与 WHERE 会社CD=0 AND 給与年=2031 ORDER BY 給与月")
@@ -67,8 +55,8 @@ Public Class MenuJobTests
                                                     int課税 = f.cmb_給与課税5.SelectedIndex
                                                     f.btn_閉じる.PerformClick()
                                                 End Sub)
-            Click(drv, Function(m) m.btn_給与賞与項目設定)
-            Click(drv, Function(m) m.btn_給与賞与項目設定)
+            drv.Click(Function(m) m.btn_給与賞与項目設定)
+            drv.Click(Function(m) m.btn_給与賞与項目設定)
             Xunit.Assert.Contains("確認 - 給与君", drv.Messages)
         End Using
 
@@ -89,7 +77,7 @@ Public Class MenuJobTests
                                                  Next
                                                  f.OK_Button.PerformClick()
                                              End Sub)
-            Click(drv, Function(m) m.btn_給与入力確認, 2026, 11)
+            drv.Click(Function(m) m.btn_給与入力確認, 2026, 11)
         End Using
 
         Xunit.Assert.Contains("31:鈴木一郎:○", rows)
@@ -108,7 +96,7 @@ Public Class MenuJobTests
                                                f.btn_出力.PerformClick()
                                                f.btn_閉じる2.PerformClick()
                                            End Sub)
-            Click(drv, Function(m) m.btn_DATA出力, 2030)
+            drv.Click(Function(m) m.btn_DATA出力, 2030)
             Xunit.Assert.Contains("出力完了", drv.Messages)
         End Using
 
@@ -136,8 +124,8 @@ Public Class MenuJobTests
                                              strShown = f.txt_配偶者MYN.Text
                                              f.btn_キャンセル.PerformClick()
                                          End Sub)
-            Click(drv, Function(m) m.btn_MN扶養, int社員No:=51)
-            Click(drv, Function(m) m.btn_MN扶養, int社員No:=51)
+            drv.Click(Function(m) m.btn_MN扶養, int社員No:=51)
+            drv.Click(Function(m) m.btn_MN扶養, int社員No:=51)
         End Using
 
         Dim strStored As String = Query("SELECT STAFF_CMNT FROM M_10_扶養 WHERE 会社CD=0 AND 社員No=51 AND 扶養区分=0").Rows(0)(0).ToString
@@ -155,14 +143,7 @@ Public Class MenuJobTests
         Dim lst As New List(Of String)
         Using drv As New MenuDriver(m_Db.ConnectionString)
             drv.OnForm(Of SLY1000_MENU.frmSLY0101_給与種別選択)(Sub(f) f.btn_選択.PerformClick())
-            Using menu As New SLY1000_MENU.frmSLY0000_MENU
-                menu.Show()
-                menu.num_年.Text = "2027"
-                menu.num_月.Text = "12"
-                menu.opt_賞与.Checked = True
-                menu.btn_銀行振込一覧表.PerformClick()
-                menu.Close()
-            End Using
+            drv.Click(Function(m) m.btn_銀行振込一覧表, 2027, 12, bln賞与:=True)
         End Using
 
         For Each frm As Form In Application.OpenForms.OfType(Of SLY1000_MENU.rptPreview)().ToList()

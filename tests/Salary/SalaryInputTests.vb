@@ -104,12 +104,7 @@ Namespace Salary
                                                              strShown = f.Text & " " & f.btn_入力種別.Text
                                                              f.Close()
                                                          End Sub)
-                    Using menu As New SLY1000_MENU.frmSLY0000_MENU
-                        menu.Show()
-                        menu.opt_賞与.Checked = True
-                        menu.btn_給与入力.PerformClick()
-                        menu.Close()
-                    End Using
+                    drv.Click(Function(m) m.btn_給与入力, bln賞与:=True)
                 End Using
                 Xunit.Assert.Equal("冬季賞与", Scalar(db, "SELECT 支払タイトル FROM M_05_給与 WHERE 給与年=" & m_月.Year & " AND 給与月=21"))
                 Xunit.Assert.StartsWith("賞与入力", strShown)
