@@ -5,6 +5,7 @@ Partial Public Class rptSLY0500_給与明細印刷
     Private Structure STRUCT_LOCA
         Dim strConnectionString As String               'コネクション文字列
         Dim int会社CD As Integer                        '会社CD
+        Dim int給与種別 As Integer                      '給与種別（0:給与 1:賞与）
     End Structure
 #End Region
 
@@ -19,6 +20,12 @@ Partial Public Class rptSLY0500_給与明細印刷
     Public WriteOnly Property 会社CD() As Integer
         Set(ByVal Value As Integer)
             m_Local.int会社CD = Value
+        End Set
+    End Property
+
+    Public WriteOnly Property 給与種別() As Integer
+        Set(ByVal Value As Integer)
+            m_Local.int給与種別 = Value
         End Set
     End Property
 
@@ -54,16 +61,20 @@ Partial Public Class rptSLY0500_給与明細印刷
 
         '支給項目
         strSQL = " SELECT * FROM M_02_ITEM WHERE "
-        strSQL &= "     ITEM区分 IN('SLY_K_SIKYU','SLY_K_KOUJYO','SLY_K_KEI')"
+        If m_Local.int給与種別 = 0 Then
+            strSQL &= "     ITEM区分 IN('SLY_K_SIKYU','SLY_K_KOUJYO','SLY_K_KEI')"
+        Else
+            strSQL &= "     ITEM区分 IN('SLY_S_SIKYU','SLY_S_KOUJYO','SLY_S_KEI')"
+        End If
         strSQL &= " AND 見出区分=0 AND 有効FLG=0 AND 削除済FLG=0"
 
         Dim ds As DataSet = m_clsICF.GetQueryDataSet(strSQL, "t_Tmp")
         For Each myRow As DataRow In ds.Tables(0).Rows
             Dim int項目 As Integer = CInt(myRow.Item("ITEMCD"))
             If int項目 <> 21 Then
-                If myRow.Item("ITEM区分").ToString = "SLY_K_SIKYU" Then
+                If myRow.Item("ITEM区分").ToString = "SLY_K_SIKYU" Or myRow.Item("ITEM区分").ToString = "SLY_S_SIKYU" Then
                     CType(Detail.Controls("lbl_支給" & int項目.ToString), GrapeCity.ActiveReports.SectionReportModel.Label).Text = myRow.Item("名称").ToString
-                ElseIf myRow.Item("ITEM区分").ToString = "SLY_K_KOUJYO" Then
+                ElseIf myRow.Item("ITEM区分").ToString = "SLY_K_KOUJYO" Or myRow.Item("ITEM区分").ToString = "SLY_S_KOUJYO" Then
                     CType(Detail.Controls("lbl_控除" & int項目.ToString), GrapeCity.ActiveReports.SectionReportModel.Label).Text = myRow.Item("名称").ToString
                 Else
                     Select Case int項目

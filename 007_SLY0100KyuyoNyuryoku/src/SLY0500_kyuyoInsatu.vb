@@ -22,6 +22,7 @@ Module SLY0500_kyuyoInsatu
         Dim rpt As New SLY1000_MENU.rptSLY0500_給与明細印刷
         rpt.ConnectionString = strCN
         rpt.会社CD = 0
+        rpt.給与種別 = int種別
         rpt.DataSource = SLY1000_MENU.Get_給与DataTable(strCN, 0, int年月, int年月, int種別, int社員No)
         Return SLY1000_MENU.Show_Report(rpt, "rptSLY0500")
     End Function

@@ -77,6 +77,8 @@ Public Class ReportsTests
                  Xunit.Assert.Contains("txt_年月=令和06年4月勤務分給与", shownTexts)
                  Xunit.Assert.Contains("lbl_会社名=ペルノトラ商事", shownTexts)
                  Xunit.Assert.DoesNotContain("TextBox16=500,000", shownTexts)    ' the bonus is another run
+                 ' The bonus run (種別 1, 月 21) takes its captions from the bonus items.
+                 Xunit.Assert.Contains("lbl_支給1=賞与", Shown(SLY0100_KyuyoNyuryoku.SLY0500_kyuyoInsatu.Show_明細(m_db.ConnectionString, 1 & 2024 & 21 & 1)))
              End Sub)
     End Sub
 
