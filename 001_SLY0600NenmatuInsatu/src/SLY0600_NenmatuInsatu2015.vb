@@ -218,7 +218,7 @@ Partial Public Class rptSLY0600_年末調整印刷2016
                             int同居特定の者以外数 += 1
                             If dr("同居FLG") = 0 Then
                             Else
-                                str同居特定の者以外 &= "(" & int同居特定の者以外数 & ")" & dr("氏名").ToString & "(年少)" & Space(1)
+                                str同居特定の者以外 &= "(" & int同居特定の者以外数 & ")" & dr("氏名").ToString & Space(1)
                             End If
 
                             '障害/勤労/同居
