@@ -103,8 +103,8 @@ Partial Public Class rptSLY0600_年末調整印刷2020
             txt_l_氏名又は名称.Text = m_clsCMP("会社名称").ToString()
 
             ' This is a substring match on the job title. Any title holding one of these words
-            ' counts as officer pay. A DBNull title becomes an empty string and falls through to
-            ' salary.
+            ' counts as officer pay, except 執行役員. A DBNull title becomes an empty string and
+            ' falls through to salary.
             If (Fields("役職").Value.ToString.IndexOf("取締役") >= 0) Then
                 txt_r_種別.Text = "役員報酬"
                 txt_l_種別.Text = "役員報酬"
@@ -117,7 +117,7 @@ Partial Public Class rptSLY0600_年末調整印刷2020
                 txt_r_種別.Text = "役員報酬"
                 txt_l_種別.Text = "役員報酬"
 
-            ElseIf (Fields("役職").Value.ToString.IndexOf("執行役") >= 0) Then
+            ElseIf (Fields("役職").Value.ToString.IndexOf("執行役") >= 0 AndAlso Fields("役職").Value.ToString.IndexOf("執行役員") < 0) Then
                 txt_r_種別.Text = "役員報酬"
                 txt_l_種別.Text = "役員報酬"
 
