@@ -281,13 +281,7 @@ Partial Public Class rptSLY0600_年末調整印刷2025
                     ' general row rather than an under-16 row.
                     If i > 4 Then
                         int該当なし人数 = int該当なし人数 + 1
-                        ' With 同居FLG 0 no summary entry is written, but the counter has already
-                        ' moved and a remarks entry is still added. The summary numbering then
-                        ' skips that number while the remarks keep it.
-                        If drTmp("同居FLG") = 0 Then
-                        Else
-                            str摘要 = str摘要 & "(" & int該当なし人数 & ")" & drTmp("氏名").ToString & "(年少)" & Space(1)
-                        End If
+                        str摘要 = str摘要 & "(" & int該当なし人数 & ")" & drTmp("氏名").ToString & Space(1)
                         Dim strTmp1 As String
                         strTmp1 = m_clsSLY.Move_String(drTmp("STAFF_CMNT").ToString, drTmp("登録日"), False)
                         Me.txt_備考.Text &= "(" & int該当なし人数 & ")" & vbCrLf & strTmp1 & vbCrLf
