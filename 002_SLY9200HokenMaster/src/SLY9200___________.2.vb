@@ -254,7 +254,6 @@ Partial Public Class SLY9200_保険率所得税率マスタ
         ds = Nothing
 
         Dim str都道府県 As String = cmb_保険率都道府県.Text
-        m_clsLog.LogWrite(0, "", cls_Log.EN_処理ID.e税率削除, "Disp_Data_健康保険", "", str都道府県)
 
         ' This always uses "<=", whatever str式 is, so the prefecture table is the newest one in
         ' force on the date rather than an exact match.
