@@ -89,7 +89,7 @@ Public Class cls_Excel
 
 #Region "公開読み書きプロパティ（数値出力専用）"
     ''' <summary>
-    ''' Writes a number formatted with thousands separators. Zero is never written.
+    ''' Writes a number formatted with thousands separators. Zero is written only when blnZeroDisp is True.
     ''' </summary>
     Public WriteOnly Property DataNum(ByVal iRow As Integer _
                                    , ByVal iCol As Integer _
@@ -106,16 +106,16 @@ Public Class cls_Excel
 
                 ' Val stops at the first character it cannot read, so commas are stripped first:
                 ' "1,234" gives 1234 rather than 1. Empty or non-numeric text reads as 0, and a
-                ' zero leaves the cell untouched. Otherwise 1234567 is written as the text
-                ' "1,234,567".
+                ' zero leaves the cell untouched unless blnZeroDisp is True, which writes "0".
+                ' Otherwise 1234567 is written as the text "1,234,567".
                 Dim dbl As String = Val(value.Replace(",", ""))
 
 
                 '★0表示の有無設定
-                If Val(dbl) = 0 Then Return
+                If Val(dbl) = 0 And Not blnZeroDisp Then Return
 
                 'セルに設定
-                m_Local.objSheet.Range(m_Local.objSheet.Cells(iRow, iCol), m_Local.objSheet.Cells(iRow, iCol)).Value = Format(Val(dbl), "#,###")
+                m_Local.objSheet.Range(m_Local.objSheet.Cells(iRow, iCol), m_Local.objSheet.Cells(iRow, iCol)).Value = Format(Val(dbl), If(Val(dbl) = 0, "0", "#,###"))
             Catch ex As Exception
                 MsgBox(ex.Message)
 
@@ -496,9 +496,9 @@ Public Class cls_Excel
                 If CType(dgv.Columns(iCnt).ValueType.Name, String) = "Integer" _
                     Or CType(dgv.Columns(iCnt).ValueType.Name, String) = "Int32" _
                     Or CType(dgv.Columns(iCnt).ValueType.Name, String) = "Decimal" _
-                    Or CType(dgv.Columns(iCnt).ValueType.Name, String) = "Long" _
+                    Or CType(dgv.Columns(iCnt).ValueType.Name, String) = "Int64" _
                     Or CType(dgv.Columns(iCnt).ValueType.Name, String) = "Double" _
-                    Or CType(dgv.Columns(iCnt).ValueType.Name, String) = "Short" Then
+                    Or CType(dgv.Columns(iCnt).ValueType.Name, String) = "Int16" Then
 
                     SQL &= "[" & dgv.Columns(iCnt).HeaderText & "] int "
 
@@ -560,6 +560,7 @@ Public Class cls_Excel
 
                     i = DGVSetFunc(dgv, r1, opExcel, ocmd, strErrMessage)
                     If i <> 0 Then
+                        opExcel.Close()
                         Return i
                     End If
 
@@ -572,6 +573,7 @@ Public Class cls_Excel
                 For Each r1 As DataGridViewRow In sr
                     i = DGVSetFunc(dgv, r1, opExcel, ocmd, strErrMessage)
                     If i <> 0 Then
+                        opExcel.Close()
                         Return i
                     End If
                 Next
@@ -651,9 +653,9 @@ Public Class cls_Excel
                 If CType(dt.Columns(iCnt).DataType.Name, String) = "Integer" _
                     Or CType(dt.Columns(iCnt).DataType.Name, String) = "Int32" _
                     Or CType(dt.Columns(iCnt).DataType.Name, String) = "Decimal" _
-                    Or CType(dt.Columns(iCnt).DataType.Name, String) = "Long" _
+                    Or CType(dt.Columns(iCnt).DataType.Name, String) = "Int64" _
                     Or CType(dt.Columns(iCnt).DataType.Name, String) = "Double" _
-                    Or CType(dt.Columns(iCnt).DataType.Name, String) = "Short" Then
+                    Or CType(dt.Columns(iCnt).DataType.Name, String) = "Int16" Then
 
                     SQL &= "[" & dt.Columns(iCnt).ColumnName & "] int "
 
@@ -730,9 +732,9 @@ Public Class cls_Excel
                     ElseIf CType(dt.Columns(iCnt).DataType.Name, String) = "Integer" _
                     Or CType(dt.Columns(iCnt).DataType.Name, String) = "Int32" _
                     Or CType(dt.Columns(iCnt).DataType.Name, String) = "Decimal" _
-                    Or CType(dt.Columns(iCnt).DataType.Name, String) = "Long" _
+                    Or CType(dt.Columns(iCnt).DataType.Name, String) = "Int64" _
                     Or CType(dt.Columns(iCnt).DataType.Name, String) = "Double" _
-                    Or CType(dt.Columns(iCnt).DataType.Name, String) = "Short" Then
+                    Or CType(dt.Columns(iCnt).DataType.Name, String) = "Int16" Then
 
                         ocmd.Parameters.AddWithValue("@" & iCnt.ToString, "int").Value = r1.Item(iCnt)
 
@@ -770,6 +772,8 @@ Public Class cls_Excel
 
             strErrMessage = "Excelファイルの出力処理に失敗しました" & Environment.NewLine & ex.Message
 
+            opExcel.Close()
+
             Return 31
 
         End Try
@@ -782,10 +786,9 @@ Public Class cls_Excel
     ''' </summary>
     Private Sub ExcelProvider(ByVal strFileName As String, ByRef strTable As String, ByRef conn As OleDb.OleDbConnection)
 
-        Dim ext As String = System.IO.Path.GetExtension(strFileName)
+        Dim ext As String = System.IO.Path.GetExtension(strFileName).ToLowerInvariant()
 
-        ' The extension check is case-sensitive, so ".XLSX" or ".XLS" falls through to the text
-        ' driver. HDR=YES makes the first row the column names.
+        ' The extension check ignores case. HDR=YES makes the first row the column names.
         If ext = ".xlsx" Then
             conn = New OleDb.OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & strFileName & ";Extended Properties=""Excel 12.0 Xml;HDR=YES;""")
             strTable = ""
@@ -820,9 +823,9 @@ Public Class cls_Excel
             ElseIf CType(dgv.Columns(i2).ValueType.Name, String) = "Integer" _
                     Or CType(dgv.Columns(i2).ValueType.Name, String) = "Int32" _
                     Or CType(dgv.Columns(i2).ValueType.Name, String) = "Decimal" _
-                    Or CType(dgv.Columns(i2).ValueType.Name, String) = "Long" _
+                    Or CType(dgv.Columns(i2).ValueType.Name, String) = "Int64" _
                     Or CType(dgv.Columns(i2).ValueType.Name, String) = "Double" _
-                    Or CType(dgv.Columns(i2).ValueType.Name, String) = "Short" Then
+                    Or CType(dgv.Columns(i2).ValueType.Name, String) = "Int16" Then
                 command.Parameters.AddWithValue("@" & i2.ToString, "int").Value = dtRow.Cells(i2).Value
             Else
                 command.Parameters.AddWithValue("@" & i2.ToString, "text").Value = dtRow.Cells(i2).Value
