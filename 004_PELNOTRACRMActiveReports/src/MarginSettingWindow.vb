@@ -255,6 +255,8 @@ Public Class MarginSettingWindow
             ' reloaded files keep it too.
             RotaSet.PrimaryKey = New DataColumn() {col}
             col.Dispose()
+        Finally
+            If Not IsNothing(SettingStream) Then SettingStream.Close()
         End Try
 
         Dim RotaSet_Set As DataTable = SaveSet.Tables(0)
@@ -332,10 +334,11 @@ Public Class MarginSettingWindow
         Dim LoadSet As New DataSet("印刷設定")
         Dim Rotaset_Get As DataTable
         Try
-            Dim SettingStream As StreamReader = New StreamReader(m_AppPath & "PrintSetting.xml", Encoding.Default)
-            LoadSet.ReadXml(SettingStream)
-            Rotaset_Get = LoadSet.Tables(0)
-            SettingStream.Close()
+            Using SettingStream As StreamReader = New StreamReader(m_AppPath & "PrintSetting.xml", Encoding.Default)
+                LoadSet.ReadXml(SettingStream)
+                Rotaset_Get = LoadSet.Tables(0)
+                SettingStream.Close()
+            End Using
 
             Dim ROTA As DataRow
             ROTA = Rotaset_Get.Rows.Find(m_ReportID)
@@ -346,15 +349,16 @@ Public Class MarginSettingWindow
                 m_MarginRight = ROTA("Right")
                 m_MarginTop = ROTA("Top")
                 m_MarginBottom = ROTA("Bottom")
-                ' A file written by Save_Setting has 12 columns, so only the printer and paper
-                ' source names are read. Paper height and width keep their current values. Files
-                ' with 8 to 10 columns supply the size only.
+                ' A file written by Save_Setting has 12 columns, so the paper size and the printer
+                ' and paper source names are read. Files with 8 to 10 columns supply the size only.
                 If Rotaset_Get.Columns.Count > 7 And Rotaset_Get.Columns.Count < 11 Then
                     m_PaperHeight = ROTA("PaperHeight")
                     m_PaperWidth = ROTA("PaperWidth")
                 ElseIf Rotaset_Get.Columns.Count > 10 Then
-                    m_PrinterName = ROTA("PrinterName")
-                    m_PaperSourceName = ROTA("PaperSourceName")
+                    m_PaperHeight = If(IsDBNull(ROTA("PaperHeight")), 0.0F, CSng(ROTA("PaperHeight")))
+                    m_PaperWidth = If(IsDBNull(ROTA("PaperWidth")), 0.0F, CSng(ROTA("PaperWidth")))
+                    m_PrinterName = ROTA("PrinterName").ToString
+                    m_PaperSourceName = ROTA("PaperSourceName").ToString
                 Else
                     ' Files with 7 or fewer columns carry no size or printer data, so the current
                     ' defaults are used.
