@@ -169,9 +169,11 @@ Public Class Dia_Print
         Else
             'Backspaceキーなど以外が入力されたときは、「ページ」をcheckする
             If e.KeyChar <> vbBack Then
-                ' A digit outside 1 to m_intMaxPage shows a warning and falls back to all pages.
-                ' The key is still entered, because Handled is not set here.
-                If CheckInput(e.KeyChar) Then
+                ' The box's text with this digit typed in, if outside 1 to m_intMaxPage, shows a
+                ' warning and falls back to all pages. The key is still entered, because Handled is
+                ' not set here.
+                Dim tb As TextBox = DirectCast(sender, TextBox)
+                If CheckInput(tb.Text.Remove(tb.SelectionStart, tb.SelectionLength).Insert(tb.SelectionStart, CStr(e.KeyChar))) Then
 
                     rdo_Page.Checked = True
                 Else
@@ -182,10 +184,11 @@ Public Class Dia_Print
 
 
     End Sub
-    Private Function CheckInput(ByVal chrMoji As Char) As Boolean
+    Private Function CheckInput(ByVal strText As String) As Boolean
         Dim blnResult As Boolean
+        Dim intPage As Integer
 
-        If Integer.Parse(CStr(chrMoji)) > m_intMaxPage OrElse Integer.Parse(CStr(chrMoji)) < 1 Then
+        If Not Integer.TryParse(strText, intPage) OrElse intPage > m_intMaxPage OrElse intPage < 1 Then
             MessageBox.Show("この値は有効なページの範囲を超えています。" & vbCrLf & "1から" & m_intMaxPage.ToString & "の数字を入力してください。", _
                        "印刷", _
                        MessageBoxButtons.OK, _
