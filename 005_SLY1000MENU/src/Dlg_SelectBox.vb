@@ -306,6 +306,10 @@ Public Class Dlg_SelectBox
 
         ds = m_clsICF.GetQueryDataSet(strSQL, "t_Tmp")
 
+        If ds.Tables(0).Rows.Count > m_Local.arrITEM.Length Then
+            ReDim m_Local.arrITEM(ds.Tables(0).Rows.Count - 1)
+        End If
+
         With m_Local
             .int件数 = 0
             For ii = 0 To ds.Tables(0).Rows.Count - 1
