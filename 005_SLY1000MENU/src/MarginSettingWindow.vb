@@ -268,6 +268,10 @@ Public Class MarginSettingWindow
                 ID.Dispose()
             End With
 
+        Catch ex As Exception
+            If IsNothing(sr) = False Then sr.Close()
+            MessageBox.Show("余白設定保存中にエラーが発生しました" & vbCrLf & "[" & ex.Message & "]", "設定保存エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Return ret
         End Try
 
         '列が不足する時があるので対応させます。
@@ -325,8 +329,8 @@ Public Class MarginSettingWindow
         Catch ex As Exception
             MessageBox.Show("余白設定保存中にエラーが発生しました" & vbCrLf & "[" & ex.Message & "]", "設定保存エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Finally
-            sw = Nothing
             If IsNothing(sw) = False Then sw.Dispose()
+            sw = Nothing
             If IsNothing(myTable) = False Then myTable.Dispose()
             If IsNothing(myDs) = False Then myDs.Dispose()
         End Try
@@ -338,10 +342,11 @@ Public Class MarginSettingWindow
     Private Function Load_Setting() As Boolean
         Dim ret As Boolean = False
         Dim myDs As New DataSet("印刷設定")
+        Dim sr As IO.StreamReader = Nothing
 
         Try
             Dim myTable As DataTable
-            Dim sr As New IO.StreamReader(m_AppPath & "PrintSetting.xml", System.Text.Encoding.Default)
+            sr = New IO.StreamReader(m_AppPath & "PrintSetting.xml", System.Text.Encoding.Default)
             myDs.ReadXml(sr)
             myTable = myDs.Tables(0)
             sr.Close()
@@ -364,10 +369,10 @@ Public Class MarginSettingWindow
                     m_PaperWidth = CSng(myRow.Item("PaperWidth"))
 
                 ElseIf myTable.Columns.Count > 10 Then
-                    m_PaperHeight = CSng(myRow.Item("PaperHeight"))
-                    m_PaperWidth = CSng(myRow.Item("PaperWidth"))
-                    m_PrinterName = CStr(myRow.Item("PrinterName"))
-                    m_PaperSourceName = CStr(myRow.Item("PaperSourceName"))
+                    m_PaperHeight = If(IsDBNull(myRow.Item("PaperHeight")), 0.0F, CSng(myRow.Item("PaperHeight")))
+                    m_PaperWidth = If(IsDBNull(myRow.Item("PaperWidth")), 0.0F, CSng(myRow.Item("PaperWidth")))
+                    m_PrinterName = myRow.Item("PrinterName").ToString
+                    m_PaperSourceName = myRow.Item("PaperSourceName").ToString
 
                 Else
                     m_PaperHeight = 0
@@ -387,6 +392,8 @@ Public Class MarginSettingWindow
         Catch ex As Exception
             MessageBox.Show("余白設定読込中にエラーが発生しました" & vbCrLf & "[" & ex.Message & "]", "設定保存エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
 
+        Finally
+            If IsNothing(sr) = False Then sr.Close()
         End Try
         myDs.Dispose()
         Return ret
@@ -397,10 +404,11 @@ Public Class MarginSettingWindow
     Private Function Get_DialogDotNet() As Boolean
         Dim b_Dot As Boolean = False
         Dim myDs As New DataSet
+        Dim sr As IO.StreamReader = Nothing
 
         Try
             Dim myTable As DataTable
-            Dim sr As New IO.StreamReader(m_AppPath & "PrintSetting.xml", System.Text.Encoding.Default)
+            sr = New IO.StreamReader(m_AppPath & "PrintSetting.xml", System.Text.Encoding.Default)
             myDs.ReadXml(sr)
             myTable = myDs.Tables(0)
             sr.Close()
@@ -416,7 +424,7 @@ Public Class MarginSettingWindow
             ' A missing file, a missing row, or any read error all mean False.
             b_Dot = False
         Finally
-
+            If IsNothing(sr) = False Then sr.Close()
         End Try
 
         Return b_Dot
