@@ -123,9 +123,9 @@ Partial Public Class frmSLY0101_給与種別選択
             If intSelect <= 12 Then
                 m_Local.int給与種別 = EN_給与種別.en給与
                 m_Local.int給与月 = intSelect
-                m_Local.int支払日付 = CInt(CType(Grp_給与.Controls("dte_支払日" & CStr(intIndex)), GrapeCity.Win.Input.Interop.Date).Value.ToString("yyyyMMdd"))
-                m_Local.int支払期間開始 = CInt(CType(Grp_給与.Controls("dte_集計開始" & CStr(intIndex)), GrapeCity.Win.Input.Interop.Date).Value.ToString("yyyyMMdd"))
-                m_Local.int支払期間終了 = CInt(CType(Grp_給与.Controls("dte_集計終了" & CStr(intIndex)), GrapeCity.Win.Input.Interop.Date).Value.ToString("yyyyMMdd"))
+                m_Local.int支払日付 = If(CType(Grp_給与.Controls("dte_支払日" & CStr(intIndex)), GrapeCity.Win.Input.Interop.Date).Value IsNot Nothing, CInt(CType(Grp_給与.Controls("dte_支払日" & CStr(intIndex)), GrapeCity.Win.Input.Interop.Date).Value.ToString("yyyyMMdd")), 0)
+                m_Local.int支払期間開始 = If(CType(Grp_給与.Controls("dte_集計開始" & CStr(intIndex)), GrapeCity.Win.Input.Interop.Date).Value IsNot Nothing, CInt(CType(Grp_給与.Controls("dte_集計開始" & CStr(intIndex)), GrapeCity.Win.Input.Interop.Date).Value.ToString("yyyyMMdd")), 0)
+                m_Local.int支払期間終了 = If(CType(Grp_給与.Controls("dte_集計終了" & CStr(intIndex)), GrapeCity.Win.Input.Interop.Date).Value IsNot Nothing, CInt(CType(Grp_給与.Controls("dte_集計終了" & CStr(intIndex)), GrapeCity.Win.Input.Interop.Date).Value.ToString("yyyyMMdd")), 0)
                 m_Local.strタイトル = CType(Grp_給与.Controls("txt_タイトル" & CStr(intIndex)), GrapeCity.Win.Input.Interop.Edit).Text
             Else
                 m_Local.int給与種別 = EN_給与種別.en賞与
