@@ -281,6 +281,8 @@ Partial Public Class frmSLY0101_給与種別選択
                     dte設定 = CType(grpWork.Controls("dte_集計終了" & int通し番号), GrapeCity.Win.Input.Interop.Date).Value.AddMonths(-1)
                     If Val(m_clsCMP.Value("給与締日CD").ToString) = 31 Then
                         dte設定 = dte設定.Year & "/" & dte設定.Month & "/" & Date.DaysInMonth(dte設定.Year, dte設定.Month).ToString
+                    ElseIf dte設定.Month = 1 AndAlso dte設定.Day = Date.DaysInMonth(dte設定.Year, 2) AndAlso (m_clsCMP.Value("給与締日CD") = 29 OrElse m_clsCMP.Value("給与締日CD") = 30) Then
+                        dte設定 = dte設定.Year & "/" & dte設定.Month & "/" & m_clsCMP.Value("給与締日CD")
                     End If
                     CType(grpWork.Controls("dte_集計開始" & int通し番号), GrapeCity.Win.Input.Interop.Date).Value = dte設定.AddDays(1)
                     grpWork.Controls("dte_集計開始" & int通し番号).Visible = True
@@ -341,11 +343,20 @@ Partial Public Class frmSLY0101_給与種別選択
             End If
             .ShowDialog()
             If .確定 Then
-                ' 選択CD is used as the year, and the whole list is rebuilt. Labels and dates
-                ' already shown for slots the new year does not use are not cleared here.
+                ' 選択CD is used as the year, and the whole list is rebuilt. Slots shown for the
+                ' previous year are hidden and unchecked first.
+                For Each grp As System.Windows.Forms.GroupBox In New System.Windows.Forms.GroupBox() {Grp_給与, Grp_賞与}
+                    For Each ctl As System.Windows.Forms.Control In grp.Controls
+                        If ctl.Name.StartsWith("opt_種別") OrElse ctl.Name.StartsWith("dte_") OrElse ctl.Name.StartsWith("lbl_間") OrElse ctl.Name.StartsWith("txt_タイトル") Then
+                            ctl.Visible = False
+                            If TypeOf ctl Is System.Windows.Forms.RadioButton Then CType(ctl, System.Windows.Forms.RadioButton).Checked = False
+                        End If
+                    Next
+                Next
                 Set_給与賞与一覧(.選択CD)
             End If
         End With
+        frmSelect.Dispose()
 
     End Sub
 
