@@ -168,17 +168,17 @@ Partial Public Class frmSLY0100_給与入力
         str_SQL += " VALUES("
         ' The key values use the same order and month format as Update_給与 and IsData_控除.
         str_SQL &= m_Local.int会社CD & "," & m_Local.int給与年 & Format(m_Local.int給与月, "00") & "," & CStr(m_Local.int給与種別) & "," & txt_社員番号.Value & ","
-        str_SQL &= txt_控除1.Value & "," & txt_控除2.Value & "," & txt_控除3.Value & "," & txt_控除4.Value & "," & txt_控除5.Value & ","
-        str_SQL &= txt_控除6.Value & "," & txt_控除7.Value & "," & txt_控除8.Value & "," & txt_控除9.Value & "," & txt_控除10.Value & ","
-        str_SQL &= txt_控除11.Value & "," & txt_控除12.Value & "," & txt_控除13.Value & "," & txt_控除14.Value & "," & txt_控除15.Value & ","
-        str_SQL &= txt_控除16.Value & "," & txt_控除17.Value & "," & txt_控除18.Value & "," & txt_控除19.Value & "," & txt_控除20.Value & ","
+        str_SQL &= Val(txt_控除1.Value & "") & "," & Val(txt_控除2.Value & "") & "," & Val(txt_控除3.Value & "") & "," & Val(txt_控除4.Value & "") & "," & Val(txt_控除5.Value & "") & ","
+        str_SQL &= Val(txt_控除6.Value & "") & "," & Val(txt_控除7.Value & "") & "," & Val(txt_控除8.Value & "") & "," & Val(txt_控除9.Value & "") & "," & Val(txt_控除10.Value & "") & ","
+        str_SQL &= Val(txt_控除11.Value & "") & "," & Val(txt_控除12.Value & "") & "," & Val(txt_控除13.Value & "") & "," & Val(txt_控除14.Value & "") & "," & Val(txt_控除15.Value & "") & ","
+        str_SQL &= Val(txt_控除16.Value & "") & "," & Val(txt_控除17.Value & "") & "," & Val(txt_控除18.Value & "") & "," & Val(txt_控除19.Value & "") & "," & Val(txt_控除20.Value & "") & ","
         '2015/05/07 子供支援金追加
-        str_SQL &= txt_控除21.Value & ","
+        str_SQL &= Val(txt_控除21.Value & "") & ","
         ' The line break inside the SQL text acts only as whitespace.
         str_SQL += m_Local.int扶養人数 & "," & vbCrLf
         str_SQL += lng_年末還付額 & "," & lng_年末徴収額 & ","
-        str_SQL &= txt_所得税減税額.Value & ","
-        str_SQL &= txt_定額減税残額.Value & ","
+        str_SQL &= Val(txt_所得税減税額.Value & "") & ","
+        str_SQL &= Val(txt_定額減税残額.Value & "") & ","
         ' A new row always starts as not deleted.
         str_SQL += "0,"
         ' 登録日 and 更新日 both get today's date.
