@@ -1356,7 +1356,7 @@ Public Class cls_控除
 
                 m_Local.int給与種別 = EN_給与種別.en給与
 
-                dec控除額 = Get_源泉徴収税額2020(dec課税対象額, bln配偶者, int扶養等人数, int源泉徴収種別, dec前月控除後給与)
+                dec控除額 = Get_源泉徴収税額2026(dec課税対象額, bln配偶者, int扶養等人数, int源泉徴収種別, dec前月控除後給与)
 
                 m_Local.int給与種別 = EN_給与種別.en賞与
 
@@ -1740,7 +1740,7 @@ Public Class cls_控除
                             dec控除額 += (dec課税対象額 - 1700000) * 45.945 / 100
                             dec控除額 = m_clsICF.Calc_端数処理(dec控除額, cls_PelnotraCommonFunction.端数処理.切捨)
                         Else
-                            dec控除額 += (dec課税対象額 - 3500000) * 45.945 / 100
+                            dec控除額 += (dec課税対象額 - 1700000) * 45.945 / 100
                             dec控除額 = m_clsICF.Calc_端数処理(dec控除額, cls_PelnotraCommonFunction.端数処理.切捨)
                         End If
                     End If
@@ -1998,7 +1998,7 @@ Public Class cls_控除
 
                 m_Local.int給与種別 = EN_給与種別.en給与
 
-                dec控除額 = Get_源泉徴収税額2015(dec課税対象額, bln配偶者, int扶養等人数, int源泉徴収種別, dec前月控除後給与)
+                dec控除額 = Get_源泉徴収税額2017(dec課税対象額, bln配偶者, int扶養等人数, int源泉徴収種別, dec前月控除後給与)
 
                 m_Local.int給与種別 = EN_給与種別.en賞与
 
@@ -2216,7 +2216,7 @@ Public Class cls_控除
 
                 m_Local.int給与種別 = EN_給与種別.en給与
 
-                dec控除額 = Get_源泉徴収税額2015(dec課税対象額, bln配偶者, int扶養等人数, int源泉徴収種別, dec前月控除後給与)
+                dec控除額 = Get_源泉徴収税額2016(dec課税対象額, bln配偶者, int扶養等人数, int源泉徴収種別, dec前月控除後給与)
 
                 m_Local.int給与種別 = EN_給与種別.en賞与
 
