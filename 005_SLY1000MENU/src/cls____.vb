@@ -343,10 +343,10 @@ Public Class cls_従業員
                 m_Local.int寡婦区分 = Val(R.Item("寡婦区分CD").ToString)
                 m_Local.int障害者区分 = Val(R.Item("障害者区分CD").ToString)
                 m_Local.int扶養等の人数 = Val(R.Item("扶養等人数").ToString)
-                ' The flat-rate tax cut fields are set only when the clock year is 2024. In any
-                ' other year they keep the values from an earlier Read, or False and 0 on a new
+                ' The flat-rate tax cut fields are set when the clock year is 2024 or later. In an
+                ' earlier year they keep the values from an earlier Read, or False and 0 on a new
                 ' instance.
-                If Now.Year = 2024 Then
+                If Now.Year >= 2024 Then
                     If Val(R.Item("定額減税しないFLG").ToString) = 1 Then
                         Me.m_Local.bln定額減税しないFLG = True
                     Else
