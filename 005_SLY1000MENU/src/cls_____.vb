@@ -176,6 +176,7 @@ Public Class cls_アイテム
                     blnRet = False
                 End If
             Catch ex As Exception
+                MsgBox(ex.Message)
                 blnRet = False
             End Try
 
