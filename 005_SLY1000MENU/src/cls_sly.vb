@@ -209,6 +209,7 @@ Public Class cls_SLY
         strSQL = strSQL & " " & vbNewLine
         Try
             m_clsICF.ExecQuery(strSQL)
+            blnRet = True
         Catch ex As Exception
             MsgBox(ex.Message, vbInformation, "確認")
         End Try
