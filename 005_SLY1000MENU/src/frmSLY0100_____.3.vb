@@ -109,6 +109,7 @@ Partial Public Class frmSLY0100_給与入力
                     Row("減税額") = txt_所得税減税額.Value
                 End If
                 intTableMax -= Row("減税額")
+                If intTableMax < 0 Then intTableMax = 0
                 Row("減税残額") = intTableMax
             Else
                 ' Other months keep their amount while the balance covers it; otherwise they are
@@ -316,6 +317,7 @@ Partial Public Class frmSLY0100_給与入力
             ' Shown only when the statement did not throw.
             MsgBox("削除完了", vbInformation + vbOKOnly, "確認")
         Catch ex As Exception
+            bln_Exec = False
             m_clsLog.Write_Err(ex.Message, Cmd, My.Application.Info.AssemblyName, "Delete_給与賞与", True)
         Finally
 
