@@ -1233,7 +1233,7 @@ Partial Class frmSLY0101_給与種別選択
         '
         'dte_支払日12
         '
-        Me.dte_支払日12.DisplayFormat = New GrapeCity.Win.Input.Interop.DateDisplayFormat("gggyy'年'MM月dd", "", "")
+        Me.dte_支払日12.DisplayFormat = New GrapeCity.Win.Input.Interop.DateDisplayFormat("gggee年MM月dd日", "", "")
         Me.dte_支払日12.ExitOnLastChar = True
         Me.dte_支払日12.ExitOnLeftRightKey = GrapeCity.Win.Input.Interop.ExitOnLeftRightKey.Both
         Me.dte_支払日12.Format = New GrapeCity.Win.Input.Interop.DateFormat("gggee年MM月dd日", "", "")
