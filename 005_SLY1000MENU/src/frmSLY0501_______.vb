@@ -148,9 +148,9 @@ Partial Class frmSLY0501_給与種別選択
             If int選択種別 < 13 Then
                 m_Local.int給与種別 = EN_給与種別.en給与
                 m_Local.int給与月 = int選択種別
-                m_Local.int支払日付 = DirectCast(Me.Grp_給与.Controls("dte_支払日" & int表示順位), GrapeCity.Win.Input.Interop.Date).Value.ToString("yyyyMMdd")
-                m_Local.int支払期間開始 = DirectCast(Me.Grp_給与.Controls("dte_集計開始" & int表示順位), GrapeCity.Win.Input.Interop.Date).Value.ToString("yyyyMMdd")
-                m_Local.int支払期間終了 = DirectCast(Me.Grp_給与.Controls("dte_集計終了" & int表示順位), GrapeCity.Win.Input.Interop.Date).Value.ToString("yyyyMMdd")
+                m_Local.int支払日付 = If(IsDate(DirectCast(Me.Grp_給与.Controls("dte_支払日" & int表示順位), GrapeCity.Win.Input.Interop.Date).Text), DirectCast(Me.Grp_給与.Controls("dte_支払日" & int表示順位), GrapeCity.Win.Input.Interop.Date).Value.ToString("yyyyMMdd"), "0")
+                m_Local.int支払期間開始 = If(IsDate(DirectCast(Me.Grp_給与.Controls("dte_集計開始" & int表示順位), GrapeCity.Win.Input.Interop.Date).Text), DirectCast(Me.Grp_給与.Controls("dte_集計開始" & int表示順位), GrapeCity.Win.Input.Interop.Date).Value.ToString("yyyyMMdd"), "0")
+                m_Local.int支払期間終了 = If(IsDate(DirectCast(Me.Grp_給与.Controls("dte_集計終了" & int表示順位), GrapeCity.Win.Input.Interop.Date).Text), DirectCast(Me.Grp_給与.Controls("dte_集計終了" & int表示順位), GrapeCity.Win.Input.Interop.Date).Value.ToString("yyyyMMdd"), "0")
                 m_Local.strタイトル = DirectCast(Me.Grp_給与.Controls("txt_タイトル" & int表示順位), GrapeCity.Win.Input.Interop.Edit).Text
             Else
                 m_Local.int給与種別 = EN_給与種別.en賞与
