@@ -509,7 +509,7 @@ Public Class frmSLY0700_DATA出力
     Private Function OUT_CSV(ByVal intMAX As Integer)
 
         Dim blnRtn As Boolean = False
-        Dim writCSV As StreamWriter
+        Dim writCSV As StreamWriter = Nothing
         ' VB arrays are declared by upper bound, so col has intMAX + 1 elements. For example,
         ' eMAX2021 = 130 gives 131 CSV fields.
         Dim col(intMAX) As String
@@ -530,8 +530,8 @@ Public Class frmSLY0700_DATA出力
             .Read(0)
         End With
 
-        ' Any exception ends the export and returns False. The caller then shows no message at
-        ' all.
+        ' Any exception ends the export, closes the file, shows the error message and returns
+        ' False.
         Try
 
             ' Exit Function here returns Nothing from this untyped function. The caller's If
@@ -894,6 +894,14 @@ Public Class frmSLY0700_DATA出力
 
                 col(EN_COL.e寡夫) = "" '寡夫
 
+                If col.Length > EN_COL.eひとり親 Then
+                    If dsRow("ひとり親").ToString.Length = 0 Then
+                        col(EN_COL.eひとり親) = "0"                               ' ひとり親
+                    Else
+                        col(EN_COL.eひとり親) = "1"                               ' ひとり親
+                    End If
+                End If
+
                 If dsRow("勤労学生").ToString.Length = 0 Then
                     col(EN_COL.e勤労学生) = "0"                               ' 勤労学生
                 Else
@@ -937,9 +945,9 @@ Public Class frmSLY0700_DATA出力
                 ' Previous-payer fields are filled only when 前職情報CD = 1. Otherwise they stay empty
                 ' from the row reset.
                 If Val(dsRow("前職情報CD").ToString) = 1 Then
-                    col(EN_COL.e他の支払者_住所又は所在地) = dsRow("前職会社所在地").ToString
+                    col(EN_COL.e他の支払者_住所又は所在地) = Chk_禁則文字(dsRow("前職会社所在地").ToString)
                     col(EN_COL.e他の支払者_国外住所表示) = "0"
-                    col(EN_COL.e他の支払者_氏名又は名称) = dsRow("前職会社名").ToString
+                    col(EN_COL.e他の支払者_氏名又は名称) = Chk_禁則文字(dsRow("前職会社名").ToString)
                     col(EN_COL.e他の支払者_給与等の金額) = Val(dsRow("前職受給額").ToString)
                     col(EN_COL.e他の支払者_徴収した金額) = Val(dsRow("前職所得額").ToString)
                     col(EN_COL.e他の支払者_控除した社会保険料の金額) = Val(dsRow("前職社会保険控除").ToString)
@@ -1143,6 +1151,8 @@ Public Class frmSLY0700_DATA出力
 
             blnRtn = True
         Catch ex As Exception
+            If writCSV IsNot Nothing Then writCSV.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "エラー")
             blnRtn = False
         End Try
 
@@ -1370,8 +1380,8 @@ Public Class frmSLY0700_DATA出力
                                     clsse = Nothing
                                     intカウント_特定 += 1
                                 Case 2
-                                    col(EN_COL.e控除対象扶養親族２_フリガナ) = Microsoft.VisualBasic.StrConv(dsRow("カナ氏名").ToString, VbStrConv.Wide)
-                                    col(EN_COL.e控除対象扶養親族２_氏名) = dsRow("氏名").ToString
+                                    col(EN_COL.e控除対象扶養親族２_フリガナ) = Chk_禁則文字(dsRow("カナ氏名").ToString)
+                                    col(EN_COL.e控除対象扶養親族２_氏名) = Chk_禁則文字(dsRow("氏名").ToString)
                                     If dsRow("同居FLG") = 1 Then
                                         col(EN_COL.e控除対象扶養親族２_区分) = "00"   ' 00:同居　01:その他
                                     Else
@@ -1630,8 +1640,9 @@ Public Class frmSLY0700_DATA出力
 
         strTmp = strTmp.Replace(vbCrLf, "")
         strTmp = strTmp.Replace(vbCr, "")
-        ' Commas become 、 so text cannot split a CSV field. CR/LF and CR are removed so a record
-        ' stays on one line.
+        strTmp = strTmp.Replace(vbLf, "")
+        ' Commas become 、 so text cannot split a CSV field. CR/LF, CR and LF are removed so a
+        ' record stays on one line.
         strTmp = strTmp.Replace(",", "、")
         ' Half-width characters become full-width, digits and hyphens included. For example,
         ' "03-1" becomes "０３－１"; this also applies to the telephone number.
