@@ -152,7 +152,7 @@ Public Class frmSLY0910_給与基本設定
         sql = sql & "0,"
         sql = sql & Now.ToString("yyyyMMdd") & ","
         sql = sql & Now.ToString("yyyyMMdd") & ","
-        sql = sql & Now.ToString("hhmmss")
+        sql = sql & Now.ToString("HHmmss")
         sql = sql & ")"
 
         m_clsICF.ExecQuery(sql)
@@ -177,7 +177,7 @@ Public Class frmSLY0910_給与基本設定
         ' Saving always sets 削除済FLG back to 0, so a row marked deleted becomes live again.
         sql = sql & " 削除済FLG=0,"
         sql = sql & " 更新日=" & Now.ToString("yyyyMMdd") & ","
-        sql = sql & " 更新時間=" & Now.ToString("hhmmss")
+        sql = sql & " 更新時間=" & Now.ToString("HHmmss")
         sql = sql & " WHERE "
         sql = sql & "     会社CD=" & m_Local.int会社CD
         sql = sql & " AND 給与年=" & m_Local.dte給与年.Year
