@@ -53,9 +53,9 @@ Partial Public Class frmSLY0911_給与賞与項目設定
         Me.Cursor = Cursors.WaitCursor
         '
         If (Save_給与賞与項目()) Then
+            MessageBox.Show("登録しました。", "確認 - " & m_Local.strAppName, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
         End If
         '
-        MessageBox.Show("登録しました。", "確認 - " & m_Local.strAppName, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
         'AR(13)-55 SP-201604-004 add 20160426 --E--
 
         m_Local.blnChangeFlg = False
@@ -144,6 +144,7 @@ Partial Public Class frmSLY0911_給与賞与項目設定
         m_Local.blnChangeFlg = False
         'AR(13)-55 SP-201604-004 add 20160422 --E--
         txt_給与支給2.Focus()
+        Save_給与賞与項目 = True
         '
 
     End Function
@@ -178,6 +179,7 @@ Partial Public Class frmSLY0911_給与賞与項目設定
         Else
             If (Insert_給与賞与項目(str_TBL, intITEMCD, "課税・非課税", int_VAL) = False) Then : Exit Function : End If
         End If
+        Set_非課税情報 = True
         '
     End Function
     '
