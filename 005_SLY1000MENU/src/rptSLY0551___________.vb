@@ -312,6 +312,7 @@ Public Class rptSLY0551_社員一覧賃金台帳印刷
                 m_typ従業員(intIndex).dsTbl.Rows.Count > 0 Then                  '取得データがある場合
                 ' CDbl on a DBNull cell raises InvalidCastException, and that exception is caught
                 ' below.
+                sgl表示金額 = 0
                 Try
                     Select Case m_typLine.GetField()
                         Case "課税支給額"
@@ -986,6 +987,8 @@ Public Class rptSLY0551_社員一覧賃金台帳印刷
                 Getheight = C_SGL_DEF_HEIGHT
             Case EN_MODE.e総支給額, EN_MODE.e社会保険合計, EN_MODE.e総控除額, EN_MODE.e差引支給額
                 Getheight = C_SGL_KEI_HEIGHT
+            Case EN_MODE.e空白
+                Getheight = C_SGL_DEF_SPACE
             Case Else
                 Getheight = C_SGL_DEF_HEIGHT
             End Select
