@@ -93,13 +93,14 @@ Public Class rptSLY0561_銀行振込一覧表
     Private Sub Detail_Format(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Detail.Format
         Dim strDefault As String = String.Empty
 
-        ' Only codes 1 and 2 are mapped; any other code leaves whatever text the box already
-        ' holds.
+        ' Only codes 1 and 2 are mapped; any other code clears the box.
         Select Case Fields("口座種別CD").Value
             Case 1
                 txt_口座種別名.Text = "普通"
             Case 2
                 txt_口座種別名.Text = "当座"
+            Case Else
+                txt_口座種別名.Text = strDefault
         End Select
 
     End Sub
