@@ -52,6 +52,7 @@ Partial Public Class frmSLY0100_給与入力
             Sql = " SELECT COUNT(社員No) AS 件数 FROM M_09_社員"
             Sql &= "  WHERE 有効FLG=0 AND 削除済FLG=0"
             Sql &= "    AND 退職日付 = 0"
+            Sql &= "    AND 会社CD=" & m_Local.int会社CD
             Dim ds As DataSet
             Dim cnt1 As Integer = 0
 
@@ -63,6 +64,7 @@ Partial Public Class frmSLY0100_給与入力
             ' 202403.
             Sql &= "  WHERE 年月=" & m_Local.int給与年 & m_Local.int給与月.ToString("00")
             Sql += "    AND  削除済FLG=0"
+            Sql &= "    AND 会社CD=" & m_Local.int会社CD
             Dim cnt2 As Integer = 0
 
             ds = m_clsICF.GetQueryDataSet(Sql, "t_Tmp")
@@ -76,12 +78,14 @@ Partial Public Class frmSLY0100_給与入力
                     If cnt2 < cnt1 Then
                         Sql = " UPDATE M_05_給与 SET 状態CD=" & 1
                         Sql &= " WHERE 給与年=" & m_Local.int給与年
+                        Sql &= " AND 会社CD=" & m_Local.int会社CD
                         Sql &= " AND 給与月=" & m_Local.int給与月
                         m_clsICF.ExecQuery(Sql)
 
                     Else '全員分のデータがある場合は、取込済
                         Sql = " UPDATE M_05_給与 SET 状態CD=" & 2
                         Sql &= " WHERE 給与年=" & m_Local.int給与年
+                        Sql &= " AND 会社CD=" & m_Local.int会社CD
                         Sql &= " AND 給与月=" & m_Local.int給与月
                         m_clsICF.ExecQuery(Sql)
 
@@ -152,6 +156,7 @@ Partial Public Class frmSLY0100_給与入力
             MsgBox("削除完了", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "確認")
         Catch ex As Exception
             m_clsLog.Write_Err(ex.Message, Sql, My.Application.Info.AssemblyName, "Delete_給与賞与", True)
+            blnRet = False
         Finally
 
         End Try
