@@ -152,10 +152,10 @@ Partial Public Class frmSLY0100_給与入力
 
         ' These values must stay in the same order as the column list above: 控除1 to 控除8 fill 健康保険
         ' through 住民税, and 控除9 to 控除20 fill the columns of the same name.
-        strSQL &= txt_控除1.Value & "," & txt_控除2.Value & "," & txt_控除3.Value & "," & txt_控除4.Value & "," & txt_控除5.Value & ","
-        strSQL &= txt_控除6.Value & "," & txt_控除7.Value & "," & txt_控除8.Value & "," & txt_控除9.Value & "," & txt_控除10.Value & ","
-        strSQL &= txt_控除11.Value & "," & txt_控除12.Value & "," & txt_控除13.Value & "," & txt_控除14.Value & "," & txt_控除15.Value & ","
-        strSQL &= txt_控除16.Value & "," & txt_控除17.Value & "," & txt_控除18.Value & "," & txt_控除19.Value & "," & txt_控除20.Value & ","
+        strSQL &= Val(txt_控除1.Value & "") & "," & Val(txt_控除2.Value & "") & "," & Val(txt_控除3.Value & "") & "," & Val(txt_控除4.Value & "") & "," & Val(txt_控除5.Value & "") & ","
+        strSQL &= Val(txt_控除6.Value & "") & "," & Val(txt_控除7.Value & "") & "," & Val(txt_控除8.Value & "") & "," & Val(txt_控除9.Value & "") & "," & Val(txt_控除10.Value & "") & ","
+        strSQL &= Val(txt_控除11.Value & "") & "," & Val(txt_控除12.Value & "") & "," & Val(txt_控除13.Value & "") & "," & Val(txt_控除14.Value & "") & "," & Val(txt_控除15.Value & "") & ","
+        strSQL &= Val(txt_控除16.Value & "") & "," & Val(txt_控除17.Value & "") & "," & Val(txt_控除18.Value & "") & "," & Val(txt_控除19.Value & "") & "," & Val(txt_控除20.Value & "") & ","
         strSQL &= m_Local.int扶養人数 & "," & vbCrLf
 
         strSQL &= U還付金 & "," & U徴収金 & ","
