@@ -247,7 +247,7 @@ Partial Public Class frmSLY0100_給与入力
         End Try
 
         ' There is no transaction: if this second update fails, the main row stays deleted and
-        ' blnRet still holds the first update's result.
+        ' False is returned.
         strSQL = "UPDATE D_10_給与_控除 SET" & vbNewLine
 
         strSQL = strSQL & " 削除済FLG=1,"
@@ -265,6 +265,7 @@ Partial Public Class frmSLY0100_給与入力
 
         Catch ex As Exception
             m_clsLog.Write_Err(ex.Message, strSQL, My.Application.Info.AssemblyName, "Delete_給与賞与", True)
+            blnRet = False
 
         Finally
         End Try
@@ -370,8 +371,9 @@ Partial Public Class frmSLY0100_給与入力
 
 
             ' January to March belong to the year that started on the previous April 1; e.g. month
-            ' 2 of 2020 uses 2019/4/1.
-            If m_Local.int給与月 < 4 Then
+            ' 2 of 2020 uses 2019/4/1. For a bonus the month is taken from the payment date.
+            If (m_Local.int給与種別 = EN_給与種別.en給与 AndAlso m_Local.int給与月 < 4) OrElse _
+               (m_Local.int給与種別 <> EN_給与種別.en給与 AndAlso (m_Local.int支払日付 \ 100) Mod 100 < 4) Then
                 dtmWork_年調月 = CDate(m_Local.int給与年 - 1 & "/4/1")
             Else
                 dtmWork_年調月 = CDate(m_Local.int給与年 & "/4/1")
