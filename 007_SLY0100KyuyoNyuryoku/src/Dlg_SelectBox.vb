@@ -296,6 +296,7 @@ Public Class Dlg_SelectBox
         ' past it keep whatever was there before.
         m_Local.int件数 = 0
         For i = 0 To ds.Tables(0).Rows.Count - 1
+            If m_Local.int件数 > UBound(m_Local.arrITEM) Then Exit For
             ' CD and 単価 are converted implicitly to Integer; the year and staff queries return 0
             ' for 単価.
             m_Local.arrITEM(m_Local.int件数).intCD = ds.Tables(0).Rows(i)("CD")
