@@ -57,6 +57,7 @@ Partial Public Class frmSLY0100_給与入力
                     .EnableRaisingEvents = True
                     .Start()    'プロセス実行
                 End With
+                p.Dispose()
 
             Case btn_登録.Name      '保存
                 ' 期限切版 cannot save.
