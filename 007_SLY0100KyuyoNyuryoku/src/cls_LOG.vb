@@ -97,12 +97,13 @@ Public Class cls_Log
             cnContact.Open()
             'SQL実行
             cmdContact_INS.ExecuteNonQuery()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
             'データベースをクローズ
             cmdContact_INS.Dispose()
             cnContact.Close()
             cnContact.Dispose()
-        Catch ex As Exception
-            MsgBox(ex.Message)
         End Try
 
     End Sub
