@@ -149,7 +149,7 @@ Friend Class cls_PelnotraCommonFunction
         fig.AddArc(New System.Drawing.Rectangle(0, lbl.Height - 5 - 5, 10, 10), 90, 90)
         fig.CloseFigure()
         reg = New Region(fig)
-        lbl.Region = reg
+        lbl.Region = reg.Clone()
         reg.Dispose()
     End Sub
 
@@ -390,12 +390,13 @@ Friend Class cls_PelnotraCommonFunction
         End If
         Dim factory As DbProviderFactory = DbProviderFactories.GetFactory(strProvName)
         obj = factory.CreateConnection
+        Dim cmd As DbCommand = Nothing
         Try
             obj.ConnectionString = m_Local.strConnectionString
             obj.Open()
             '--------トランザクションの開始
             t = obj.BeginTransaction
-            Dim cmd As DbCommand = factory.CreateCommand
+            cmd = factory.CreateCommand
             cmd.Connection = obj
             'cmdのコマンド文字列としてsqlに設定されている文字列を渡す
             cmd.CommandText = strSQL
@@ -413,6 +414,9 @@ Friend Class cls_PelnotraCommonFunction
             ' a message.
             Throw (ex)
         Finally
+            If Not IsNothing(cmd) Then cmd.Dispose()
+            If Not IsNothing(t) Then t.Dispose()
+            If Not IsNothing(obj) Then obj.Dispose()
             t = Nothing
             obj = Nothing
         End Try
@@ -584,8 +588,8 @@ Friend Class cls_PelnotraCommonFunction
                 Case cls_PelnotraCommonFunction.端数処理.切捨
                     return_value = Fix(dbl数値)
                 Case cls_PelnotraCommonFunction.端数処理.切上
-                    ' Adding 0.9 before truncating: 10.2 becomes 11.
-                    return_value = Fix(dbl数値 + 0.9)
+                    ' Any fraction rounds up: 10.2 becomes 11.
+                    return_value = Math.Ceiling(dbl数値)
                 Case Else
                     ' Half rounds away from zero: 10.5 becomes 11 and -10.5 becomes -11.
                     return_value = Fix(dbl数値 + 0.5)
@@ -596,7 +600,7 @@ Friend Class cls_PelnotraCommonFunction
                 Case cls_PelnotraCommonFunction.端数処理.切捨
                     return_value = Fix(dbl数値)
                 Case cls_PelnotraCommonFunction.端数処理.切上
-                    return_value = Fix(dbl数値 - 0.9)
+                    return_value = Math.Floor(dbl数値)
                 Case Else
                     return_value = Fix(dbl数値 - 0.5)
             End Select
