@@ -545,17 +545,17 @@ Public Class cls_控除
 
         dsTmp = m_clsICF.GetQueryDataSet(strSQL, "t_Tmp")
 
-        ' Both sides are built by joining year and month text in the same way, so past months and
+        ' Both sides are built as year times 100 plus month in the same way, so past months and
         ' the current month compare in the same form.
         dbl負担額 = 0
         '//当該月
-        int当該月 = CStr(int賞与年) & CStr(int賞与月)
+        int当該月 = int賞与年 * 100 + int賞与月
 
         '//前回までの賞与額の累計を計算
         With dsTmp.Tables(0)
             If .Rows.Count > 0 Then
                 For I = 0 To .Rows.Count - 1
-                    wint過去年月 = .Rows(I)("給与年").ToString & .Rows(I)("給与月").ToString
+                    wint過去年月 = CInt(.Rows(I)("給与年")) * 100 + CInt(.Rows(I)("給与月"))
                     '//前回までの賞与額
                     If wint過去年月 < int当該月 Then
                         ' Each earlier bonus is truncated to thousands before it is added, the
@@ -741,13 +741,13 @@ Public Class cls_控除
 
         dbl負担額 = 0
         '//当該月
-        int当該月 = CStr(int賞与年) & CStr(int賞与月)
+        int当該月 = int賞与年 * 100 + int賞与月
 
         '//前回までの賞与額の累計を計算
         With dsTmp.Tables(0)
             If .Rows.Count > 0 Then
                 For I = 0 To .Rows.Count - 1
-                    wint過去年月 = .Rows(I)("給与年").ToString & .Rows(I)("給与月").ToString
+                    wint過去年月 = CInt(.Rows(I)("給与年")) * 100 + CInt(.Rows(I)("給与月"))
                     '//前回までの賞与額
                     If wint過去年月 < int当該月 Then
                         dbl負担額 = dbl負担額 + Int(Get_総支給合計(wint過去年月, int社員No) / 1000) * 1000
@@ -1038,7 +1038,7 @@ Public Class cls_控除
                 ' branch. It is then set back to bonus. Moving the call outside the two
                 ' assignments would make it recurse through the bonus path again.
                 m_Local.int給与種別 = EN_給与種別.en給与
-                dec控除額 = Get_源泉徴収税額2015(dec課税対象額, bln配偶者, int扶養等人数, int源泉徴収種別, dec前月控除後給与)
+                dec控除額 = Get_源泉徴収税額2017(dec課税対象額, bln配偶者, int扶養等人数, int源泉徴収種別, dec前月控除後給与)
                 m_Local.int給与種別 = EN_給与種別.en賞与
             Else
                 Select Case int源泉徴収種別
@@ -1246,7 +1246,7 @@ Public Class cls_控除
             '//前月控除後の給与がない場合や賞与が前月給与の10倍を超える場合は給与の計算方法を使用
             If dec前月控除後給与 <= 0 Or dec課税対象額 > dec前月控除後給与 * 10 Then
                 m_Local.int給与種別 = EN_給与種別.en給与
-                dec控除額 = Get_源泉徴収税額2015(dec課税対象額, bln配偶者, int扶養等人数, int源泉徴収種別, dec前月控除後給与)
+                dec控除額 = Get_源泉徴収税額2016(dec課税対象額, bln配偶者, int扶養等人数, int源泉徴収種別, dec前月控除後給与)
                 m_Local.int給与種別 = EN_給与種別.en賞与
             Else
                 Select Case int源泉徴収種別
@@ -2143,7 +2143,7 @@ Public Class cls_控除
         ' keeps the deduction. This branch always returns here.
         If m_cls会社.保険料徴収方法 = cls_SLY会社.EN_保険料徴収方法.e当月徴収 Then
             '翌月給与なしのため
-            If dt支給日.Month - dt退職日.Month >= 1 Then
+            If DateDiff(DateInterval.Month, dt退職日, dt支給日) >= 1 Then
                 退職控除有無 = EN_退職控除.e無し
             Else
                 ' The last day is found with Date.DaysInMonth, so February and leap years are
@@ -2168,7 +2168,7 @@ Public Class cls_控除
 
 
             Else
-                If dt支給日.Month - dt退職日.Month <= 1 Then
+                If DateDiff(DateInterval.Month, dt退職日, dt支給日) <= 1 Then
                     退職控除有無 = EN_退職控除.e有り
                 Else
                     退職控除有無 = EN_退職控除.e無し
@@ -2181,7 +2181,7 @@ Public Class cls_控除
             ' period it is kept when pay falls within one month after the period start.
             If dt支払期間開始日 <= dt退職日 And dt退職日 <= dt支払期間終了日 Then
                 退職控除有無 = EN_退職控除.e無し
-            ElseIf dt支給日.Month - dt支払期間開始日.Month <= 1 Then
+            ElseIf DateDiff(DateInterval.Month, dt支払期間開始日, dt支給日) <= 1 Then
                 退職控除有無 = EN_退職控除.e有り
             Else
                 退職控除有無 = EN_退職控除.e無し
