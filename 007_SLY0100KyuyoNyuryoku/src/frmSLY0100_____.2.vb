@@ -32,7 +32,7 @@ Partial Public Class frmSLY0100_給与入力
         ' flag so the initial values do not count as edits.
         m_Local.blnDataLoad = True
 
-        m_clsLog.FilePath = "C:\pellalin\給与"
+        m_clsLog.FilePath = str_path
 
         With m_clsICF
             .SetRegionToLabel(lbl_Message)
