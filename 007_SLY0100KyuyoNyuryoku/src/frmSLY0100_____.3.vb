@@ -158,7 +158,7 @@ Partial Public Class frmSLY0100_給与入力
                 ' Pay is (hours + minutes / 60) x rate, rounded half up. For example, 10 h 30 min
                 ' at 1500 gives 10.5 x 1500 = 15750. When the rate is zero or missing, 支給2 keeps
                 ' its current value.
-                If m_clsICF.ConvertDBNull(Val(m_cls社員.Item("時間外単価")), 0) > 0 Then
+                If m_clsICF.ValEx(m_cls社員.Item("時間外単価").ToString) > 0 Then
                     _curWork1 = Me.txt_時間外時.Value
                     If Not dte_時間外分.Value Is Nothing Then
                         ' Only the Minute part of the date field is used, so its hour part never
