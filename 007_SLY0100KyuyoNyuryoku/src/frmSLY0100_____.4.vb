@@ -187,13 +187,13 @@ Partial Public Class frmSLY0100_給与入力
         '//会社CD , 年月 ,種別 ,社員No ,
         strSQL = strSQL & m_Local.int会社CD & "," & m_Local.int給与年 & Format(m_Local.int給与月, "00") & "," & m_Local.int給与種別 & "," & txt_社員番号.Value & ","
         '//健康保険 ,介護保険料 ,厚生年金 ,雇用保険料 ,社会保険合計 ,
-        strSQL = strSQL & txt_控除1.Value & "," & txt_控除2.Value & "," & txt_控除3.Value & "," & txt_控除4.Value & "," & txt_控除5.Value & ","
+        strSQL = strSQL & Val(txt_控除1.Value & "") & "," & Val(txt_控除2.Value & "") & "," & Val(txt_控除3.Value & "") & "," & Val(txt_控除4.Value & "") & "," & Val(txt_控除5.Value & "") & ","
         '//課税対象額 ,所得税 ,住民税 ,控除9 ,控除10 ,
-        strSQL = strSQL & txt_控除6.Value & "," & txt_控除7.Value & "," & txt_控除8.Value & "," & txt_控除9.Value & "," & txt_控除10.Value & ","
+        strSQL = strSQL & Val(txt_控除6.Value & "") & "," & Val(txt_控除7.Value & "") & "," & Val(txt_控除8.Value & "") & "," & Val(txt_控除9.Value & "") & "," & Val(txt_控除10.Value & "") & ","
         '//控除11 ,控除12 ,控除13 ,控除14 ,控除15 ,
-        strSQL = strSQL & txt_控除11.Value & "," & txt_控除12.Value & "," & txt_控除13.Value & "," & txt_控除14.Value & "," & txt_控除15.Value & ","
+        strSQL = strSQL & Val(txt_控除11.Value & "") & "," & Val(txt_控除12.Value & "") & "," & Val(txt_控除13.Value & "") & "," & Val(txt_控除14.Value & "") & "," & Val(txt_控除15.Value & "") & ","
         '//控除16 ,控除17 ,控除18 ,控除19 ,控除20 ,
-        strSQL = strSQL & txt_控除16.Value & "," & txt_控除17.Value & "," & txt_控除18.Value & "," & txt_控除19.Value & "," & txt_控除20.Value & ","
+        strSQL = strSQL & Val(txt_控除16.Value & "") & "," & Val(txt_控除17.Value & "") & "," & Val(txt_控除18.Value & "") & "," & Val(txt_控除19.Value & "") & "," & Val(txt_控除20.Value & "") & ","
         '//扶養人数 ,年末調整還付金 ,年末調整徴収金 ,
         strSQL = strSQL & m_Local.int扶養人数 & "," & vbCrLf
 
