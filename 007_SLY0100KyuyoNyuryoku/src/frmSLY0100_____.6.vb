@@ -146,7 +146,7 @@ Partial Public Class frmSLY0100_給与入力
         ' The form is cleared before launch, even if the launch then fails.
         Call Clear_Form()
 
-        Dim pr As Process
+        Dim pr As Process = Nothing
         Try
             pr = New Process
             With pr
@@ -161,6 +161,8 @@ Partial Public Class frmSLY0100_給与入力
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If pr IsNot Nothing Then pr.Dispose()
         End Try
 
         txt_社員番号.Focus()
