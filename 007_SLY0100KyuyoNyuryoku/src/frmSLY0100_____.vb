@@ -27,6 +27,7 @@ Partial Public Class frmSLY0100_給与入力
             m_Local.int支払日付 = .支払日付
             m_Local.int支払期間開始 = .支払期間開始
             m_Local.int支払期間終了 = .支払期間終了
+            .Dispose()
 
             'ボタン名の書き換え
             If m_Local.int給与種別 = EN_給与種別.en給与 Then
