@@ -86,6 +86,14 @@ Partial Public Class frmSLY0101_給与種別選択
             End
         End If
 
+        For Each gbxClear As GroupBox In New GroupBox() {Grp_給与, Grp_賞与}
+            For Each ctlClear As Control In gbxClear.Controls
+                If ctlClear.Name.StartsWith("opt_種別") OrElse ctlClear.Name.StartsWith("dte_支払日") OrElse ctlClear.Name.StartsWith("dte_集計終了") OrElse ctlClear.Name.StartsWith("dte_集計開始") OrElse ctlClear.Name.StartsWith("lbl_間") OrElse ctlClear.Name.StartsWith("txt_タイトル") Then
+                    ctlClear.Visible = False
+                End If
+            Next
+        Next
+
         ' The year is stored only after both checks pass.
         m_Local.int給与年 = int給与年
         ' January 1 is used so the era name matches the start of the year.
@@ -273,6 +281,7 @@ SKIP2:
                 Call Set_給与賞与一覧(.選択CD)
             End If
         End With
+        Dlg.Dispose()
 
     End Sub
 
