@@ -163,7 +163,7 @@ Partial Public Class rptSLY0600_年末調整印刷2024
                             int年少 = int年少 + 1
                             If row("同居FLG") = 0 Then
                             Else
-                                str摘要 = str摘要 + "(" + CStr(int年少) + ")" + row("氏名").ToString() + "(年少)" + Space(1)
+                                str摘要 = str摘要 + "(" + CStr(int年少) + ")" + row("氏名").ToString() + Space(1)
                             End If
                             Dim strMYN As String = m_clsSLY.Move_String(row("STAFF_CMNT").ToString(), row("登録日"), False)
                             Me.txt_備考.Text += "(" + CStr(int年少) + ")" + vbNewLine + strMYN + vbNewLine
