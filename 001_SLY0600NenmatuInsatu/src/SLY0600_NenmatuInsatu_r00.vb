@@ -159,8 +159,8 @@ Partial Public Class rptSLY0600_年末調整印刷2016
             txt_l_氏名又は名称.Text = m_clsCMP("会社名称").ToString
 
             ' IndexOf matches anywhere in the title, so any title containing one of these words is
-            ' printed as officer's compensation. Every other title, including an empty one, gets
-            ' salary and bonus.
+            ' printed as officer's compensation, except 執行役員. Every other title, including an
+            ' empty one, gets salary and bonus.
             If Me.Fields("役職").Value.ToString.IndexOf("取締役") >= 0 Then
                 txt_r_種別.Text = "役員報酬"
                 txt_l_種別.Text = "役員報酬"
@@ -170,7 +170,7 @@ Partial Public Class rptSLY0600_年末調整印刷2016
             ElseIf Me.Fields("役職").Value.ToString.IndexOf("監査役") >= 0 Then
                 txt_r_種別.Text = "役員報酬"
                 txt_l_種別.Text = "役員報酬"
-            ElseIf Me.Fields("役職").Value.ToString.IndexOf("執行役") >= 0 Then
+            ElseIf Me.Fields("役職").Value.ToString.IndexOf("執行役") >= 0 AndAlso Me.Fields("役職").Value.ToString.IndexOf("執行役員") < 0 Then
                 txt_r_種別.Text = "役員報酬"
                 txt_l_種別.Text = "役員報酬"
             ElseIf Me.Fields("役職").Value.ToString.IndexOf("理事") >= 0 Then
