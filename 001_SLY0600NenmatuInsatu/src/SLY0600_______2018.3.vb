@@ -116,7 +116,7 @@ Partial Public Class rptSLY0600_年末調整印刷2018
             Me.txt_r_氏名又は名称.Text = m_clsCMP.Item("会社名称").ToString
             Me.txt_l_氏名又は名称.Text = m_clsCMP.Item("会社名称").ToString
             ' Substring match anywhere in the title. Any title containing one of these officer
-            ' words gets 役員報酬, and everyone else gets 給与・賞与.
+            ' words gets 役員報酬, except 執行役員, and everyone else gets 給与・賞与.
             If Me.Fields("役職").Value.ToString.IndexOf("取締役") >= 0 Then
                 Me.txt_r_種別.Text = "役員報酬"
                 Me.txt_l_種別.Text = "役員報酬"
@@ -126,7 +126,7 @@ Partial Public Class rptSLY0600_年末調整印刷2018
             ElseIf Me.Fields("役職").Value.ToString.IndexOf("監査役") >= 0 Then
                 Me.txt_r_種別.Text = "役員報酬"
                 Me.txt_l_種別.Text = "役員報酬"
-            ElseIf Me.Fields("役職").Value.ToString.IndexOf("執行役") >= 0 Then
+            ElseIf Me.Fields("役職").Value.ToString.IndexOf("執行役") >= 0 AndAlso Me.Fields("役職").Value.ToString.IndexOf("執行役員") < 0 Then
                 Me.txt_r_種別.Text = "役員報酬"
                 Me.txt_l_種別.Text = "役員報酬"
             ElseIf Me.Fields("役職").Value.ToString.IndexOf("理事") >= 0 Then
