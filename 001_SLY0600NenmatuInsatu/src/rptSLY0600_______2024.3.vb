@@ -103,7 +103,8 @@ Partial Public Class rptSLY0600_年末調整印刷2024
             Me.txt_r_氏名又は名称.Text = m_clsCMP("会社名称").ToString()
             Me.txt_l_氏名又は名称.Text = m_clsCMP("会社名称").ToString()
             ' The position is matched by substring, so any title that contains one of these five
-            ' words counts as officer pay. Every other title is treated as salary and bonus.
+            ' words counts as officer pay, except 執行役員. Every other title is treated as salary
+            ' and bonus.
             If ((Me.Fields("役職").Value.ToString().IndexOf("取締役") >= 0)) Then
                 Me.txt_r_種別.Text = "役員報酬"
                 Me.txt_l_種別.Text = "役員報酬"
@@ -116,7 +117,7 @@ Partial Public Class rptSLY0600_年末調整印刷2024
                         Me.txt_r_種別.Text = "役員報酬"
                         Me.txt_l_種別.Text = "役員報酬"
                     Else
-                        If ((Me.Fields("役職").Value.ToString().IndexOf("執行役") >= 0)) Then
+                        If ((Me.Fields("役職").Value.ToString().IndexOf("執行役") >= 0) AndAlso (Me.Fields("役職").Value.ToString().IndexOf("執行役員") < 0)) Then
                             Me.txt_r_種別.Text = "役員報酬"
                             Me.txt_l_種別.Text = "役員報酬"
                         Else
