@@ -162,7 +162,7 @@ Partial Public Class rptSLY0600_年末調整印刷2025
             ElseIf Me.Fields("役職").Value.ToString.IndexOf("監査役") >= 0 Then
                 txt_r_種別.Text = "役員報酬"
                 txt_l_種別.Text = "役員報酬"
-            ElseIf Me.Fields("役職").Value.ToString.IndexOf("執行役") >= 0 Then
+            ElseIf Me.Fields("役職").Value.ToString.IndexOf("執行役") >= 0 AndAlso Me.Fields("役職").Value.ToString.IndexOf("執行役員") < 0 Then
                 txt_r_種別.Text = "役員報酬"
                 txt_l_種別.Text = "役員報酬"
             ElseIf Me.Fields("役職").Value.ToString.IndexOf("理事") >= 0 Then
