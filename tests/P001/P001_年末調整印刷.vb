@@ -22,6 +22,15 @@ Public Class P001Db
         For Each y As Integer In {2018, 2021}
             Execute("INSERT INTO D_11_年末調整 (会社CD,年,社員No,氏名,小計金額,給与所得控除後の金額,配偶者控除区分Cd) VALUES (0," & y & ",1,N'山田 太郎',6000000,4360000,1)")
         Next
+        ' 会社1：役職だけが違う２人（執行役員・執行役）
+        Execute("INSERT INTO M_01_会社 (会社CD,会社名称,住所,TEL,法人番号,支払者区分CD) VALUES (1,N'株式会社ペラリン物産',N'東京都港区芝公園4-2-8',N'03-9876-5432',N'3210987654321',0);" &
+            "INSERT INTO M_09_社員 (会社CD,社員No,氏名,カナ氏名,役職,住所1,住所2,STAFF_CMNT,生年月日,入社日付,源泉所得税CD,年末調整有無FLG,登録日) VALUES " &
+            "(1,1,N'鈴木 一郎',N'ｽｽﾞｷ ｲﾁﾛｳ',N'執行役員',N'東京都港区芝1-1',N'',N'" & MN("135791357913") & "',19700101,20000401,1,1,20200101)," &
+            "(1,2,N'高橋 二郎',N'ﾀｶﾊｼ ｼﾞﾛｳ',N'執行役',N'東京都港区芝2-2',N'',N'" & MN("246802468024") & "',19650101,20000401,1,1,20200101);")
+        For Each y As Integer In {2017, 2019, 2022, 2024, 2025}
+            Execute("INSERT INTO D_11_年末調整 (会社CD,年,社員No,氏名,小計金額,給与所得控除後の金額,配偶者控除区分Cd) VALUES " &
+                "(1," & y & ",1,N'鈴木 一郎',9000000,7050000,0),(1," & y & ",2,N'高橋 二郎',12000000,10050000,0)")
+        Next
     End Sub
 End Class
 
@@ -68,6 +77,23 @@ Public Class P001_年末調整印刷
         Xunit.Assert.Equal("1,800,000", 佐藤("txt_l_支払金額"))
         Xunit.Assert.Equal("21,900", 佐藤("txt_r_源泉徴収税額"))
         Xunit.Assert.Equal(If(int年 = 2024, "*", ""), 佐藤("txt_l_中途就退職_就職"))
+    End Sub
+
+    ''' <summary>役職の「執行役」は役員報酬、「執行役員」は従業員なので給与・賞与</summary>
+    <Xunit.Theory>
+    <Xunit.InlineData(2017)>
+    <Xunit.InlineData(2019)>
+    <Xunit.InlineData(2022)>
+    <Xunit.InlineData(2024)>
+    <Xunit.InlineData(2025)>
+    Public Sub 執行役員は給与(ByVal int年 As Integer)
+        Dim rpt = SLY0600_NenmatuInsatu.modSLY0600.Run_年末調整印刷(m_Db.ConnectionString, 1, int年, New ProgressBar)
+
+        Dim lst As New List(Of String)
+        For Each item In rpt.Document.Pages.SelectMany(Function(p) p.Items)
+            If item.Name = "txt_l_種別" OrElse item.Name = "txt_r_種別" Then lst.Add(item.Text)
+        Next
+        Xunit.Assert.Equal({"給与・賞与", "給与・賞与", "役員報酬", "役員報酬"}, lst)
     End Sub
 
     ''' <summary>人数が奇数なら両面印刷の埋め草の頁が付き、前の人の欄を何も持たない</summary>
