@@ -149,6 +149,23 @@ Namespace Salary
         End Sub
 
         <Xunit.Fact>
+        Public Sub 空にした控除欄は0で控除が保存される()
+            Using db As New SalaryDb
+                Seed(db)
+                Dim frm = Open(db)
+                社員(frm, 1)
+                Field(frm, "txt_支給1").Value = 300000
+                Leave(Field(frm, "txt_支給1"))
+                Click(frm, "btn_控除計算")
+                CType(Field(frm, "txt_控除9"), Control).Text = ""
+                Click(frm, "btn_登録")
+                Dim key = " WHERE 会社CD=0 AND 年月=" & m_月.ToString("yyyyMM") & " AND 種別=0 AND 社員No=1"
+                Xunit.Assert.Equal("14955 0", Scalar(db, "SELECT CAST(健康保険 AS varchar(20)) + ' ' + CAST(控除9 AS varchar(20)) FROM D_10_給与_控除" & key))
+                frm.Dispose()
+            End Using
+        End Sub
+
+        <Xunit.Fact>
         Public Sub 削除は給与と控除に削除済を立てる()
             Using db As New SalaryDb
                 Seed(db)
