@@ -207,6 +207,8 @@ SKIP2:
                 ' March 31 makes the next day April 1 instead of March 31.
                 If Val(m_clsCMP.Item("給与締日CD").ToString) = 31 Then
                     dte集計開始 = dte集計開始.Year & "/" & dte集計開始.Month & "/" & Date.DaysInMonth(dte集計開始.Year, dte集計開始.Month).ToString
+                ElseIf dte集計開始.Month = 1 AndAlso dte集計開始.Day = Date.DaysInMonth(dte集計開始.Year, 2) AndAlso (m_clsCMP.Item("給与締日CD") = 29 OrElse m_clsCMP.Item("給与締日CD") = 30) Then
+                    dte集計開始 = dte集計開始.Year & "/" & dte集計開始.Month & "/" & m_clsCMP.Item("給与締日CD")
                 End If
 
                 CType(gbxWork.Controls("dte_集計開始" & int_CNT), GrapeCity.Win.Input.Interop.Date).Value = dte集計開始.AddDays(1)
