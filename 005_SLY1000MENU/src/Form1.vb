@@ -110,8 +110,9 @@ Partial Public Class frmSLY0100_給与入力
         If m_cls会社.保険料徴収方法 = cls_SLY会社.EN_保険料徴収方法.e当月徴収 Then
             Dim dt徴収月 As Date
             ' When premiums are collected in the same month, pay months 1 to 3 belong to the
-            ' previous year's April, e.g. 2020/3 gives 2019/4/1.
-            If m_Local.int給与月 < 4 Then
+            ' previous year's April, e.g. 2020/3 gives 2019/4/1. A bonus (給与月 21 and up) goes by the
+            ' month of its payment date.
+            If m_Local.int給与月 < 4 OrElse (m_Local.int給与種別 = EN_給与種別.en賞与 AndAlso (m_Local.int支払日付 \ 100) Mod 100 < 4) Then
                 dt徴収月 = CDate(m_Local.int給与年 - 1 & "/4/1")
             Else
                 dt徴収月 = CDate(m_Local.int給与年 & "/4/1")
@@ -131,8 +132,9 @@ Partial Public Class frmSLY0100_給与入力
             End If
         Else
             Dim dt徴収月 As Date
-            ' With later collection, pay month 4 also counts toward the previous year's April.
-            If m_Local.int給与月 < 5 Then
+            ' With later collection, pay month 4 also counts toward the previous year's April; a bonus,
+            ' whose premiums come from itself, goes by its payment date as above.
+            If m_Local.int給与月 < 5 OrElse (m_Local.int給与種別 = EN_給与種別.en賞与 AndAlso (m_Local.int支払日付 \ 100) Mod 100 < 4) Then
                 dt徴収月 = CDate(m_Local.int給与年 - 1 & "/4/1")
             Else
                 dt徴収月 = CDate(m_Local.int給与年 & "/4/1")
