@@ -240,6 +240,7 @@ Partial Public Class frmSLY0100_給与入力
             Dim SqlString = " SELECT COUNT(社員No) AS 件数 FROM M_09_社員"
             SqlString = SqlString & "  WHERE 有効FLG=0 AND 削除済FLG=0"
             SqlString = SqlString & "    AND 退職日付 = 0"
+            SqlString = SqlString & "    AND 会社CD=" & m_Local.int会社CD
             Dim ds As DataSet
             Dim intcnt_min As Integer = 0
 
@@ -249,6 +250,7 @@ Partial Public Class frmSLY0100_給与入力
             SqlString = " SELECT COUNT(社員No) AS 件数 FROM D_10_給与"
             SqlString = SqlString & "  WHERE 年月=" & m_Local.int給与年 & (m_Local.int給与月).ToString("00")
             SqlString = SqlString & "    AND  削除済FLG=0"
+            SqlString = SqlString & "    AND 会社CD=" & m_Local.int会社CD
             Dim intcnt_Month As Integer = 0
 
 
@@ -260,11 +262,13 @@ Partial Public Class frmSLY0100_給与入力
                     If intcnt_Month < intcnt_min Then
                         SqlString = " UPDATE M_05_給与 SET 状態CD=" & 1
                         SqlString = SqlString & " WHERE 給与年=" & m_Local.int給与年
+                        SqlString = SqlString & " AND 会社CD=" & m_Local.int会社CD
                         SqlString = SqlString & " AND 給与月=" & m_Local.int給与月
                         m_clsICF.ExecQuery(SqlString)
                     Else
                         SqlString = " UPDATE M_05_給与 SET 状態CD=" & 2
                         SqlString = SqlString & " WHERE 給与年=" & m_Local.int給与年
+                        SqlString = SqlString & " AND 会社CD=" & m_Local.int会社CD
                         SqlString = SqlString & " AND 給与月=" & m_Local.int給与月
                         m_clsICF.ExecQuery(SqlString)
                     End If
