@@ -165,6 +165,7 @@ Partial Public Class frmSLY0100_給与入力
                 ' after it.
                 .WaitForExit()
             End With
+            pr.Dispose()
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -258,6 +259,7 @@ Partial Public Class frmSLY0100_給与入力
             Set_List()
 
         End With
+        bf.Dispose()
     End Sub
 
 
@@ -489,6 +491,7 @@ Partial Public Class frmSLY0100_給与入力
                     .EnableRaisingEvents = True
                     .Start()    'プロセス実行
                 End With
+                p.Dispose()
 
             Case btn_登録.Name      '保存
                 ' 期限切版 cannot save.
