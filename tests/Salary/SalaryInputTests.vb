@@ -112,6 +112,36 @@ Namespace Salary
             End Using
         End Sub
 
+        ''' <summary>
+        ''' A bonus paid 2019/01/15 belongs to the insurance year from 2018/4/1; born 1954/10/01, the employee is 63
+        ''' then, so no 雇用保険 exemption (64 only on 2019/4/1).
+        ''' </summary>
+        <Xunit.Fact>
+        Public Sub 一月の賞与は前年4月1日の年齢で雇用保険免除を決める()
+            Using db As New SalaryDb
+                Seed(db)
+                db.Execute("INSERT INTO M_05_給与 (会社CD,給与年,給与月,給与区分,支払日,支払タイトル) VALUES (0,2019,21,2,20190115,'');" &
+                           "UPDATE M_09_社員 SET 生年月日=19541001;")
+                Dim strShown As String = Nothing
+                Using drv As New MenuDriver(db.ConnectionString)
+                    drv.OnForm(Of SLY1000_MENU.frmSLY0101_給与種別選択)(Sub(f) f.btn_年.PerformClick())
+                    drv.OnForm(Of SLY1000_MENU.Dlg_SelectBox)(Sub(f)
+                                                             For Each ctl As Control In f.con.Controls
+                                                                 If ctl.Visible AndAlso ctl.Tag IsNot Nothing AndAlso CInt(ctl.Tag) = 2019 Then CType(ctl, Button).PerformClick()
+                                                             Next
+                                                         End Sub)
+                    drv.OnForm(Of SLY1000_MENU.frmSLY0101_給与種別選択)(Sub(f) f.btn_選択.PerformClick())
+                    drv.OnForm(Of SLY1000_MENU.frmSLY0100_給与入力)(Sub(f)
+                                                             社員(f, 1)
+                                                             strShown = f.lbl_氏名.Text & " " & f.lbl_雇用保険免除.Visible
+                                                             f.Close()
+                                                         End Sub)
+                    drv.Click(Function(m) m.btn_給与入力, bln賞与:=True)
+                End Using
+                Xunit.Assert.Equal("山田太郎 False", strShown)
+            End Using
+        End Sub
+
         <Xunit.Fact>
         Public Sub 控除計算は料率表どおり()
             Using db As New SalaryDb
