@@ -87,7 +87,7 @@ Public Class MenuJobTests
     <Xunit.Fact>
     Public Sub DATA出力_WritesTheYearEndRowsTo375dat01()
         m_Db.Execute("INSERT INTO M_09_社員 (会社CD,社員No,氏名,住所1,役職,有効FLG,削除済FLG) VALUES (0,41,N'田中次郎',N'大阪市',N'主任',0,0);" &
-                     "INSERT INTO D_11_年末調整 (会社CD,年,社員No,氏名,給与手当金額,小計金額,年調年税額,削除済FLG) VALUES (0,2030,41,N'田中次郎',4800000,4800000,87000,0)")
+                     "INSERT INTO D_11_年末調整 (会社CD,年,社員No,氏名,給与手当金額,小計金額,年調年税額,寡婦等CD,前職情報CD,前職会社名,削除済FLG) VALUES (0,2030,41,N'田中次郎',4800000,4800000,87000,4,1,N'山田商事,大阪支店',0)")
         Dim strFolder As String = IO.Path.Combine(IO.Path.GetTempPath(), "menu_csv_" & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(strFolder)
         Using drv As New MenuDriver(m_Db.ConnectionString)
@@ -108,6 +108,10 @@ Public Class MenuJobTests
         Xunit.Assert.Equal("田中次郎", col(13))
         Xunit.Assert.Equal("4800000", col(16))
         Xunit.Assert.Equal("87000", col(20))
+        ' A comma in the previous payer's name stays inside its field; ひとり親 (寡婦等CD 4) is the last field.
+        Xunit.Assert.Equal(131, col.Length)
+        Xunit.Assert.Equal("山田商事、大阪支店", col(65))
+        Xunit.Assert.Equal("1", col(130))
         IO.Directory.Delete(strFolder, True)
     End Sub
 

@@ -100,6 +100,8 @@ Public Class ReportsTests
 
     <Xunit.Fact>
     Public Sub MonthlyLedgerListsTheMonthsEmployees()
+        ' 鈴木花子 has no deduction row, so her deduction cells are empty, not 佐藤一郎's amounts.
+        m_db.Execute("DELETE FROM D_10_給与_控除 WHERE 社員No=2")
         OnUi(Sub()
                  Dim shownTexts = Shown(SLY1000_MENU.Print_社員一覧賃金台帳(m_db.ConnectionString, 0, 2024, 4, 0, 0))
 
@@ -107,6 +109,7 @@ Public Class ReportsTests
                  Xunit.Assert.Contains("lbl_hd12=鈴木花子(女)", shownTexts)
                  Xunit.Assert.Contains("txt_Data1=300,000", shownTexts)
                  Xunit.Assert.Contains("txt_合計=518,000", shownTexts)           ' 基本給 of both
+                 Xunit.Assert.DoesNotContain("txt_Data2=31,000", shownTexts)     ' 佐藤一郎's 厚生年金
              End Sub)
     End Sub
 
@@ -126,12 +129,16 @@ Public Class ReportsTests
 
     <Xunit.Fact>
     Public Sub BankListShowsTheAccountOfEachTransfer()
+        ' An account of type 3 prints no type name, not one left in the box.
+        m_db.Execute("INSERT INTO M_09_社員 (会社CD, 社員No, 氏名, 銀行名, 支店名, 口座種別CD, 口座番号, 削除済FLG) VALUES (0, 3, N'高橋三郎', N'ゆうちょ銀行', N'〇一八', 3, '7654321', 0);" &
+                     "INSERT INTO D_10_給与 (会社CD, 年月, 種別, 社員No, 氏名, 銀行1振込額, 削除済FLG) VALUES (0, 202404, 0, 3, N'高橋三郎', 180000, 0)")
         OnUi(Sub()
                  Dim shownTexts = Shown(SLY1000_MENU.Print_銀行振込一覧表(m_db.ConnectionString, 0, 2024, 4, 0))
 
                  Xunit.Assert.Contains("txt_休出=佐藤一郎", shownTexts)
                  Xunit.Assert.Contains("txt_銀行名=みずほ銀行", shownTexts)
                  Xunit.Assert.Contains("txt_口座種別名=普通", shownTexts)
+                 Xunit.Assert.Contains("txt_口座種別名=", shownTexts)            ' 高橋三郎's type 3
                  Xunit.Assert.Contains("txt_出勤時間=254,500", shownTexts)
                  Xunit.Assert.DoesNotContain("txt_休出=鈴木花子", shownTexts)     ' paid in cash only
              End Sub)
