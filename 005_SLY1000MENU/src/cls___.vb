@@ -3553,12 +3553,12 @@ Public Class cls_控除
         Dim dat退職日 As Date = m_clsICF.ConvertLongDate(int退職日)
         Dim dat退職日の翌日 As Date = dat退職日.AddDays(1)
 
-        ' For 当月徴収, the result is e有り only when the payment month number is not after the
-        ' retirement month number and the retirement falls on the last day of its month. Every
+        ' For 当月徴収, the result is e有り only when the payment month is not after the
+        ' retirement month and the retirement falls on the last day of its month. Every
         ' other case gives e無し.
         If m_cls会社.保険料徴収方法 = cls_SLY会社.EN_保険料徴収方法.e当月徴収 Then
 
-            If dat支払日.Month - dat退職日.Month < 1 Then
+            If DateDiff(DateInterval.Month, dat退職日, dat支払日) < 1 Then
                 If dat退職日.Day = Date.DaysInMonth(dat退職日.Year, dat退職日.Month) Then
                     '１ヶ月未満なのか
                     退職控除有無 = EN_退職控除.e有り
@@ -3588,8 +3588,8 @@ Public Class cls_控除
                             退職控除有無 = EN_退職控除.e有り
 
                         ' Otherwise a month-end retirement is e有り when payment falls in the same
-                        ' month number or the next one.
-                        Case dat支払日.Month - dat退職日.Month <= 1 '支払日が翌月である
+                        ' month or the next one.
+                        Case DateDiff(DateInterval.Month, dat退職日, dat支払日) <= 1 '支払日が翌月である
 
 
                             '当月支給分の場合、引き戻し対象
@@ -3610,7 +3610,7 @@ Public Class cls_控除
 
                 ' Otherwise the result is e有り when payment falls in the period's start month or
                 ' the month after it.
-                Case dat支払日.Month - dat開始.Month <= 1  '翌月払いのケース－版
+                Case DateDiff(DateInterval.Month, dat開始, dat支払日) <= 1  '翌月払いのケース－版
 
                     '当月支給分の場合、引き戻し対象
                     退職控除有無 = EN_退職控除.e有り
