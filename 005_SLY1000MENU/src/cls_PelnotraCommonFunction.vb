@@ -596,7 +596,7 @@ Friend Class cls_PelnotraCommonFunction
                 Case 端数処理.切捨
                     dblRet = Fix(dbl数値)
                 Case 端数処理.切上
-                    dblRet = Fix(dbl数値 + 0.9)
+                    dblRet = Math.Ceiling(dbl数値)
                 Case Else
                     dblRet = Fix(dbl数値 + 0.5)
             End Select
@@ -605,7 +605,7 @@ Friend Class cls_PelnotraCommonFunction
                 Case 端数処理.切捨
                     dblRet = Fix(dbl数値)
                 Case 端数処理.切上
-                    dblRet = Fix(dbl数値 - 0.9)
+                    dblRet = Math.Floor(dbl数値)
                 Case Else
                     dblRet = Fix(dbl数値 - 0.5)
             End Select
