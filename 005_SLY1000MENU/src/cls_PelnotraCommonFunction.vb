@@ -406,6 +406,7 @@ Friend Class cls_PelnotraCommonFunction
 
         Dim rtn As Boolean = False
         Dim trn As System.Data.Common.DbTransaction = Nothing
+        Dim cmd As System.Data.Common.DbCommand = Nothing
         Try
             cn.ConnectionString = m_Local.strConnectionString
             cn.Open()
@@ -414,7 +415,7 @@ Friend Class cls_PelnotraCommonFunction
             ' set.
             trn = cn.BeginTransaction()
 
-            Dim cmd As System.Data.Common.DbCommand = Mdb.CreateCommand
+            cmd = Mdb.CreateCommand
             cmd.Connection = cn
             cmd.CommandText = strSQL
             cmd.Transaction = trn
@@ -432,6 +433,9 @@ Friend Class cls_PelnotraCommonFunction
             End If
             Throw ex
         Finally
+            If Not IsNothing(cmd) Then cmd.Dispose()
+            If Not IsNothing(trn) Then trn.Dispose()
+            cn.Dispose()
             trn = Nothing
             cn = Nothing
         End Try
