@@ -56,6 +56,25 @@ Namespace Salary
         End Sub
 
         <Xunit.Fact>
+        Public Sub 乙欄は170万円を超える分に45_945パーセントを足す()
+            Using db As New SalaryDb
+                Dim cls = Read(db, 1)
+                ' row 以上 740000 (no 乙欄 金額) + (3600000 - 1700000) × 45.945% = 872955
+                Xunit.Assert.Equal(872955D, cls.Get_源泉徴収税額2020(3600000, False, 0, SLY1000_MENU.cls_控除.EN_源泉所得税種別.e乙欄, 0))
+            End Using
+        End Sub
+
+        <Xunit.Fact>
+        Public Sub 前月給与のない賞与は同じ年の月額表で計算する()
+            Using db As New SalaryDb
+                Dim cls = Read(db, 1)
+                cls.給与種別 = SLY1000_MENU.cls_控除.EN_給与種別.en賞与
+                ' 2026 table: 73390 + (785000 - 740000) × 20.42% = 73390 + 9189 = 82579
+                Xunit.Assert.Equal(82579D, cls.Get_源泉徴収税額2026(785000, False, 0, SLY1000_MENU.cls_控除.EN_源泉所得税種別.e甲欄, 0))
+            End Using
+        End Sub
+
+        <Xunit.Fact>
         Public Sub 雇用保険は事業所区分の率で0_5を超える端数だけ切り上げる()
             Using db As New SalaryDb
                 Dim cls = Read(db, 2)
@@ -71,6 +90,14 @@ Namespace Salary
                 Dim cls = Read(db, 1)
                 Xunit.Assert.Equal(SLY1000_MENU.cls_控除.EN_退職控除.e無し, cls.退職控除有無(20250415, 20250425, 20250401, 20250430))
                 Xunit.Assert.Equal(SLY1000_MENU.cls_控除.EN_退職控除.e有り, cls.退職控除有無(20250430, 20250425, 20250401, 20250430))
+            End Using
+        End Sub
+
+        <Xunit.Fact>
+        Public Sub 当月徴収で12月末に退職した人の1月に払う給与は社会保険を控除しない()
+            Using db As New SalaryDb
+                Dim cls = Read(db, 1)
+                Xunit.Assert.Equal(SLY1000_MENU.cls_控除.EN_退職控除.e無し, cls.退職控除有無(20251231, 20260125, 20251201, 20251231))
             End Using
         End Sub
 
