@@ -170,6 +170,34 @@ Public Class ReportsTests
              End Sub)
     End Sub
 
+    ''' <summary>Dia_Print's page boxes check the number typed so far: with 12 pages, 10 picks the pages, 13 is refused.</summary>
+    <Xunit.Fact>
+    Public Sub PrintDialogChecksThePageNumberTyped()
+        OnUi(Sub()
+                 Dim dlg As New SLY1000_MENU.Dia_Print
+                 dlg.MaxPage = 12
+                 dlg.Show()
+                 Dim type As Action(Of TextBox, String) = Sub(tb, strKeys)
+                                                             tb.SelectAll()
+                                                             For Each chr As Char In strKeys
+                                                                 Dim e As New KeyPressEventArgs(chr)
+                                                                 GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(tb, {e})
+                                                                 If Not e.Handled Then tb.SelectedText = chr
+                                                             Next
+                                                         End Sub
+
+                 Dim msgs As List(Of String) = Answer_Msg(Sub() type(dlg.txt_FromPage, "10"))
+                 Xunit.Assert.Empty(msgs)
+                 Xunit.Assert.True(dlg.rdo_Page.Checked)
+                 Xunit.Assert.Equal(10, dlg.FromPage)
+
+                 msgs = Answer_Msg(Sub() type(dlg.txt_ToPage, "13"))
+                 Xunit.Assert.Single(msgs)
+                 Xunit.Assert.True(dlg.rdo_All.Checked)
+                 dlg.Close()
+             End Sub)
+    End Sub
+
     ''' <summary>The preview's ページ設定 (Dia_PrintMargin, margins in mm) keeps the margins per report and lays the pages out again.</summary>
     <Xunit.Fact>
     Public Sub PageSetupKeepsTheMarginsOfTheReport()
