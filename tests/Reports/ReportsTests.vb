@@ -226,6 +226,36 @@ Public Class ReportsTests
              End Sub)
     End Sub
 
+    ''' <summary>
+    ''' A PrintSetting.xml of an older layout, upgraded to 12 columns when another report was saved, leaves the added
+    ''' columns of this report's row empty: its margins still load.
+    ''' </summary>
+    <Xunit.Fact>
+    Public Sub PageSetupLoadsARowOfAnUpgradedFile()
+        OnUi(Sub()
+                 Dim strDir As String = IO.Path.Combine(IO.Path.GetTempPath(), "margin_" & Guid.NewGuid().ToString("N")) & "\"
+                 IO.Directory.CreateDirectory(strDir)
+                 Dim ds As New DataSet("印刷設定")
+                 Dim tbl As DataTable = ds.Tables.Add("余白設定")
+                 For Each strCol As String In {"ReportID", "PaperKind", "LandScape", "Left", "Right", "Top", "Bottom", "PaperHeight", "PaperWidth", "Update", "PrinterName", "PaperSourceName"}
+                     tbl.Columns.Add(strCol, If(strCol = "ReportID" OrElse strCol.EndsWith("Name"), GetType(String), GetType(Integer)))
+                 Next
+                 tbl.PrimaryKey = {tbl.Columns("ReportID")}
+                 tbl.Rows.Add("rptSLY0561", 9, 1, 300, 200, 150, 100)
+                 Using sw As New IO.StreamWriter(strDir & "PrintSetting.xml", False, Text.Encoding.Default)
+                     ds.WriteXml(sw, XmlWriteMode.WriteSchema)
+                 End Using
+
+                 Dim m As New SLY1000_MENU.MarginSettingWindow
+                 m.FilePath = strDir
+                 m.ReportID = "rptSLY0561"
+                 Dim msgs As List(Of String) = Answer_Msg(Sub() m.Load())
+                 Xunit.Assert.Empty(msgs)
+                 Xunit.Assert.Equal(New Printing.Margins(300, 200, 150, 100), m.PageSetting.Margins)
+                 m.Dispose()
+             End Sub)
+    End Sub
+
 End Class
 
 ''' <summary>The report tests make forms: they run alone, after the other classes, not beside their forms.</summary>
