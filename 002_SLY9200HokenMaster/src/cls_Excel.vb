@@ -493,16 +493,16 @@ Public Class cls_Excel
             '１行目：属性を設定
             For iCnt = 0 To dgv.Columns.Count - 1
 
-                If CType(dgv.Columns(iCnt).ValueType.Name, String) = "Integer" _
-                    Or CType(dgv.Columns(iCnt).ValueType.Name, String) = "Int32" _
-                    Or CType(dgv.Columns(iCnt).ValueType.Name, String) = "Decimal" _
-                    Or CType(dgv.Columns(iCnt).ValueType.Name, String) = "Int64" _
-                    Or CType(dgv.Columns(iCnt).ValueType.Name, String) = "Double" _
-                    Or CType(dgv.Columns(iCnt).ValueType.Name, String) = "Int16" Then
+                If dgv.Columns(iCnt).ValueType.Name = "Integer" _
+                    Or dgv.Columns(iCnt).ValueType.Name = "Int32" _
+                    Or dgv.Columns(iCnt).ValueType.Name = "Decimal" _
+                    Or dgv.Columns(iCnt).ValueType.Name = "Int64" _
+                    Or dgv.Columns(iCnt).ValueType.Name = "Double" _
+                    Or dgv.Columns(iCnt).ValueType.Name = "Int16" Then
 
                     SQL &= "[" & dgv.Columns(iCnt).HeaderText & "] int "
 
-                ElseIf CType(dgv.Columns(iCnt).ValueType.Name, String) = "DateTime" Then
+                ElseIf dgv.Columns(iCnt).ValueType.Name = "DateTime" Then
                     SQL &= "[" & dgv.Columns(iCnt).HeaderText & "] time "
 
                 Else
@@ -650,16 +650,16 @@ Public Class cls_Excel
             '１行目：属性を設定
             For iCnt = 0 To dt.Columns.Count - 1
 
-                If CType(dt.Columns(iCnt).DataType.Name, String) = "Integer" _
-                    Or CType(dt.Columns(iCnt).DataType.Name, String) = "Int32" _
-                    Or CType(dt.Columns(iCnt).DataType.Name, String) = "Decimal" _
-                    Or CType(dt.Columns(iCnt).DataType.Name, String) = "Int64" _
-                    Or CType(dt.Columns(iCnt).DataType.Name, String) = "Double" _
-                    Or CType(dt.Columns(iCnt).DataType.Name, String) = "Int16" Then
+                If dt.Columns(iCnt).DataType.Name = "Integer" _
+                    Or dt.Columns(iCnt).DataType.Name = "Int32" _
+                    Or dt.Columns(iCnt).DataType.Name = "Decimal" _
+                    Or dt.Columns(iCnt).DataType.Name = "Int64" _
+                    Or dt.Columns(iCnt).DataType.Name = "Double" _
+                    Or dt.Columns(iCnt).DataType.Name = "Int16" Then
 
                     SQL &= "[" & dt.Columns(iCnt).ColumnName & "] int "
 
-                ElseIf CType(dt.Columns(iCnt).DataType.Name, String) = "DateTime" Then
+                ElseIf dt.Columns(iCnt).DataType.Name = "DateTime" Then
                     SQL &= "[" & dt.Columns(iCnt).ColumnName & "] time "
 
                 Else
@@ -720,7 +720,7 @@ Public Class cls_Excel
                 ocmd.Parameters.Clear()
 
                 For iCnt = 0 To dt.Columns.Count - 1
-                    If CType(dt.Columns(iCnt).DataType.Name, String) = "DateTime" Then
+                    If dt.Columns(iCnt).DataType.Name = "DateTime" Then
                         ' A DBNull in a DateTime column fails this cast and is caught by the outer
                         ' handler, which returns 31.
                         Dim dtDate As DateTime = CType(r1.Item(iCnt), DateTime)
@@ -729,12 +729,12 @@ Public Class cls_Excel
                         ' format.
                         ocmd.Parameters.AddWithValue("@" & iCnt.ToString, "time").Value = dtDate.ToString(m_Local.strEXCELTIME)
 
-                    ElseIf CType(dt.Columns(iCnt).DataType.Name, String) = "Integer" _
-                    Or CType(dt.Columns(iCnt).DataType.Name, String) = "Int32" _
-                    Or CType(dt.Columns(iCnt).DataType.Name, String) = "Decimal" _
-                    Or CType(dt.Columns(iCnt).DataType.Name, String) = "Int64" _
-                    Or CType(dt.Columns(iCnt).DataType.Name, String) = "Double" _
-                    Or CType(dt.Columns(iCnt).DataType.Name, String) = "Int16" Then
+                    ElseIf dt.Columns(iCnt).DataType.Name = "Integer" _
+                    Or dt.Columns(iCnt).DataType.Name = "Int32" _
+                    Or dt.Columns(iCnt).DataType.Name = "Decimal" _
+                    Or dt.Columns(iCnt).DataType.Name = "Int64" _
+                    Or dt.Columns(iCnt).DataType.Name = "Double" _
+                    Or dt.Columns(iCnt).DataType.Name = "Int16" Then
 
                         ocmd.Parameters.AddWithValue("@" & iCnt.ToString, "int").Value = r1.Item(iCnt)
 
@@ -814,18 +814,18 @@ Public Class cls_Excel
         For i2 As Integer = 0 To dgv.Columns.Count - 1
 
 
-            If CType(dgv.Columns(i2).ValueType.Name, String) = "DateTime" Then
+            If dgv.Columns(i2).ValueType.Name = "DateTime" Then
                 ' An empty date cell cannot be cast to DateTime, so the exception leaves this
                 ' method uncaught.
                 Dim dtDate As DateTime = CType(dtRow.Cells(i2).Value, DateTime)
                 command.Parameters.AddWithValue("@" & i2.ToString, "time").Value = dtDate.ToString(m_Local.strEXCELTIME)
 
-            ElseIf CType(dgv.Columns(i2).ValueType.Name, String) = "Integer" _
-                    Or CType(dgv.Columns(i2).ValueType.Name, String) = "Int32" _
-                    Or CType(dgv.Columns(i2).ValueType.Name, String) = "Decimal" _
-                    Or CType(dgv.Columns(i2).ValueType.Name, String) = "Int64" _
-                    Or CType(dgv.Columns(i2).ValueType.Name, String) = "Double" _
-                    Or CType(dgv.Columns(i2).ValueType.Name, String) = "Int16" Then
+            ElseIf dgv.Columns(i2).ValueType.Name = "Integer" _
+                    Or dgv.Columns(i2).ValueType.Name = "Int32" _
+                    Or dgv.Columns(i2).ValueType.Name = "Decimal" _
+                    Or dgv.Columns(i2).ValueType.Name = "Int64" _
+                    Or dgv.Columns(i2).ValueType.Name = "Double" _
+                    Or dgv.Columns(i2).ValueType.Name = "Int16" Then
                 command.Parameters.AddWithValue("@" & i2.ToString, "int").Value = dtRow.Cells(i2).Value
             Else
                 command.Parameters.AddWithValue("@" & i2.ToString, "text").Value = dtRow.Cells(i2).Value
