@@ -722,7 +722,7 @@ Public Class cls_控除
         Dim strSQL As String = "SELECT 給与年,給与月 FROM M_05_給与 "
         strSQL += " WHERE 支払日 BETWEEN " & dat開始.ToString("yyyyMMdd") & " AND " & dat終了.ToString("yyyyMMdd")
         strSQL += " AND 給与区分=2"
-        strSQL += " AND 状態CD IN(" & 1 & "," & 2 & ")"
+        strSQL += " AND 状態CD IN(" & cls_SLY会社.EN_給与入力状態CD.e入力中 & "," & cls_SLY会社.EN_給与入力状態CD.e入力済 & ")"
         strSQL += " ORDER BY 給与年,給与月"
 
         Dim ds As DataSet = m_clsICF.GetQueryDataSet(strSQL, "t_Tmp")
@@ -897,7 +897,7 @@ Public Class cls_控除
         Dim strSQL As String = "SELECT 給与年,給与月 FROM M_05_給与 "
         strSQL += " WHERE 支払日 BETWEEN " & dat開始.ToString("yyyyMMdd") & " AND " & dat終了.ToString("yyyyMMdd")
         strSQL += " AND 給与区分=2"
-        strSQL += " AND 状態CD IN(" & 1 & "," & 2 & ")"
+        strSQL += " AND 状態CD IN(" & cls_SLY会社.EN_給与入力状態CD.e入力中 & "," & cls_SLY会社.EN_給与入力状態CD.e入力済 & ")"
         strSQL += " ORDER BY 給与年,給与月"
 
         Dim ds As DataSet = m_clsICF.GetQueryDataSet(strSQL, "t_Tmp")
@@ -1038,7 +1038,7 @@ Public Class cls_控除
         Dim strSQL As String = "SELECT 給与年,給与月 FROM M_05_給与 "
         strSQL += " WHERE 支払日 BETWEEN " & dat開始.ToString("yyyyMMdd") & " AND " & dat終了.ToString("yyyyMMdd")
         strSQL += " AND 給与区分=2"
-        strSQL += " AND 状態CD IN(" & 1 & "," & 2 & ")"
+        strSQL += " AND 状態CD IN(" & cls_SLY会社.EN_給与入力状態CD.e入力中 & "," & cls_SLY会社.EN_給与入力状態CD.e入力済 & ")"
         strSQL += " ORDER BY 給与年,給与月"
 
         Dim ds As DataSet = m_clsICF.GetQueryDataSet(strSQL, "t_Tmp")

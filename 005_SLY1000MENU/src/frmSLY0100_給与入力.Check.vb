@@ -260,13 +260,13 @@ Partial Public Class frmSLY0100_給与入力
             If intcnt_Month > 0 Then
                 Try
                     If intcnt_Month < intcnt_min Then
-                        SqlString = " UPDATE M_05_給与 SET 状態CD=" & 1
+                        SqlString = " UPDATE M_05_給与 SET 状態CD=" & cls_SLY会社.EN_給与入力状態CD.e入力中
                         SqlString = SqlString & " WHERE 給与年=" & m_Local.int給与年
                         SqlString = SqlString & " AND 会社CD=" & m_Local.int会社CD
                         SqlString = SqlString & " AND 給与月=" & m_Local.int給与月
                         m_clsICF.ExecQuery(SqlString)
                     Else
-                        SqlString = " UPDATE M_05_給与 SET 状態CD=" & 2
+                        SqlString = " UPDATE M_05_給与 SET 状態CD=" & cls_SLY会社.EN_給与入力状態CD.e入力済
                         SqlString = SqlString & " WHERE 給与年=" & m_Local.int給与年
                         SqlString = SqlString & " AND 会社CD=" & m_Local.int会社CD
                         SqlString = SqlString & " AND 給与月=" & m_Local.int給与月
