@@ -337,7 +337,6 @@ Public Class MarginSettingWindow
             Using SettingStream As StreamReader = New StreamReader(m_AppPath & "PrintSetting.xml", Encoding.Default)
                 LoadSet.ReadXml(SettingStream)
                 Rotaset_Get = LoadSet.Tables(0)
-                SettingStream.Close()
             End Using
 
             Dim ROTA As DataRow
