@@ -163,6 +163,7 @@ Partial Public Class frmSLY0100_給与入力
             strSQL = strSQL & "  WHERE 有効FLG=0 AND 削除済FLG=0"
             '退職者チェックを外す
             strSQL = strSQL & "    AND 退職日付 = 0"
+            strSQL = strSQL & "    AND 会社CD=" & m_Local.int会社CD
             int給与データ = 0
 
             ds = m_clsICF.GetQueryDataSet(strSQL, "t_Tmp")
@@ -170,10 +171,11 @@ Partial Public Class frmSLY0100_給与入力
 
             '給与データからの取得件数をカウント
             strSQL = " SELECT COUNT(社員No) AS 件数 FROM D_10_給与"
-            ' This count has no company or type filter, so every undeleted entry in the month
+            ' This count has no type filter, so every undeleted entry of the company in the month
             ' counts toward the total.
             strSQL = strSQL & "  WHERE 年月=" & CStr(m_Local.int給与年) & m_Local.int給与月.ToString("00")
             strSQL = strSQL & "    AND  削除済FLG=0"
+            strSQL = strSQL & "    AND 会社CD=" & m_Local.int会社CD
 
             int登録済金額 = 0
 
@@ -188,12 +190,14 @@ Partial Public Class frmSLY0100_給与入力
                     If int登録済金額 < int給与データ Then
                         strSQL = " UPDATE M_05_給与 SET 状態CD=" & 1
                         strSQL = strSQL & " WHERE 給与年=" & m_Local.int給与年
+                        strSQL = strSQL & " AND 会社CD=" & m_Local.int会社CD
                         strSQL = strSQL & " AND 給与月=" & m_Local.int給与月
                         m_clsICF.ExecQuery(strSQL)
 
                     Else
                         strSQL = " UPDATE M_05_給与 SET 状態CD=" & 2
                         strSQL = strSQL & " WHERE 給与年=" & m_Local.int給与年
+                        strSQL = strSQL & " AND 会社CD=" & m_Local.int会社CD
                         strSQL = strSQL & " AND 給与月=" & m_Local.int給与月
                         m_clsICF.ExecQuery(strSQL)
                     End If
