@@ -141,10 +141,10 @@ Module mdlPrinter
             '　プリンタのプロパティダイアログのOK時にプリンタのプロパティに反映。
             If Result = 1 Then
                 If blnIsAR Then
-                    _PDAR.Printer.PrinterSettings.SetHdevmode(IDevice)
+                    _PDAR.Printer.PrinterSettings.SetHdevmode(IDevmode)
                     arDoc.Printer.DefaultPageSettings = _PDAR.Printer.PrinterSettings.DefaultPageSettings
                 Else
-                    _PD.PrinterSettings.SetHdevmode(IDevice)
+                    _PD.PrinterSettings.SetHdevmode(IDevmode)
                 End If
             End If
             Return Result
