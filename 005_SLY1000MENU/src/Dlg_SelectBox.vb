@@ -130,7 +130,7 @@ Public Class Dlg_SelectBox
 
         m_clsICF.SetRegionToLabel(lbl_Message)
 
-        Dim w = 170
+        Dim w = 124
         Dim h = 50
         Dim t = 5           'TOPマージン
         Dim l = 5           'LEFTマージン
@@ -142,7 +142,7 @@ Public Class Dlg_SelectBox
             With m_Local.btnITEM(ii)
 
                 ' The buttons fill columns of ten, top to bottom. Index 23 goes to row 3, column
-                ' 2: top 5+3*50=155, left 5+2*170=345.
+                ' 2: top 5+3*50=155, left 5+2*124=253.
                 .Top = t + (ii Mod 10) * h
                 .Left = l + CInt(Int(ii / 10)) * w
                 .Width = w

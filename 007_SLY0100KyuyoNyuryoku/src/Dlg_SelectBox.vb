@@ -123,13 +123,13 @@ Public Class Dlg_SelectBox
         Dim ltm, Xp0
         Dim n As Integer
 
-        Width = 170
+        Width = 124
         Height = 50
         ltm = 5
         Xp0 = 5
 
         ' The buttons fill columns of 10 from top to bottom, across 5 columns. For example, n = 23
-        ' gives Top = 5 + 3*50 = 155 and Left = 5 + 2*170 = 345.
+        ' gives Top = 5 + 3*50 = 155 and Left = 5 + 2*124 = 253.
         For n = 0 To UBound(m_Local.btnITEM)
             m_Local.btnITEM(n) = New Button
             With m_Local.btnITEM(n)

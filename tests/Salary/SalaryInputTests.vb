@@ -112,6 +112,26 @@ Namespace Salary
             End Using
         End Sub
 
+        ''' <summary>Over 30 years in the year list fill the fourth and fifth columns of buttons, inside the list's frame.</summary>
+        <Xunit.Fact>
+        Public Sub 年が30を超えても選択ボタンは枠に収まる()
+            Using db As New SalaryDb
+                For i As Integer = 1980 To 2009
+                    db.Execute("INSERT INTO M_02_ITEM (ITEM区分, 見出区分, SUB区分, ITEMCD, 名称) VALUES ('SLY_NEN', 0, 0, " & i & ", N'" & i & "年')")
+                Next
+                Dim dlg As New SLY1000_MENU.Dlg_SelectBox
+                dlg.ConnectionString = db.ConnectionString
+                dlg.検索TYPE = SLY1000_MENU.Dlg_SelectBox.en選択TYPE.給与年
+                dlg.Show()
+                Dim lst As New List(Of String)
+                For Each ctl As Control In dlg.con.Controls
+                    If ctl.Visible AndAlso ctl.Right > dlg.con.ClientSize.Width Then lst.Add(ctl.Text)
+                Next
+                dlg.Close()
+                Xunit.Assert.Empty(lst)
+            End Using
+        End Sub
+
         ''' <summary>
         ''' A bonus paid 2019/01/15 belongs to the insurance year from 2018/4/1; born 1954/10/01, the employee is 63
         ''' then, so no 雇用保険 exemption (64 only on 2019/4/1).
