@@ -116,7 +116,8 @@ Partial Public Class frmSLY0101_給与種別選択
             Next
         End If
 
-        ' If nothing is checked, m_Local is left unchanged and the dialog still closes.
+        ' If nothing is checked, m_Local is left unchanged and the dialog still closes, reporting
+        ' Cancel as a close without a choice does; a choice taken reports OK.
         If intSelect > -1 Then
             ' This compares the option's Tag value, not its control number. A Tag of 12 or less is
             ' a salary month, and anything higher is treated as a bonus.
@@ -143,6 +144,7 @@ Partial Public Class frmSLY0101_給与種別選択
                 m_Local.int支払期間終了 = 0
                 m_Local.strタイトル = CType(Grp_賞与.Controls("txt_タイトル" & CStr(intIndex)), GrapeCity.Win.Input.Interop.Edit).Text
             End If
+            Me.DialogResult = System.Windows.Forms.DialogResult.OK
         End If
         Close()
     End Sub

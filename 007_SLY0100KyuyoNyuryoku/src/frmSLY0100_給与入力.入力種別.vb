@@ -18,9 +18,14 @@ Partial Public Class frmSLY0100_給与入力
             .給与年 = m_Local.int給与年
             .給与月 = m_Local.int給与月
             .給与種別 = m_Local.int給与種別
-            .ShowDialog()
-            ' These values are read back once the dialog closes, whatever its result, and become
-            ' the current selection.
+            ' With the pay date in use given, the close box takes no choice: the dialog reports Cancel
+            ' and the screen keeps its period and its input.
+            .支払日付 = m_Local.int支払日付
+            If .ShowDialog() <> DialogResult.OK Then
+                .Dispose()
+                Exit Sub
+            End If
+            ' The chosen values are read back and become the current selection.
             m_Local.int給与種別 = .給与種別
             m_Local.int給与年 = .給与年
             m_Local.int給与月 = .給与月

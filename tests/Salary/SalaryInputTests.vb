@@ -266,6 +266,48 @@ Namespace Salary
             End Using
         End Sub
 
+        ''' <summary>
+        ''' 入力種別 opens frmSLY0101 on the current month: closed by its close box, nothing is taken and the typed input
+        ''' and the period stay; a month picked there (another row of the same year) switches the period.
+        ''' </summary>
+        <Xunit.Fact>
+        Public Sub 入力種別を選ばずに閉じると入力と期間が残り選ぶと期間が替わる()
+            Using db As New SalaryDb
+                Seed(db)
+                Dim int月 As Integer = m_月.Month Mod 12 + 1
+                db.Execute("INSERT INTO M_05_給与 (会社CD,給与年,給与月,給与区分,支払日,支払タイトル) VALUES (0," & m_月.Year & "," & int月 & ",1," & m_月.Year & int月.ToString("00") & "25,'');")
+                Dim frm = Open(db)
+                社員(frm, 1)
+                Field(frm, "txt_支給1").Value = 300000
+                Leave(Field(frm, "txt_支給1"))
+                Dim strPeriod As String = CType(Field(frm, "btn_入力種別"), Button).Text
+                Using New Dialogs(Function(f)
+                                      If TypeOf f IsNot SLY1000_MENU.frmSLY0101_給与種別選択 Then Return False
+                                      f.Close()
+                                      Return True
+                                  End Function)
+                    CType(Field(frm, "btn_入力種別"), Button).PerformClick()
+                End Using
+                Xunit.Assert.Equal(strPeriod, CType(Field(frm, "btn_入力種別"), Button).Text)
+                Xunit.Assert.Equal("山田太郎", CType(Field(frm, "lbl_氏名"), Label).Text)
+                Xunit.Assert.Equal(300000D, Field(frm, "txt_支給1").Value)
+
+                Using New Dialogs(Function(f)
+                                      Dim sel = TryCast(f, SLY1000_MENU.frmSLY0101_給与種別選択)
+                                      If sel Is Nothing Then Return False
+                                      For Each opt As RadioButton In sel.Grp_給与.Controls.OfType(Of RadioButton)()
+                                          If opt.Visible AndAlso CInt(opt.Tag) = int月 Then opt.Checked = True
+                                      Next
+                                      sel.btn_選択.PerformClick()
+                                      Return True
+                                  End Function)
+                    CType(Field(frm, "btn_入力種別"), Button).PerformClick()
+                End Using
+                Xunit.Assert.EndsWith("年" & int月 & "月：給与", CType(Field(frm, "btn_入力種別"), Button).Text)
+                frm.Dispose()
+            End Using
+        End Sub
+
         <Xunit.Fact>
         Public Sub 閉じるで変更を登録するか聞いて登録する()
             Using db As New SalaryDb
