@@ -206,14 +206,15 @@ Public Class Dia_PrintMargin
         End If
 
         '余白設定
+        ' The margins are typed in mm and the paper size is in 1/100 inch (times 0.254 gives mm).
         '横 余白と用紙幅
-        If CType(txtRight.Text, Integer) + CType(txtLeft.Text, Integer) + m_Pageset.PrintableArea.Width > m_Pageset.PaperSize.Width Then
+        If CType(txtRight.Text, Integer) + CType(txtLeft.Text, Integer) > m_Pageset.PaperSize.Width * 0.254 Then
             MessageBox.Show("余白が重なるか、または用紙をはみ出します。" & vbCrLf & "余白サイズを入力し直してください。", "余白", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Function
         End If
 
         '縦 余白と用紙高さ
-        If CType(txtTop.Text, Integer) + CType(txtBottm.Text, Integer) + m_Pageset.PrintableArea.Height > m_Pageset.PaperSize.Height Then
+        If CType(txtTop.Text, Integer) + CType(txtBottm.Text, Integer) > m_Pageset.PaperSize.Height * 0.254 Then
             MessageBox.Show("余白が重なるか、または用紙をはみ出します。" & vbCrLf & "余白サイズを入力し直してください。", "余白", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Function
         End If

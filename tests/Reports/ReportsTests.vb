@@ -226,6 +226,39 @@ Public Class ReportsTests
              End Sub)
     End Sub
 
+    ''' <summary>ページ設定 refuses margins (mm) that overlap on the paper, and takes ordinary ones.</summary>
+    <Xunit.Fact>
+    Public Sub PageSetupRefusesOnlyMarginsOffThePaper()
+        OnUi(Sub()
+                 Dim frm = SLY1000_MENU.Print_銀行振込一覧表(m_db.ConnectionString, 0, 2024, 4, 0)
+                 Dim msgsOff As List(Of String) = Nothing
+                 Dim msgsOk As List(Of String) = Nothing
+                 Dim clickOk As New Timer With {.Interval = 300}
+                 AddHandler clickOk.Tick, Sub()
+                                              For Each dlg In Application.OpenForms.OfType(Of SLY1000_MENU.Dia_PrintMargin).ToList()
+                                                  clickOk.Stop()
+                                                  dlg.txtLeft.Text = "150"
+                                                  dlg.txtRight.Text = "150"
+                                                  msgsOff = Answer_Msg(Sub() dlg.btnOK.PerformClick())
+                                                  dlg.txtLeft.Text = "20"
+                                                  dlg.txtRight.Text = "20"
+                                                  msgsOk = Answer_Msg(Sub() dlg.btnOK.PerformClick())
+                                              Next
+                                          End Sub
+                 clickOk.Start()
+                 frm.btn_ページ設定.PerformClick()
+                 clickOk.Stop()
+                 frm.Close()
+
+                 Xunit.Assert.Contains("余白が重なるか", Xunit.Assert.Single(msgsOff))
+                 Xunit.Assert.Empty(msgsOk)
+                 Dim xml As New DataSet
+                 xml.ReadXml(IO.Path.Combine(Environment.GetEnvironmentVariable("SystemDrive"), "pellalin", "給与", "PrintSetting.xml"))
+                 Dim row As DataRow = xml.Tables("余白設定").Rows.Find("rptSLY0561")
+                 Xunit.Assert.Equal({"200", "200"}, {CStr(row("Left")), CStr(row("Right"))})
+             End Sub)
+    End Sub
+
     ''' <summary>
     ''' A PrintSetting.xml of an older layout, upgraded to 12 columns when another report was saved, leaves the added
     ''' columns of this report's row empty: its margins still load.
