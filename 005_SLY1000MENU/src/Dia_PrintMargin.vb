@@ -119,9 +119,10 @@ Public Class Dia_PrintMargin
         'サイズ
         bit = New cls_PelnotraCommonFunction.ListItem
         bit = CType(cmbPaperSize.Items(cmbPaperSize.SelectedIndex), cls_PelnotraCommonFunction.ListItem)
+        ' MarginSettingWindow makes this PaperSize with New, so its size can be set whatever its kind.
         m_Pageset.PaperSize.RawKind = CType(bit.Value, Integer)
-        m_Pageset.PaperSize.Height = m_Pageset.PaperSize.Height
-        m_Pageset.PaperSize.Width = m_Pageset.PaperSize.Width
+        m_Pageset.PaperSize.Height = m_Pageset.PrinterSettings.PaperSizes(cmbPaperSize.SelectedIndex).Height
+        m_Pageset.PaperSize.Width = m_Pageset.PrinterSettings.PaperSizes(cmbPaperSize.SelectedIndex).Width
 
         '印刷の向きの設定
         m_Pageset.Landscape = rbtnVertical.Checked

@@ -259,6 +259,33 @@ Public Class ReportsTests
              End Sub)
     End Sub
 
+    ''' <summary>A paper chosen in ページ設定 is saved with its own kind and size (1/100 inch).</summary>
+    <Xunit.Fact>
+    Public Sub PageSetupSavesThePaperChosen()
+        OnUi(Sub()
+                 Dim frm = SLY1000_MENU.Print_銀行振込一覧表(m_db.ConnectionString, 0, 2024, 4, 0)
+                 Dim sizes As List(Of Printing.PaperSize) = New Printing.PrinterSettings().PaperSizes.Cast(Of Printing.PaperSize).ToList()
+                 Dim paper As Printing.PaperSize = sizes.First(Function(p) p.Kind = Printing.PaperKind.Executive)
+                 Dim clickOk As New Timer With {.Interval = 300}
+                 AddHandler clickOk.Tick, Sub()
+                                              For Each dlg In Application.OpenForms.OfType(Of SLY1000_MENU.Dia_PrintMargin).ToList()
+                                                  clickOk.Stop()
+                                                  dlg.cmbPaperSize.SelectedIndex = sizes.IndexOf(paper)
+                                                  dlg.btnOK.PerformClick()
+                                              Next
+                                          End Sub
+                 clickOk.Start()
+                 frm.btn_ページ設定.PerformClick()
+                 clickOk.Stop()
+                 frm.Close()
+
+                 Dim xml As New DataSet
+                 xml.ReadXml(IO.Path.Combine(Environment.GetEnvironmentVariable("SystemDrive"), "pellalin", "給与", "PrintSetting.xml"))
+                 Dim row As DataRow = xml.Tables("余白設定").Rows.Find("rptSLY0561")
+                 Xunit.Assert.Equal({CStr(Printing.PaperKind.Executive), CStr(paper.Width), CStr(paper.Height)}, {CStr(row("PaperKind")), CStr(row("PaperWidth")), CStr(row("PaperHeight"))})
+             End Sub)
+    End Sub
+
     ''' <summary>
     ''' A PrintSetting.xml of an older layout, upgraded to 12 columns when another report was saved, leaves the added
     ''' columns of this report's row empty: its margins still load.
