@@ -128,7 +128,9 @@ Public Class Dia_PrintMargin
         m_Pageset.Landscape = rbtnVertical.Checked
 
         m_Pageset.PrinterSettings.PrinterName = m_Pageset.PrinterSettings.PrinterName.ToString
-        m_Pageset.PaperSource.SourceName = cmbPaperSourceName.Text
+        ' Nothing is selected where the page's tray is not among the printer's (Mono's CUPS printers list none): the
+        ' page then keeps its tray.
+        If cmbPaperSourceName.SelectedIndex >= 0 Then m_Pageset.PaperSource = m_Pageset.PrinterSettings.PaperSources(cmbPaperSourceName.SelectedIndex)
 
         Close()
 

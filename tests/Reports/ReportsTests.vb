@@ -259,7 +259,10 @@ Public Class ReportsTests
              End Sub)
     End Sub
 
-    ''' <summary>A paper chosen in ページ設定 is saved with its own kind and size (1/100 inch).</summary>
+    ''' <summary>
+    ''' A paper chosen in ページ設定 is saved with its own kind and size (1/100 inch); the page's tray stays as it was
+    ''' where the printer lists none to choose (the PDF printer).
+    ''' </summary>
     <Xunit.Fact>
     Public Sub PageSetupSavesThePaperChosen()
         OnUi(Sub()
@@ -283,6 +286,7 @@ Public Class ReportsTests
                  xml.ReadXml(IO.Path.Combine(Environment.GetEnvironmentVariable("SystemDrive"), "pellalin", "給与", "PrintSetting.xml"))
                  Dim row As DataRow = xml.Tables("余白設定").Rows.Find("rptSLY0561")
                  Xunit.Assert.Equal({CStr(Printing.PaperKind.Executive), CStr(paper.Width), CStr(paper.Height)}, {CStr(row("PaperKind")), CStr(row("PaperWidth")), CStr(row("PaperHeight"))})
+                 Xunit.Assert.Equal(New Printing.PageSettings().PaperSource.SourceName, CStr(row("PaperSourceName")))
              End Sub)
     End Sub
 
