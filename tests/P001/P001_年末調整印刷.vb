@@ -1,4 +1,4 @@
-''' <summary>年末調整データを入れた２人（山田：配偶者・扶養３人、佐藤：扶養なし）。2018年・2021年は山田１人</summary>
+''' <summary>年末調整データを入れた２人（山田：配偶者・扶養３人、佐藤：扶養なし）。2018年・2021年・2026年は山田１人</summary>
 Public Class P001Db
     Inherits SalaryDb
 
@@ -19,7 +19,7 @@ Public Class P001Db
                 "(0," & y & ",1,N'山田 太郎',6000000,4360000,4360000,880000,40000,380000,480000,2430000,98500,1,120000)," &
                 "(0," & y & ",2,N'佐藤 花子',1800000,1180000,1180000,260000,0,0,480000,740000,21900,0,0);")
         Next
-        For Each y As Integer In {2018, 2021}
+        For Each y As Integer In {2018, 2021, 2026}
             Execute("INSERT INTO D_11_年末調整 (会社CD,年,社員No,氏名,小計金額,給与所得控除後の金額,配偶者控除区分Cd) VALUES (0," & y & ",1,N'山田 太郎',6000000,4360000,1)")
         Next
         ' 会社1：役職だけが違う２人（執行役員・執行役）
@@ -100,6 +100,7 @@ Public Class P001_年末調整印刷
     <Xunit.Theory>
     <Xunit.InlineData(2018)>
     <Xunit.InlineData(2021)>
+    <Xunit.InlineData(2026)>
     Public Sub 埋め草の頁は空欄(ByVal int年 As Integer)
         Dim rpt As GrapeCity.ActiveReports.SectionReport = SLY0600_NenmatuInsatu.modSLY0600.Run_年末調整印刷(m_Db.ConnectionString, 0, int年, New ProgressBar)
 
