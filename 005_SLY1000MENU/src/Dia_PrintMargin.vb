@@ -103,6 +103,7 @@ Public Class Dia_PrintMargin
     '-----------------------------------------------------------------------------------
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         Dim bit As cls_PelnotraCommonFunction.ListItem
+        Dim psSelect As Printing.PaperSize
 
         ' DialogResult is set only after validation passes, because setting it closes a modal
         ' form.
@@ -121,8 +122,9 @@ Public Class Dia_PrintMargin
         bit = CType(cmbPaperSize.Items(cmbPaperSize.SelectedIndex), cls_PelnotraCommonFunction.ListItem)
         ' MarginSettingWindow makes this PaperSize with New, so its size can be set whatever its kind.
         m_Pageset.PaperSize.RawKind = CType(bit.Value, Integer)
-        m_Pageset.PaperSize.Height = m_Pageset.PrinterSettings.PaperSizes(cmbPaperSize.SelectedIndex).Height
-        m_Pageset.PaperSize.Width = m_Pageset.PrinterSettings.PaperSizes(cmbPaperSize.SelectedIndex).Width
+        psSelect = m_Pageset.PrinterSettings.PaperSizes(cmbPaperSize.SelectedIndex)
+        m_Pageset.PaperSize.Height = psSelect.Height
+        m_Pageset.PaperSize.Width = psSelect.Width
 
         '印刷の向きの設定
         m_Pageset.Landscape = rbtnVertical.Checked
